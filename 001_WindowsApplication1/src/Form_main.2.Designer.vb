@@ -1,0 +1,4 @@
+Partial Class Form_main
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,340 @@
+Public Class Dialog_Fortschritt
+    Private dscount As Integer = 0
+    Private comport As String = Nothing
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+    Private Sub Dialog_Fortschritt_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+
+        ProgressBar.Value = 0
+        Button_Exit.Visible = False
+        RichTextBox.Clear()
+        RichTextBox.AppendText("Export Format: " & Form1.exporttyp & Chr(13) & Chr(10))
+        RichTextBox.AppendText("Datei: " & Form1.filename & Chr(13) & Chr(10))
+        ProgressBar.Value = 5
+        comport = GetSerialPort()
+        ' Comparing a String to Nothing is also true for an empty string, so an empty port name
+        ' counts as no tester.
+        If comport = Nothing Then
+            RichTextBox.AppendText("Kein VDE-Tester gefunden!" & Chr(13) & Chr(10))
+            ProgressBar.Style = ProgressBarStyle.Continuous
+            ProgressBar.Value = 100
+            Button_Exit.Visible = True
+        Else
+            RichTextBox.AppendText("VDE Tester gefunden an: " & comport & Chr(13) & Chr(10))
+            ProgressBar.Value = 10
+            Dim version As String = getversion(comport)
+            If Not version = Nothing Then
+                ' The type shown is characters 2 to 6 of the version reply, so the reply must be
+                ' at least 7 characters long.
+                RichTextBox.AppendText("Typ: " & version.Substring(2, 5) & Chr(13) & Chr(10))
+            Else
+                version = Nothing
+                RichTextBox.AppendText("Kommunikationsfehler !" & Chr(13) & Chr(10))
+                ProgressBar.Style = ProgressBarStyle.Continuous
+                ProgressBar.Value = 100
+                Button_Exit.Visible = True
+                Return
+            End If
+
+
+            ProgressBar.Value = 15
+            ' A count of zero ends here, so GetData is only reached with at least one record.
+            dscount = getAnzDatensatz(comport)
+            RichTextBox.AppendText(dscount.ToString & " Datensätze gefunden." & Chr(13) & Chr(10))
+            If dscount = 0 Then
+                RichTextBox.AppendText("- Ende -" & Chr(13) & Chr(10))
+                ProgressBar.Style = ProgressBarStyle.Continuous
+                ProgressBar.Value = 100
+                Button_Exit.Visible = True
+                Return
+            End If
+            ProgressBar.Value = 20
+            RichTextBox.AppendText("Bitte warten während Daten aus dem Gerät gelesen werden ..." & Chr(13) & Chr(10))
+
+            ' Any export type containing "Excel" goes to a workbook. Every other type goes to
+            ' delimited text.
+            If Form1.exporttyp.Contains("Excel") = True Then
+                Export_2_Excel(Form1.filename)
+            Else
+                Export_2_ASCII(Form1.filename)
+            End If
+
+            RichTextBox.AppendText("- Fertig - " & Chr(13) & Chr(10))
+            ProgressBar.Value = 100
+            Button_Exit.Visible = True
+        End If
+    End Sub
+
+
+    Private Function GetData() As DataSet
+        Dim ret As New DataSet
+
+        Dim fehler_anz As Boolean = True
+        Try
+            ' Add a new table to the DataSet.
+            Dim table As DataTable
+            table = ret.Tables.Add()
+            ' Access the table's Columns collection.
+            Dim columns As DataColumnCollection = table.Columns
+            ' Add new columns of type String.
+            columns.Add("Datensatznummer", GetType(String))
+            columns.Add("Scannernummer", GetType(String))
+            columns.Add("Pruefnorm", GetType(String))
+            columns.Add("Schutzklasse", GetType(String))
+            columns.Add("MW R-PE [Ohm]", GetType(String))
+            columns.Add("MW R-ISO [MOhm]", GetType(String))
+            columns.Add("MW I-ABL [mA]", GetType(String))
+            columns.Add("MW I-ERS [mA]", GetType(String))
+
+
+            ' Progress climbs from its current value by 75 in total. For example, 3 records
+            ' advance it by 25 each, from 20 to 95.
+            dscount = getAnzDatensatz(comport)
+
+            Dim progressstep As Decimal = (75 / dscount)
+            Dim progress As Decimal = ProgressBar.Value
+
+            Dim value As Decimal
+            Dim _value As String
+
+            Dim row As DataRow
+            ' Each pass reads the device's next record. That record is deleted only if it was
+            ' added to the table.
+            While Not dscount = 0
+                row = table.NewRow()
+                progress = progress + progressstep
+                ProgressBar.Value = Convert.ToInt32(progress)
+                dscount -= 1
+                Dim dataset As Byte() = getnextDatensatz(comport)
+                ' ASCII Code in HEX übersetzen.
+                _value = Chr(dataset(41)) & Chr(dataset(42)) & Chr(dataset(43))
+                row("Datensatznummer") = Convert.ToInt32(_value, 16).ToString
+                _value = ""
+                ' Bytes 2 to 17 are kept as text, giving 16 characters.
+                For i As Integer = 2 To 17
+                    _value = _value & Chr(dataset(i))
+                Next
+                row("Scannernummer") = _value
+                _value = ""
+
+                ' Any unrecognised code sets fehler_anz to False. It is never reset, so this
+                ' record and every later one is neither added nor deleted.
+                Select Case dataset(18)
+                    Case Asc("0")
+                        _value = "DIN VDE 0701-0702"
+                    Case Asc("1")
+                        _value = "DIN EN 62353 Typ B"
+                    Case Asc("3")
+                        _value = "DIN EN 62353 Typ BF"
+                    Case Asc("5")
+                        _value = "DIN EN 62353 Typ CF"
+                    Case Asc("9")
+                        _value = "DIN EN 62353 Typ B"
+                    Case Asc("B")
+                        _value = "DIN EN 62353 Typ BF"
+                    Case Asc("D")
+                        _value = "DIN EN 62353 Typ CF"
+                    Case Else
+                        _value = "DIN VDE unknown"
+                        fehler_anz = False
+                End Select
+                row("Pruefnorm") = _value
+
+                Select Case dataset(19)
+                    Case Asc("0")
+                        _value = "SK I"
+                    Case Asc("1")
+                        _value = "SK II"
+                    Case Asc("2")
+                        _value = "SK III"
+                    Case Else
+                        _value = "SK unknown"
+                        fehler_anz = False
+                End Select
+                row("Schutzklasse") = _value
+
+                _value = Chr(dataset(21)) & Chr(dataset(22)) & Chr(dataset(23)) & Chr(dataset(24))
+                ' Four hex digits in thousandths. For example, "04D2" = 1234 gives 1.234 Ohm.
+                row("MW R-PE [Ohm]") = (Convert.ToInt32(_value, 16) / 1000).ToString
+
+                ' Range code for the insulation value. Unknown codes divide by 1 and also stop
+                ' storing and deleting.
+                Select Case dataset(25)
+                    Case Asc("6")
+                        value = 1000D
+                    Case Asc("7")
+                        value = 100D
+                    Case Asc("8")
+                        value = 10D
+                    Case Else
+                        fehler_anz = False
+                        value = 1D
+                End Select
+
+                _value = Chr(dataset(26)) & Chr(dataset(27)) & Chr(dataset(28)) & Chr(dataset(29))
+                ' For example, "1388" = 5000 with range "7" gives 50 MOhm.
+                row("MW R-ISO [MOhm]") = (Convert.ToInt32(_value, 16) / value).ToString
+
+                Select Case dataset(35)
+                        ' x10^0
+                    Case Asc("0")
+                        value = 1D
+                        ' x10^3
+                    Case Asc("9")
+                        value = 1000D
+                        ' x10^2
+                    Case Asc("A")
+                        value = 100D
+                    Case Else
+                        fehler_anz = False
+                        value = 1D
+                End Select
+
+                _value = Chr(dataset(36)) & Chr(dataset(37)) & Chr(dataset(38)) & Chr(dataset(39))
+                row("MW I-ABL [mA]") = (Convert.ToInt32(_value, 16) / value).ToString
+
+                Select Case dataset(30)
+                    ' "B" leaves value as set by the I-ABL range, so that divisor is reused here.
+                    Case Asc("B")
+                    Case Asc("9")
+                        value = 1000D
+                    Case Asc("C")
+                        value = 100D
+                    Case Asc("0")
+                        value = 1D
+                    Case Else
+                        fehler_anz = False
+                        value = 1D
+                End Select
+
+                _value = Chr(dataset(31)) & Chr(dataset(32)) & Chr(dataset(33)) & Chr(dataset(34))
+                row("MW I-ERS [mA]") = (Convert.ToInt32(_value, 16) / value).ToString
+
+                If fehler_anz = True Then
+                    table.Rows.Add(row)
+                    ' The record is removed from the device as soon as it is in the table, before
+                    ' any file is written.
+                    dellastDatensatz(comport)
+                End If
+            End While
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Fehler", MessageBoxButtons.OK)
+        End Try
+        Return ret
+    End Function
+
+    Private Sub Export_2_ASCII(ByVal fullPath As String)
+        Dim ds As DataSet = GetData()
+        Dim file As System.IO.StreamWriter = Nothing
+        Dim rowsCount As Integer = ds.Tables(0).Rows.Count
+        Dim colCount As Integer = ds.Tables(0).Columns.Count
+
+        Try
+            ' False overwrites an existing file instead of appending.
+            file = New System.IO.StreamWriter(fullPath, False)
+
+            ' Write column headings 
+            For i As Integer = 0 To ds.Tables(0).Columns.Count - 1
+                ' The separator follows every field, including the last, so each line ends with
+                ' it.
+                file.Write(ds.Tables(0).Columns(i).ColumnName & Form1.TextBox_seperator.Text)
+            Next
+            file.WriteLine()
+
+            ' Write row Data
+            Dim rowCount As Integer = 1
+            For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
+                For j As Integer = 0 To ds.Tables(0).Columns.Count - 1
+                    file.Write(ds.Tables(0).Rows(i).ItemArray(j) + Form1.TextBox_seperator.Text)
+                Next
+                file.WriteLine()
+            Next
+
+            file.Close()
+
+        Catch ex As Exception
+            MsgBox("ASCII Export: " & ex.Message)
+        End Try
+    End Sub
+
+
+    Private Sub Export_2_Excel(ByVal fullPath As String)
+        Dim ds As DataSet = GetData()
+        Dim rowsCount As Integer = ds.Tables(0).Rows.Count
+        Dim colCount As Integer = ds.Tables(0).Columns.Count
+
+        ' Start Excel and get Application object
+        Try
+            Dim oExcel As Microsoft.Office.Interop.Excel.Application
+            Dim oObject As Object
+            Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
+            Dim oBook As Microsoft.Office.Interop.Excel.Workbook
+
+            'Start a new workbook in Excel.
+            oObject = CreateObject("Excel.Application")
+
+            'Check if Excel object was created
+            If oObject Is Nothing Then
+                MsgBox("Excel nicht installiert.", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
+            oExcel = CType(oObject, Microsoft.Office.Interop.Excel.Application)
+
+            'Define range objects for later use
+            Dim range1 As Microsoft.Office.Interop.Excel.Range
+            Dim range2 As Microsoft.Office.Interop.Excel.Range
+
+            With oExcel
+                .SheetsInNewWorkbook = 1
+                oBook = .Workbooks.Add
+                ' Only one sheet is created, and worksheet indexes start at 1.
+                oSheet = oBook.Worksheets(1)
+            End With
+
+            ' Write Column Name row
+            With oSheet
+                For i As Integer = 0 To ds.Tables(0).Columns.Count - 1
+                    range1 = (.Cells(1, i + 1))
+                    range1.Value = ds.Tables(0).Columns(i).ColumnName
+                    range1.EntireRow.Font.Bold = True
+                Next
+
+                Dim rowCount As Integer = 1
+
+                For i As Integer = 0 To ds.Tables(0).Columns.Count - 1
+                    For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
+                        ' Excel cells are 1-based and row 1 holds the headings, so data row j goes
+                        ' to row j + 2.
+                        range2 = (.Cells(j + 2, i + 1))
+                        range2.Value = ds.Tables(0).Rows(j).ItemArray(i)
+                    Next
+                Next
+
+
+            End With
+
+            oBook.SaveAs(fullPath)
+
+            ' Save and Close Workbook
+            With oBook
+                ' Marking the book as saved lets Close run without a save prompt.
+                .Saved = True
+                .Close()
+            End With
+
+            ' Quit Excel Session
+            With oExcel
+                .Quit()
+            End With
+
+        Catch ex As Exception
+            MsgBox("Microsoft Excel ist nicht installiert!")
+        End Try
+
+    End Sub
+
+End Class
