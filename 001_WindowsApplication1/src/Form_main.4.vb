@@ -124,7 +124,7 @@ Partial Public Class Form_main
     End Sub
 
 
-    Private Sub check_ergebnis() Handles R_PEGWTextBox.TextChanged, R_PETextBox.TextChanged, I_ABLGWTextBox.TextChanged, I_ABLTextBox.TextChanged, I_ERSGWTextBox.TextChanged, I_ERSTextBox.TextChanged, R_ISOGWTextBox.TextChanged, CheckBox_aktprüpfung_funktionsprüfungok.CheckedChanged
+    Private Sub check_ergebnis() Handles R_PEGWTextBox.TextChanged, R_PETextBox.TextChanged, I_ABLGWTextBox.TextChanged, I_ABLTextBox.TextChanged, I_ERSGWTextBox.TextChanged, I_ERSTextBox.TextChanged, R_ISOGWTextBox.TextChanged, R_ISOTextBox.TextChanged, CheckBox_aktprüpfung_funktionsprüfungok.CheckedChanged, CheckBox_aktprüpfung_sichtprüfungok.CheckedChanged
         ' A measurement counts only when both it and its GW hold text; an empty pair stays grey
         ' and never fails the test. Non-empty text is converted to Decimal with the current
         ' culture, so it must be a number in that format.
