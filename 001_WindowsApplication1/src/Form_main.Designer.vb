@@ -1033,6 +1033,7 @@ Partial Class Form_main
         'DataGridView_firma_id
         '
         resources.ApplyResources(Me.DataGridView_firma_id, "DataGridView_firma_id")
+        Me.DataGridView_firma_id.AllowUserToAddRows = False
         Me.DataGridView_firma_id.AutoGenerateColumns = False
         Me.DataGridView_firma_id.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.Version})
         Me.DataGridView_firma_id.DataSource = Me.IDBindingSource
@@ -1216,6 +1217,7 @@ Partial Class Form_main
         '
         'DataGridView_prüfer
         '
+        Me.DataGridView_prüfer.AllowUserToAddRows = False
         Me.DataGridView_prüfer.AutoGenerateColumns = False
         Me.DataGridView_prüfer.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView_prüfer.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
@@ -1784,6 +1786,7 @@ Partial Class Form_main
         '
         'DataGridView_prüfgerät
         '
+        Me.DataGridView_prüfgerät.AllowUserToAddRows = False
         Me.DataGridView_prüfgerät.AutoGenerateColumns = False
         Me.DataGridView_prüfgerät.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView_prüfgerät.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn18, Me.DataGridViewImageColumn1})
