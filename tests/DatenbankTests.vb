@@ -3,10 +3,21 @@ Imports WindowsApplication1
 ''' <summary>Datenbank tvtdb über den SQL-Server-Stand-in: Start (J1), Speichern (J2) und die Fehlerwege von checkDB.</summary>
 Public Class DatenbankTests
 
+    ''' <summary>Je Tabelle eine Zeile: Firma, Kunde, Prüfer, Prüfgerät, Prüfling des Kunden und eine Prüfung.</summary>
+    Friend Shared Sub Beispieldaten(ByVal db As Datenbank)
+        db.Wert("INSERT INTO Firma (Name, Strasse, PLZ, Ort, ID) VALUES ('Eigene Firma', 'Hauptstr. 1', '12345', 'Musterstadt', 1)")
+        db.Wert("INSERT INTO Kunde (Kundennummer, Name, Strasse, PLZ, Ort, ID) VALUES ('K-100', 'Muster GmbH', 'Weg 2', '54321', 'Kundenort', 2)")
+        db.Wert("INSERT INTO Prüfer (Name, ID) VALUES ('Prüfer Eins', 3)")
+        db.Wert("INSERT INTO Prüfgerät (ID, Bezeichnung, Typ, Seriennummer) VALUES (4, 'Tester A', 'TV460', 'SN-4')")
+        db.Wert("INSERT INTO Prüfling (Scannernummer, Bezeichnung, Hersteller, Schutzklasse, Prüfintervall, Kunde, ID, KundenID) VALUES ('SCAN-5', 'Wasserkocher', 'Hersteller X', 'SK I', 12, 'K-100', 5, 2)")
+        db.Wert("INSERT INTO Prüfung (Prüfdatum, [R-PE], [GW_R-PE], [R-ISO], [GW_R-ISO], ID, Sichtprüfung_OK, Funktionsprüfung_OK, Prüfung_OK, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK, Prüfungsnummer) VALUES ('2026-12-01 10:00:00', 0.2, 0.3, 50, 1, 6, 1, 1, 1, 3, 5, 4, 'DIN VDE 0701-0702', 'SK I', 'P-6')")
+        db.Wert("UPDATE ID SET ID = 6")
+    End Sub
+
     <Fact>
     Public Sub J1_Start_füllt_alle_Tabellen()
         Using db As New Datenbank()
-            db.Wert("INSERT INTO Kunde (Kundennummer, Name, ID) VALUES ('K-1', 'Muster', 5)")
+            Beispieldaten(db)
             Ui.Ausführen(Sub()
                              Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
                              Using meldungen As New Antworten()
@@ -15,8 +26,13 @@ Public Class DatenbankTests
                              End Using
                              Assert.Equal("tvtdb.mdf", f.ToolStripStatusLabel_db.Text)
                              Assert.Equal("Pelsarix VDE-Tester", f.Text)
-                             Assert.Equal(1, f.TvtdbDataSet.Kunde.Count)
-                             Assert.Equal(1, f.DataGridView_kunde.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                             For Each t As DataTable In f.TvtdbDataSet.Tables
+                                 Assert.Equal(1, t.Rows.Count)
+                             Next
+                             Assert.Equal("Muster GmbH", f.DataGridView_kunde.Rows(0).Cells(2).Value)
+                             Assert.Equal("Prüfer Eins", f.PrüferTextBox.Text)
+                             Assert.Equal("Wasserkocher", f.PrüflingTextBox.Text)
+                             Assert.Equal("Eigene Firma", f.TextBox_firma_name.Text)
                              Assert.Equal({"Kundennummer", "Name", "Ort"}, f.ToolStripComboBox_kunde_filter.Items.Cast(Of String))
                              f.Close()
                          End Sub)

@@ -114,11 +114,13 @@ Partial Public Class Form_main
                 ' filled before the failure stay filled.
                 Me.PrüfgerätTableAdapter.Fill(Me.TvtdbDataSet.Prüfgerät)
                 Me.IDTableAdapter.Fill(Me.TvtdbDataSet.ID)
-                Me.PrüfungTableAdapter.Fill(Me.TvtdbDataSet.Prüfung)
                 Me.PrüflingTableAdapter.Fill(Me.TvtdbDataSet.Prüfling)
                 Me.KundeTableAdapter.Fill(Me.TvtdbDataSet.Kunde)
                 Me.PrüferTableAdapter.Fill(Me.TvtdbDataSet.Prüfer)
                 Me.FirmaTableAdapter.Fill(Me.TvtdbDataSet.Firma)
+                ' Prüfung zuletzt: unter Mono sind die Bindungen der (noch nicht gezeigten) Prüfungsseite schon aktiv,
+                ' ihre Suchen nach Prüfer, Prüfgerät und Prüfling brauchen diese Tabellen.
+                Me.PrüfungTableAdapter.Fill(Me.TvtdbDataSet.Prüfung)
             Catch
                 MsgBox(Label_DBerror.Text & " (3).", MsgBoxStyle.Exclamation)
                 Me.Close()

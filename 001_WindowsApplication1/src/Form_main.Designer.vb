@@ -1064,7 +1064,7 @@ Partial Class Form_main
         '
         'PictureBox_firma_logo
         '
-        Me.PictureBox_firma_logo.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.FirmaBindingSource, "Logo", True))
+        Me.PictureBox_firma_logo.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.FirmaBindingSource, "Logo", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         resources.ApplyResources(Me.PictureBox_firma_logo, "PictureBox_firma_logo")
         Me.PictureBox_firma_logo.Name = "PictureBox_firma_logo"
         Me.PictureBox_firma_logo.TabStop = False
@@ -1882,7 +1882,7 @@ Partial Class Form_main
         '
         'PictureBox_prüfgerät
         '
-        Me.PictureBox_prüfgerät.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.PrüfgerätBindingSource, "Bild", True))
+        Me.PictureBox_prüfgerät.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.PrüfgerätBindingSource, "Bild", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         resources.ApplyResources(Me.PictureBox_prüfgerät, "PictureBox_prüfgerät")
         Me.PictureBox_prüfgerät.Name = "PictureBox_prüfgerät"
         Me.PictureBox_prüfgerät.TabStop = False
@@ -2326,7 +2326,7 @@ Partial Class Form_main
         '
         'CheckBox_aktprüpfung_ergebnisok
         '
-        Me.CheckBox_aktprüpfung_ergebnisok.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PrüfungBindingSource, "Prüfung_OK", True))
+        Me.CheckBox_aktprüpfung_ergebnisok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Prüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         resources.ApplyResources(Me.CheckBox_aktprüpfung_ergebnisok, "CheckBox_aktprüpfung_ergebnisok")
         Me.CheckBox_aktprüpfung_ergebnisok.Name = "CheckBox_aktprüpfung_ergebnisok"
         Me.CheckBox_aktprüpfung_ergebnisok.UseVisualStyleBackColor = True
@@ -2338,14 +2338,14 @@ Partial Class Form_main
         '
         'CheckBox_aktprüpfung_funktionsprüfungok
         '
-        Me.CheckBox_aktprüpfung_funktionsprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PrüfungBindingSource, "Funktionsprüfung_OK", True))
+        Me.CheckBox_aktprüpfung_funktionsprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Funktionsprüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         resources.ApplyResources(Me.CheckBox_aktprüpfung_funktionsprüfungok, "CheckBox_aktprüpfung_funktionsprüfungok")
         Me.CheckBox_aktprüpfung_funktionsprüfungok.Name = "CheckBox_aktprüpfung_funktionsprüfungok"
         Me.CheckBox_aktprüpfung_funktionsprüfungok.UseVisualStyleBackColor = True
         '
         'CheckBox_aktprüpfung_sichtprüfungok
         '
-        Me.CheckBox_aktprüpfung_sichtprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PrüfungBindingSource, "Sichtprüfung_OK", True))
+        Me.CheckBox_aktprüpfung_sichtprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Sichtprüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         resources.ApplyResources(Me.CheckBox_aktprüpfung_sichtprüfungok, "CheckBox_aktprüpfung_sichtprüfungok")
         Me.CheckBox_aktprüpfung_sichtprüfungok.Name = "CheckBox_aktprüpfung_sichtprüfungok"
         Me.CheckBox_aktprüpfung_sichtprüfungok.UseVisualStyleBackColor = True
