@@ -38,4 +38,51 @@ Public Class DatenbankTests
                          End Sub)
         End Using
     End Sub
+    <Fact>
+    Public Sub J2_Speichern_über_Symbolleiste_Menü_und_Seitenwechsel()
+        Using db As New Datenbank()
+            Ui.Ausführen(Sub()
+                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
+                             f.Show()
+                             f.ToolStripButton_kunde_add.PerformClick()
+                             f.ToolStripButton_menü_speichern.PerformClick()
+                             Assert.Equal(1, db.Wert("SELECT COUNT(*) FROM Kunde"))
+                             Assert.Equal(1, db.Wert("SELECT ID FROM ID"))
+                             f.ToolStripButton_kunde_add.PerformClick()
+                             f.ToolStripMenuItem_speichern.PerformClick()
+                             Assert.Equal(2, db.Wert("SELECT COUNT(*) FROM Kunde"))
+                             f.ToolStripButton_kunde_add.PerformClick()
+                             f.TabControl2.SelectedTab = f.TabPage_prüflinge
+                             Assert.Equal(3, db.Wert("SELECT COUNT(*) FROM Kunde"))
+                             Assert.Equal(3, db.Wert("SELECT ID FROM ID"))
+                             f.Close()
+                             f = WindowsApplication1.My.MyProject.Forms.Form_main
+                             f.Show()
+                             Assert.Equal(3, f.TvtdbDataSet.Kunde.Count)
+                             f.Close()
+                         End Sub)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("kein Server", "(1).")>
+    <InlineData("UPDATE ID SET Version = 0.7", "(Dezimaltrennzeichen")>
+    <InlineData("DROP TABLE Kunde", "(3).")>
+    Public Sub J1_Datenbankfehler_melden_und_schließen(ByVal fehler As String, ByVal meldung As String)
+        Using db As New Datenbank()
+            If fehler = "kein Server" Then
+                WindowsApplication1.My.MySettings.Default.tvtdbConnectionString1 = "Data Source=127.0.0.1,1;Initial Catalog=tvtdb;User ID=tvt;Password=tvt;Connect Timeout=2"
+            Else
+                db.Wert(fehler)
+            End If
+            Ui.Ausführen(Sub()
+                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
+                             Using meldungen As New Antworten(DialogResult.OK)
+                                 f.Show()
+                                 Ui.Warten(Function() meldungen.Texte.Count > 0 AndAlso Not f.Visible)
+                                 Assert.Contains(f.Label_DBerror.Text & " " & meldung, meldungen.Texte.Single())
+                             End Using
+                         End Sub)
+        End Using
+    End Sub
 End Class
