@@ -103,9 +103,9 @@ Public Class FensterTests
                                  For Each t As Type In Formulare
                                      Dim rm As New System.ComponentModel.ComponentResourceManager(t)
                                      Using fenster As Form = CType(Activator.CreateInstance(t), Form)
-                                         ' versteckte Meldungs-Labels: Visible False aus den Ressourcen, ihr Text wird vom Code gelesen
+                                         ' versteckte Meldungs-Labels: Felder des Formulars, Visible False aus den Ressourcen; der Code liest ihren Text
                                          For Each l As Control In Alle(fenster)
-                                             If TypeOf l Is Label AndAlso False.Equals(rm.GetObject(l.Name & ".Visible")) Then
+                                             If TypeOf l Is Label AndAlso False.Equals(rm.GetObject(l.Name & ".Visible")) AndAlso t.GetProperty(l.Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic) IsNot Nothing Then
                                                  Assert.True(l.Text <> "", sprache & " " & t.Name & "." & l.Name)
                                              End If
                                          Next
