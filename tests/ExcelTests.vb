@@ -1,0 +1,140 @@
+Imports System.IO
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports ClosedXML.Excel
+Imports WindowsApplication1
+Imports Excel = Microsoft.Office.Interop.Excel
+
+''' <summary>Export aller Prüfungen nach Excel und Text (J15), Import einer Excel-Datei von Programm 2 in die offenen Datensätze (J16).</summary>
+Public Class ExcelTests
+
+    ''' <summary>Beantwortet den Dateidialog mit dem Pfad und OK, ein anderes Fenster mit sonst, Meldungen mit OK.</summary>
+    Private Shared Function Datei(ByVal dialog As FileDialog, ByVal pfad As String, Optional ByVal sonst As Action(Of Form) = Nothing) As Action(Of Form)
+        Return Sub(f As Form)
+                   If f.GetType().Name = "DialogForm" Then
+                       dialog.FileName = pfad
+                       f.DialogResult = DialogResult.OK
+                   ElseIf f.GetType().Name = "MessageBoxForm" OrElse sonst Is Nothing Then
+                       f.DialogResult = DialogResult.OK
+                   Else
+                       sonst(f)
+                   End If
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub J15_Export_aller_Prüfungen_nach_Excel_und_Text()
+        Dim xlsx As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim txt As String = Path.ChangeExtension(xlsx, ".txt")
+        Using db As New Datenbank()
+            DatenbankTests.Beispieldaten(db)
+            db.Wert("INSERT INTO Prüfling (Scannernummer, Bezeichnung, Schutzklasse, ID, KundenID) VALUES ('SCAN-7', 'Bohrmaschine', 'SK II', 7, 2)")
+            db.Wert("INSERT INTO Prüfung (ID, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK) VALUES (8, 3, 7, 4, 'DIN EN 62353 Typ B', 'SK II')")
+            Ui.Ausführen(Sub()
+                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
+                             f.Show()
+                             f.ToolStripMenuItem_export.PerformClick()
+                             Dim d As ExportDialog = WindowsApplication1.My.MyProject.Forms.ExportDialog
+                             Using meldungen As New Antworten(, Datei(d.SaveFileDialog, xlsx))
+                                 d.Button_exp2Excel.PerformClick()
+                                 Assert.Equal({"", "Excel Export Ok."}, meldungen.Texte.Select(Function(t) t.Split("|"c)(1)))
+                             End Using
+                             d.TextBox_seperator.Text = "#"
+                             Using meldungen As New Antworten(, Datei(d.SaveFileDialog, txt))
+                                 d.Button_exp2ascii.PerformClick()
+                                 Assert.Equal({"", "ASCII Export Ok."}, meldungen.Texte.Select(Function(t) t.Split("|"c)(1)))
+                             End Using
+                             d.Close()
+                             f.Close()
+                         End Sub)
+        End Using
+        Dim zeilen = File.ReadAllLines(txt)
+        Assert.Equal(3, zeilen.Length)
+        Assert.StartsWith("Prüfling ID#Scannernummer#Bezeichnung#", zeilen(0))
+        Assert.EndsWith("#Sichtprüfung#Funktionsprüfung#Ergebnis#", zeilen(0))
+        Assert.StartsWith("5#SCAN-5#Wasserkocher#Hersteller X#SK I#", zeilen(1))
+        Assert.Contains("#2#K-100#Muster GmbH#Weg 2#54321#Kundenort#", zeilen(1))
+        Assert.Contains("#3#Prüfer Eins##4#Tester A#TV460###SN-4#6#", zeilen(1))
+        Assert.Contains("#DIN VDE 0701-0702#", zeilen(1))
+        Assert.StartsWith("7#SCAN-7#Bohrmaschine#", zeilen(2))
+        Assert.Contains("#Muster GmbH#", zeilen(2))
+        Assert.Contains("#8##DIN EN 62353 Typ B#", zeilen(2))
+        ' Die Mappe hält dieselben Zeilen, die Kopfzeile fett.
+        Using mappe As New XLWorkbook(xlsx)
+            Dim blatt = mappe.Worksheet(1)
+            Assert.Equal(zeilen, Enumerable.Range(1, blatt.LastRowUsed().RowNumber()).Select(Function(z) String.Concat(blatt.Row(z).Cells(1, 45).Select(Function(c) c.GetString() & "#"))))
+            Assert.True(blatt.Cell(1, 45).Style.Font.Bold)
+            Assert.False(blatt.Cell(2, 1).Style.Font.Bold)
+        End Using
+        File.Delete(xlsx)
+        File.Delete(txt)
+    End Sub
+
+    ''' <summary>Schreibt eine Mappe über den Excel-Stand-in, wie Dialog_Fortschritt.Export_2_Excel in Programm 2.</summary>
+    Private Shared Sub Mappe(ByVal pfad As String, ByVal ParamArray zeilen As String()())
+        Dim app As New Excel.Application With {.SheetsInNewWorkbook = 1}
+        Dim buch As Excel.Workbook = app.Workbooks.Add()
+        For i As Integer = 0 To zeilen.Length - 1
+            For j As Integer = 0 To zeilen(i).Length - 1
+                buch.Worksheets(1).Cells(i + 1, j + 1).Value = zeilen(i)(j)
+            Next
+        Next
+        buch.Worksheets(1).Cells(1, 1).EntireRow.Font.Bold = True
+        buch.SaveAs(pfad)
+        buch.Close()
+        app.Quit()
+    End Sub
+
+    <Fact>
+    Public Sub J16_Import_von_Programm_2_in_offene_Datensätze_und_falsches_Format()
+        Dim falsch As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim richtig As String = Path.ChangeExtension(falsch, ".2.xlsx")
+        Mappe(falsch, {"Prüfling ID", "Scannernummer"}, {"5", "SCAN-5"})
+        Mappe(richtig, {"Datensatznummer", "Scannernummer", "Pruefnorm", "Schutzklasse", "MW R-PE [Ohm]", "MW R-ISO [MOhm]", "MW I-ABL [mA]", "MW I-ERS [mA]"},
+              {"12", "0000000000004711", "DIN VDE 0701-0702", "SK I", "0,123", "50", "0,25", "0,05"},
+              {"13", "0000000000004712", "DIN EN 62353 Typ BF", "SK II", "0", "20", "0,1", "0,5"})
+        ' ein offener Datensatz vom Tester liegt schon vor
+        Dim offen As New DataTable
+        For Each spalte In {"DSNr", "Scanner", "SK", "Norm", "RPE", "IABL", "IERS", "RISO"}
+            offen.Columns.Add(spalte)
+        Next
+        offen.Rows.Add("1", "INV-000000000101", "SK I", "DIN VDE 0701-0702", "0,1", "0,2", "0,3", "40")
+        Using s As FileStream = File.Create("openDS.tvt")
+            Call New BinaryFormatter().Serialize(s, offen)
+        End Using
+        Dim gezeigt As String() = Nothing
+        Try
+            Using db As New Datenbank()
+                Ui.Ausführen(Sub()
+                                 Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
+                                 f.Show()
+                                 f.ImportToolStripMenuItem_Import.PerformClick()
+                                 Dim d As ImportDialog = WindowsApplication1.My.MyProject.Forms.ImportDialog
+                                 Dim datenholen = Sub(dh As Form)
+                                                      gezeigt = CType(dh, DatenholenDialog).OpenDSDGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
+                                                      dh.Close()
+                                                  End Sub
+                                 Using meldungen As New Antworten(, Datei(d.OpenFileDialog, falsch, datenholen))
+                                     d.Button_Import.PerformClick()
+                                     Assert.Equal({"", "Falsches Format"}, meldungen.Texte.Select(Function(t) t.Split("|"c)(1)))
+                                 End Using
+                                 ' der Dateidialog ist dasselbe Fenster wie eben: neue Antworten
+                                 Using meldungen As New Antworten(, Datei(d.OpenFileDialog, richtig, datenholen))
+                                     d.Button_Import.PerformClick()
+                                     Assert.Equal({"", "Excel Import Ok. Daten müssen nun eingepflegt werden.", ""}, meldungen.Texte.Select(Function(t) t.Split("|"c)(1)))
+                                 End Using
+                                 Assert.True(d.IsDisposed)
+                                 f.Close()
+                                 WindowsApplication1.My.MyProject.Forms.DatenholenDialog = Nothing
+                             End Sub)
+            End Using
+        Finally
+            File.Delete("openDS.tvt")
+            File.Delete(falsch)
+            File.Delete(richtig)
+        End Try
+        ' Spalten des Dialogs: DSNr, Scanner, SK, Norm, R-PE, I-ABL, I-ERS, R-ISO
+        Assert.Equal({"1|INV-000000000101|SK I|DIN VDE 0701-0702|0,1|0,2|0,3|40",
+                      "12|0000000000004711|SK I|DIN VDE 0701-0702|0,123|0,25|0,05|50",
+                      "13|0000000000004712|SK II|DIN EN 62353 Typ BF|0|0,1|0,5|20"}, gezeigt)
+    End Sub
+End Class
