@@ -189,6 +189,11 @@ Partial Public Class Form_main
             ' Validate commits the value of the control being edited, so the EndEdit calls below
             ' see it.
             Me.Validate()
+            ' Mono: Validate ist nicht umgesetzt und übernimmt keine Tabellenzelle in Bearbeitung
+            DataGridView_prüfer.EndEdit()
+            DataGridView_kunde.EndEdit()
+            DataGridView_prüfgerät.EndEdit()
+            DataGridView_prüfling.EndEdit()
 
             ToolStripProgressBar_save.PerformStep()
             Me.FirmaBindingSource.EndEdit()
@@ -319,14 +324,18 @@ Partial Public Class Form_main
         End If
         If OpenFileDialog1.FileName.Length < 170 Then
             PictureBox_firma_logo.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+            ' Mono: EndEdit übernimmt das Bild nicht (die PictureBox meldet keine Änderung)
+            PictureBox_firma_logo.DataBindings("Image").WriteValue()
         Else
             MsgBox("max. " & "200kByte")
         End If
     End Sub
     Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_firma_add.Click
         Me.FirmaBindingSource.AddNew()
+        Me.FirmaBindingSource.MoveLast() ' Mono: AddNew wechselt nicht auf die neue Zeile
         TextBox_firma_name.Text = Label_Firmennameeingeben.Text
         Label_firma_id1.Text = GetNewID.ToString
+        Label_firma_id1.DataBindings("Text").WriteValue() ' Mono: EndEdit übernimmt den Wert nicht
         TextBox_firma_name.Focus()
     End Sub
 
@@ -373,6 +382,8 @@ Partial Public Class Form_main
         ' above.
         If port <> Nothing Then
             PrüfgerätBindingSource.AddNew()
+            ' Mono: AddNew wechselt nicht auf die neue Zeile, und EndEdit übernimmt die Werte der Felder nicht (WriteValue unten)
+            PrüfgerätBindingSource.MoveLast()
             IDLabel4.Text = GetNewID().ToString
             BezeichnungTextBox.Text = "unser Tester"
             BezeichnungTextBox.Focus()
@@ -383,6 +394,7 @@ Partial Public Class Form_main
             If TypTextBox.Text.Contains("TV") Then PictureBox_prüfgerät.Image = My.Resources.TV460
             If TypTextBox.Text.Contains("PGT") Then PictureBox_prüfgerät.Image = My.Resources.TaldavoPGT2
             KalibrierdatumTextBox.Text = getCalDatum(port)
+            For Each b As Binding In PrüfgerätBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         End If
     End Sub
 
@@ -398,8 +410,10 @@ Partial Public Class Form_main
 
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfer_add.Click
         Me.PrüferBindingSource.AddNew()
+        Me.PrüferBindingSource.MoveLast() ' Mono: AddNew wechselt nicht auf die neue Zeile
         TextBox_prüfer_name.Text = Label_eingeben.Text
         Label_prüfer_id1.Text = GetNewID.ToString
+        Label_prüfer_id1.DataBindings("Text").WriteValue() ' Mono: EndEdit übernimmt den Wert nicht
         TextBox_prüfer_name.Focus()
 
     End Sub
@@ -485,10 +499,10 @@ Partial Public Class Form_main
         ToolStripButton_kunden_übernehmen.Visible = False
         Me.TabControl2.SelectedTab = Me.TabPage_prüflinge
         DataGridView_kunde.SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
-        ' Copies the customer ID (Kunde cell 0) and the customer number (Kunde cell 2) into cells
+        ' Copies the customer ID (Kunde cell 0) and the customer number (Kunde cell 1) into cells
         ' 11 and 12 of the current appliance row.
         DataGridView_prüfling.Rows(DataGridView_prüfling.CurrentCellAddress.Y).Cells(11).Value = DataGridView_kunde.Rows(posDBK).Cells(0).Value
-        DataGridView_prüfling.Rows(DataGridView_prüfling.CurrentCellAddress.Y).Cells(12).Value = DataGridView_kunde.Rows(posDBK).Cells(2).Value
+        DataGridView_prüfling.Rows(DataGridView_prüfling.CurrentCellAddress.Y).Cells(12).Value = DataGridView_kunde.Rows(posDBK).Cells(1).Value
     End Sub
 
     Private Sub Prüfling_add_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prüfling_add_btn.Click
@@ -508,7 +522,7 @@ Partial Public Class Form_main
         End If
 
         theRowP("KundenID") = Me.DataGridView_kunde.Rows(posDBK).Cells(0).Value
-        theRowP("Kunde") = Me.DataGridView_kunde.Rows(posDBK).Cells(2).Value 'Kundennummer
+        theRowP("Kunde") = Me.DataGridView_kunde.Rows(posDBK).Cells(1).Value 'Kundennummer
         MyTable.Rows.Add(theRowP)
 
     End Sub
@@ -590,6 +604,7 @@ Partial Public Class Form_main
         ' Writing the ID (cell 2) raises Prüfer_IDTextBox_TextChanged, which fills in the
         ' inspector name.
         Me.Prüfer_IDTextBox.Text = Me.DataGridView_prüfer.Rows(pos).Cells(2).Value.ToString
+        If Me.PrüfungBindingSource.Count > 0 Then Me.Prüfer_IDTextBox.DataBindings("Text").WriteValue() ' Mono: EndEdit übernimmt den Wert nicht
     End Sub
 
 
@@ -604,6 +619,7 @@ Partial Public Class Form_main
         ' Writing the ID raises Prüfgerät_IDTextBox_TextChanged, which fills in the instrument
         ' name.
         Me.Prüfgerät_IDTextBox.Text = Me.DataGridView_prüfgerät.Rows(pos).Cells(0).Value.ToString ' "ID" (Integer)
+        If Me.PrüfungBindingSource.Count > 0 Then Me.Prüfgerät_IDTextBox.DataBindings("Text").WriteValue() ' Mono: EndEdit übernimmt den Wert nicht
     End Sub
 
     Private Sub Prüfgerät_IDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prüfgerät_IDTextBox.TextChanged

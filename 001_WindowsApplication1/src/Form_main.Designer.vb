@@ -1071,43 +1071,43 @@ Partial Class Form_main
         '
         'TextBox_firma_bemerkung
         '
-        Me.TextBox_firma_bemerkung.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Bemerkung", True))
+        Me.TextBox_firma_bemerkung.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Bemerkung", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_bemerkung, "TextBox_firma_bemerkung")
         Me.TextBox_firma_bemerkung.Name = "TextBox_firma_bemerkung"
         '
         'TextBox_firma_fax
         '
-        Me.TextBox_firma_fax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Fax", True))
+        Me.TextBox_firma_fax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Fax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_fax, "TextBox_firma_fax")
         Me.TextBox_firma_fax.Name = "TextBox_firma_fax"
         '
         'TextBox_firma_telefon
         '
-        Me.TextBox_firma_telefon.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Telefon", True))
+        Me.TextBox_firma_telefon.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Telefon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_telefon, "TextBox_firma_telefon")
         Me.TextBox_firma_telefon.Name = "TextBox_firma_telefon"
         '
         'TextBox_firma_ort
         '
-        Me.TextBox_firma_ort.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Ort", True))
+        Me.TextBox_firma_ort.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Ort", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_ort, "TextBox_firma_ort")
         Me.TextBox_firma_ort.Name = "TextBox_firma_ort"
         '
         'TextBox_firma_plz
         '
-        Me.TextBox_firma_plz.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "PLZ", True))
+        Me.TextBox_firma_plz.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "PLZ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_plz, "TextBox_firma_plz")
         Me.TextBox_firma_plz.Name = "TextBox_firma_plz"
         '
         'TextBox_firma_strasse
         '
-        Me.TextBox_firma_strasse.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Strasse", True))
+        Me.TextBox_firma_strasse.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Strasse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_strasse, "TextBox_firma_strasse")
         Me.TextBox_firma_strasse.Name = "TextBox_firma_strasse"
         '
         'TextBox_firma_name
         '
-        Me.TextBox_firma_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Name", True))
+        Me.TextBox_firma_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FirmaBindingSource, "Name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_firma_name, "TextBox_firma_name")
         Me.TextBox_firma_name.Name = "TextBox_firma_name"
         '
@@ -1257,13 +1257,13 @@ Partial Class Form_main
         'TextBox_prüfer_bemerkung
         '
         Me.TextBox_prüfer_bemerkung.AcceptsReturn = True
-        Me.TextBox_prüfer_bemerkung.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüferBindingSource, "Bemerkung", True))
+        Me.TextBox_prüfer_bemerkung.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüferBindingSource, "Bemerkung", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_prüfer_bemerkung, "TextBox_prüfer_bemerkung")
         Me.TextBox_prüfer_bemerkung.Name = "TextBox_prüfer_bemerkung"
         '
         'TextBox_prüfer_name
         '
-        Me.TextBox_prüfer_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüferBindingSource, "Name", True))
+        Me.TextBox_prüfer_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüferBindingSource, "Name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.TextBox_prüfer_name, "TextBox_prüfer_name")
         Me.TextBox_prüfer_name.Name = "TextBox_prüfer_name"
         '
@@ -2326,7 +2326,7 @@ Partial Class Form_main
         '
         'CheckBox_aktprüpfung_ergebnisok
         '
-        Me.CheckBox_aktprüpfung_ergebnisok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Prüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
+        Me.CheckBox_aktprüpfung_ergebnisok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Prüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         resources.ApplyResources(Me.CheckBox_aktprüpfung_ergebnisok, "CheckBox_aktprüpfung_ergebnisok")
         Me.CheckBox_aktprüpfung_ergebnisok.Name = "CheckBox_aktprüpfung_ergebnisok"
         Me.CheckBox_aktprüpfung_ergebnisok.UseVisualStyleBackColor = True
@@ -2338,14 +2338,14 @@ Partial Class Form_main
         '
         'CheckBox_aktprüpfung_funktionsprüfungok
         '
-        Me.CheckBox_aktprüpfung_funktionsprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Funktionsprüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
+        Me.CheckBox_aktprüpfung_funktionsprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Funktionsprüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         resources.ApplyResources(Me.CheckBox_aktprüpfung_funktionsprüfungok, "CheckBox_aktprüpfung_funktionsprüfungok")
         Me.CheckBox_aktprüpfung_funktionsprüfungok.Name = "CheckBox_aktprüpfung_funktionsprüfungok"
         Me.CheckBox_aktprüpfung_funktionsprüfungok.UseVisualStyleBackColor = True
         '
         'CheckBox_aktprüpfung_sichtprüfungok
         '
-        Me.CheckBox_aktprüpfung_sichtprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Sichtprüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
+        Me.CheckBox_aktprüpfung_sichtprüfungok.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrüfungBindingSource, "Sichtprüfung_OK", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         resources.ApplyResources(Me.CheckBox_aktprüpfung_sichtprüfungok, "CheckBox_aktprüpfung_sichtprüfungok")
         Me.CheckBox_aktprüpfung_sichtprüfungok.Name = "CheckBox_aktprüpfung_sichtprüfungok"
         Me.CheckBox_aktprüpfung_sichtprüfungok.UseVisualStyleBackColor = True
@@ -2499,6 +2499,7 @@ Partial Class Form_main
         'Prüfling_IDTextBox
         '
         Me.Prüfling_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "Prüfling_ID", True))
+        AddHandler Me.Prüfling_IDTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.Prüfling_IDTextBox, "Prüfling_IDTextBox")
         Me.Prüfling_IDTextBox.Name = "Prüfling_IDTextBox"
         '
@@ -2511,6 +2512,7 @@ Partial Class Form_main
         'Prüfgerät_IDTextBox
         '
         Me.Prüfgerät_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "Prüfgerät_ID", True))
+        AddHandler Me.Prüfgerät_IDTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.Prüfgerät_IDTextBox, "Prüfgerät_IDTextBox")
         Me.Prüfgerät_IDTextBox.Name = "Prüfgerät_IDTextBox"
         '
@@ -2536,6 +2538,7 @@ Partial Class Form_main
         'Prüfer_IDTextBox
         '
         Me.Prüfer_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "Prüfer_ID", True))
+        AddHandler Me.Prüfer_IDTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.Prüfer_IDTextBox, "Prüfer_IDTextBox")
         Me.Prüfer_IDTextBox.Name = "Prüfer_IDTextBox"
         '
@@ -2564,24 +2567,28 @@ Partial Class Form_main
         'I_ABLGWTextBox
         '
         Me.I_ABLGWTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "GW_I-ABL", True))
+        AddHandler Me.I_ABLGWTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.I_ABLGWTextBox, "I_ABLGWTextBox")
         Me.I_ABLGWTextBox.Name = "I_ABLGWTextBox"
         '
         'I_ERSGWTextBox
         '
         Me.I_ERSGWTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "GW_I-ERS", True))
+        AddHandler Me.I_ERSGWTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.I_ERSGWTextBox, "I_ERSGWTextBox")
         Me.I_ERSGWTextBox.Name = "I_ERSGWTextBox"
         '
         'R_ISOGWTextBox
         '
         Me.R_ISOGWTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "GW_R-ISO", True))
+        AddHandler Me.R_ISOGWTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.R_ISOGWTextBox, "R_ISOGWTextBox")
         Me.R_ISOGWTextBox.Name = "R_ISOGWTextBox"
         '
         'R_PEGWTextBox
         '
         Me.R_PEGWTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "GW_R-PE", True))
+        AddHandler Me.R_PEGWTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.R_PEGWTextBox, "R_PEGWTextBox")
         Me.R_PEGWTextBox.Name = "R_PEGWTextBox"
         '
@@ -2599,6 +2606,7 @@ Partial Class Form_main
         '
         Me.I_ABLTextBox.AccessibleRole = System.Windows.Forms.AccessibleRole.RowHeader
         Me.I_ABLTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "I-ABL", True))
+        AddHandler Me.I_ABLTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.I_ABLTextBox, "I_ABLTextBox")
         Me.I_ABLTextBox.Name = "I_ABLTextBox"
         Me.I_ABLTextBox.ReadOnly = True
@@ -2607,6 +2615,7 @@ Partial Class Form_main
         '
         Me.I_ERSTextBox.AccessibleRole = System.Windows.Forms.AccessibleRole.RowHeader
         Me.I_ERSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "I-ERS", True))
+        AddHandler Me.I_ERSTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.I_ERSTextBox, "I_ERSTextBox")
         Me.I_ERSTextBox.Name = "I_ERSTextBox"
         Me.I_ERSTextBox.ReadOnly = True
@@ -2615,6 +2624,7 @@ Partial Class Form_main
         '
         Me.R_ISOTextBox.AccessibleRole = System.Windows.Forms.AccessibleRole.RowHeader
         Me.R_ISOTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "R-ISO", True))
+        AddHandler Me.R_ISOTextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         resources.ApplyResources(Me.R_ISOTextBox, "R_ISOTextBox")
         Me.R_ISOTextBox.Name = "R_ISOTextBox"
         Me.R_ISOTextBox.ReadOnly = True
@@ -2624,6 +2634,7 @@ Partial Class Form_main
         Me.R_PETextBox.AccessibleRole = System.Windows.Forms.AccessibleRole.RowHeader
         Me.R_PETextBox.BackColor = System.Drawing.SystemColors.Control
         Me.R_PETextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrüfungBindingSource, "R-PE", True))
+        AddHandler Me.R_PETextBox.DataBindings(0).Parse, AddressOf Me.Leerfeld_Parse
         Me.R_PETextBox.ForeColor = System.Drawing.SystemColors.WindowText
         resources.ApplyResources(Me.R_PETextBox, "R_PETextBox")
         Me.R_PETextBox.Name = "R_PETextBox"
@@ -2637,7 +2648,7 @@ Partial Class Form_main
         '
         'PrüfdatumDateTimePicker
         '
-        Me.PrüfdatumDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrüfungBindingSource, "Prüfdatum", True))
+        Me.PrüfdatumDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrüfungBindingSource, "Prüfdatum", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.PrüfdatumDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         resources.ApplyResources(Me.PrüfdatumDateTimePicker, "PrüfdatumDateTimePicker")
         Me.PrüfdatumDateTimePicker.Name = "PrüfdatumDateTimePicker"
