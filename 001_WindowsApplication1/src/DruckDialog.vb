@@ -22,6 +22,12 @@ Public Class DruckDialog
         Dim font As New Font("Arial", 12)
         Dim font1 As New Font("Arial", 10)
         Dim font2 As New Font("Arial", 6)
+        ' Mono (libgdiplus) setzt Text auf dem Drucker in Punkt statt in 1/100 Zoll, Linien aber richtig:
+        ' dort in Punkt zeichnen und auf 1/100 Zoll verkleinern, dann gleicht der Druck der Vorschau.
+        If Not pd.PrintController.IsPreview AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            g.PageUnit = GraphicsUnit.Point
+            g.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+        End If
         Dim myPen As Pen
 
         myPen = New Pen(Brushes.Black, 2)
@@ -55,9 +61,9 @@ Public Class DruckDialog
         ' 60).
         X = ev.PageBounds.X + ev.MarginBounds.X
         Y = ev.PageBounds.Y + ev.MarginBounds.Y
-        ' The boxes span the printable width less one margin on each side. With a printable width
-        ' of 827 and a 60 margin, width is 827 - 120 = 707.
-        width = ev.PageSettings.PrintableArea.Width - 2 * ev.MarginBounds.X
+        ' The boxes span the page width less one margin on each side (Mono leaves PrintableArea
+        ' empty). With a page width of 827 and a 60 margin, width is 827 - 120 = 707.
+        width = ev.PageBounds.Width - 2 * ev.MarginBounds.X
 
 
         ' Text rows inside a box sit 25 apart, the first 10 below the box top, so row n is at 10 +
@@ -391,6 +397,8 @@ Public Class DruckDialog
 
             pd.DefaultPageSettings.Margins = ma
             PrintPreviewControl1.Document = pd
+            ' Monos Vorschau hat ohne das Zoom 0 (statt 0,3) und hält es bei AutoZoom nicht nach: Vergrößern gäbe 0,05.
+            PrintPreviewControl1.Zoom = 0.3
             PrintPreviewControl1.AutoZoom = True
             PrintPreviewControl1.InvalidatePreview()
         Catch ex As Exception
@@ -433,6 +441,8 @@ Public Class DruckDialog
         ' form afresh. Cancel prints nothing.
         Form_main.PrintDialog1.Document = pd
         If Form_main.PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' Monos Vorschau lässt ihren PrintController am Dokument stehen.
+            pd.PrintController = New StandardPrintController
             pd.Print()
         End If
     End Sub

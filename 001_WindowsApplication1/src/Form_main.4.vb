@@ -95,6 +95,7 @@ Partial Public Class Form_main
             DataGridView_prüfling.SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
             Me.TabControl2.SelectedTab = Me.TabPage_prüfung
             Prüfling_IDTextBox.Text = DataGridView_prüfling.Rows(I).Cells(0).Value.ToString
+            If Me.PrüfungBindingSource.Count > 0 Then Prüfling_IDTextBox.DataBindings("Text").WriteValue() ' Mono: EndEdit übernimmt den Wert nicht
             Scanner = DataGridView_prüfling.Rows(I).Cells(1).Value.ToString
             ' Offers to store the scanner number only when ScannerTextBox has text and differs
             ' from the row's value.
@@ -118,6 +119,7 @@ Partial Public Class Form_main
         I = Me.PrüflingBindingSource.Find("Scannernummer", ScannerTextBox.Text)
         If (I > -1) Then
             Prüfling_IDTextBox.Text = DataGridView_prüfling.Rows(I).Cells(0).Value.ToString
+            If Me.PrüfungBindingSource.Count > 0 Then Prüfling_IDTextBox.DataBindings("Text").WriteValue() ' Mono: EndEdit übernimmt den Wert nicht
         Else
             MsgBox(Label_keinescannernr2.Text)
         End If
@@ -196,6 +198,12 @@ Partial Public Class Form_main
             CheckBox_aktprüpfung_ergebnisok.Checked = False
         End If
     End Sub
+    ''' <summary>Mono: ein leeres Zahlenfeld wird beim Übernehmen in die Prüfung nicht zu DBNull wie unter .NET, sondern ungültig
+    ''' (dann lässt sich das Feld nicht verlassen und das Hauptfenster nicht schließen).</summary>
+    Private Sub Leerfeld_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = DBNull.Value
+    End Sub
+
     Private Sub R_ISOTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_ISOTextBox.TextChanged
         Dim Wert As Decimal
         If R_ISOTextBox.Text <> "" Then
@@ -246,6 +254,8 @@ Partial Public Class Form_main
         ' The dialog is not shown here, so its load routine is called directly to prepare it
         ' before printing through pd.
         DruckDialog.DruckDialog_Load(sender, e)
+        ' Nach einer Vorschau hängt unter Mono noch deren PrintController am Dokument.
+        DruckDialog.pd.PrintController = New Drawing.Printing.StandardPrintController
         DruckDialog.pd.Print()
     End Sub
 
@@ -269,7 +279,7 @@ Partial Public Class Form_main
         i_row = -1
         PrüfungBindingSource.MoveFirst()
         Try
-            If Me.PrüfungBindingSource.Count > 1 Then
+            If Me.PrüfungBindingSource.Count > 0 Then
                 For I = 0 To PrüfungBindingSource.Count - 1
 
                     i_pruefung = PrüfungDataGridView.Rows(I).Cells(0).Value
@@ -385,7 +395,7 @@ Partial Public Class Form_main
 
                         i_pos = Me.PrüfungBindingSource.Find("ID", i_pruefung)
                         If (i_pos > -1) Then
-                            Prüfung_ÜbersichtDataGridView.Rows(i_row).Cells("Prüfung").Value = PrüfungDataGridView.Rows(i_pos).Cells(12).Value.ToString
+                            Prüfung_ÜbersichtDataGridView.Rows(i_row).Cells("Prüfung").Value = PrüfungDataGridView.Rows(i_pos).Cells(12).Value ' Mono zeigt im Kontrollkästchen nur Boolean
 
                         End If
 
@@ -427,7 +437,7 @@ Partial Public Class Form_main
         ' Immer TabPage_aktprüfung auswählen
         Dim I As Integer, ID As Integer
         ' Auswahl der Prüfung in der Übersicht anzeigen
-        If (Prüfung_ÜbersichtDataGridView.RowCount > 1) Then
+        If (Prüfung_ÜbersichtDataGridView.RowCount > 0) Then
             ID = Prüfung_ÜbersichtDataGridView.CurrentRow.Cells("ID").Value
             I = Me.PrüfungBindingSource.Find("ID", ID)
             If (I > -1) Then
@@ -498,6 +508,7 @@ Partial Public Class Form_main
         End If
 
         SeriendruckDialog.SeriendruckDialog_Load(sender, e)
+        SeriendruckDialog.pd.PrintController = New Drawing.Printing.StandardPrintController
         SeriendruckDialog.pd.Print()
     End Sub
 

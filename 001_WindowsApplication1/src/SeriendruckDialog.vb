@@ -33,6 +33,11 @@ Public Class SeriendruckDialog
         Dim objFont2 As New Font("Arial", 10)
         Dim objFont3 As New Font("Arial", 6)
         Dim pen As New System.Drawing.Pen(Brushes.Black, 2)
+        ' Wie im DruckDialog: Mono setzt Text auf dem Drucker in Punkt, darum dort in Punkt auf 1/100 Zoll verkleinert.
+        If Not pd.PrintController.IsPreview AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            graphic.PageUnit = GraphicsUnit.Point
+            graphic.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+        End If
 
         Dim akt_kd_id As Integer
         Dim kundenname As String
@@ -70,8 +75,8 @@ Public Class SeriendruckDialog
         topMargin = ev.PageBounds.Y + ev.MarginBounds.Y
 
 
-        ' The box width assumes the right margin equals the left margin.
-        Dim sw As Single = ev.PageSettings.PrintableArea.Width - (2 * (ev.MarginBounds.X))
+        ' The box width assumes the right margin equals the left margin (Mono leaves PrintableArea empty).
+        Dim sw As Single = ev.PageBounds.Width - (2 * (ev.MarginBounds.X))
 
         Dim ysg As Integer = 10
         Dim ysg1 As Integer = 35
@@ -319,6 +324,8 @@ Public Class SeriendruckDialog
             Try
                 Dim aMargins As New Printing.Margins(60, 60, 60, 60)
                 pd.DefaultPageSettings.Margins = aMargins
+                ' Monos Vorschau lässt ihren PrintController am Dokument stehen.
+                pd.PrintController = New Printing.StandardPrintController
                 Form_main.PrintDialog1.Document = pd
                 ' Runs pd_PrintPage again for every page, starting at the reset row.
                 Form_main.PrintDialog1.Document.Print()
