@@ -10,7 +10,7 @@ Public Class DatenbankTests
         db.Wert("INSERT INTO Prüfer (Name, ID) VALUES ('Prüfer Eins', 3)")
         db.Wert("INSERT INTO Prüfgerät (ID, Bezeichnung, Typ, Seriennummer) VALUES (4, 'Tester A', 'TV460', 'SN-4')")
         db.Wert("INSERT INTO Prüfling (Scannernummer, Bezeichnung, Hersteller, Schutzklasse, Prüfintervall, Kunde, ID, KundenID) VALUES ('SCAN-5', 'Wasserkocher', 'Hersteller X', 'SK I', 12, 'K-100', 5, 2)")
-        db.Wert("INSERT INTO Prüfung (Prüfdatum, [R-PE], [GW_R-PE], [R-ISO], [GW_R-ISO], ID, Sichtprüfung_OK, Funktionsprüfung_OK, Prüfung_OK, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK, Prüfungsnummer) VALUES ('2026-12-01 10:00:00', 0.2, 0.3, 50, 1, 6, 1, 1, 1, 3, 5, 4, 'DIN VDE 0701-0702', 'SK I', 'P-6')")
+        db.Wert("INSERT INTO Prüfung (Prüfdatum, [R-PE], [GW_R-PE], [R-ISO], [GW_R-ISO], ID, Sichtprüfung_OK, Funktionsprüfung_OK, Prüfung_OK, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK, Prüfungsnummer) VALUES ('2026-12-01 10:00:00.000', 0.2, 0.3, 50, 1, 6, 1, 1, 1, 3, 5, 4, 'DIN VDE 0701-0702', 'SK I', 'P-6')")
         db.Wert("UPDATE ID SET ID = 6")
     End Sub
 
@@ -82,6 +82,27 @@ Public Class DatenbankTests
                                  Ui.Warten(Function() meldungen.Texte.Count > 0 AndAlso Not f.Visible)
                                  Assert.Contains(f.Label_DBerror.Text & " " & meldung, meldungen.Texte.Single())
                              End Using
+                         End Sub)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub J2_Wert_im_aktiven_Feld_wird_mit_gespeichert()
+        Using db As New Datenbank()
+            Beispieldaten(db)
+            Ui.Ausführen(Sub()
+                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
+                             f.Show()
+                             f.TabControl2.SelectedTab = f.TabPage_prüfung
+                             f.Activate()
+                             f.R_PEGWTextBox.Focus()
+                             f.R_PEGWTextBox.Text = "0,4"
+                             Assert.Same(f.R_PEGWTextBox, f.ActiveControl)
+                             Using meldungen As New Antworten()
+                                 f.ToolStripButton_menü_speichern.PerformClick()
+                                 Assert.Empty(meldungen.Texte)
+                             End Using
+                             Assert.Equal(0.4F, db.Wert("SELECT [GW_R-PE] FROM Prüfung"))
+                             f.Close()
                          End Sub)
         End Using
     End Sub

@@ -189,7 +189,12 @@ Partial Public Class Form_main
             ' Validate commits the value of the control being edited, so the EndEdit calls below
             ' see it.
             Me.Validate()
-            ' Mono: Validate ist nicht umgesetzt und übernimmt keine Tabellenzelle in Bearbeitung
+            ' Mono: Validate ist nicht umgesetzt; es übernimmt weder das aktive Feld noch eine Tabellenzelle in Bearbeitung
+            If Me.ActiveControl IsNot Nothing Then
+                For Each b As Binding In Me.ActiveControl.DataBindings
+                    b.WriteValue()
+                Next
+            End If
             DataGridView_prüfer.EndEdit()
             DataGridView_kunde.EndEdit()
             DataGridView_prüfgerät.EndEdit()
@@ -636,6 +641,14 @@ Partial Public Class Form_main
         Else
             MsgBox(Label_prüfgerätnichtgefunden.Text)
             Me.PrüfgerätTextBox.Text = ""
+        End If
+    End Sub
+
+    Private Sub DataGridView_prüfgerät_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView_prüfgerät.CellFormatting
+        ' Mono: eine Bildzelle ohne Bild (DBNull) lässt sich sonst nicht malen
+        If e.Value Is DBNull.Value Then
+            e.Value = Nothing
+            e.FormattingApplied = True
         End If
     End Sub
 
