@@ -273,6 +273,8 @@ Public Class DatenholenDialog
         scanner_str = OpenDSDGV.Rows(dbrow).Cells(1).Value
 
         Form_main.PrüfungBindingSource.AddNew()
+        ' Mono: AddNew wechselt nicht auf die neue Zeile, und EndEdit übernimmt die Werte der Felder nicht (WriteValue unten)
+        Form_main.PrüfungBindingSource.MoveLast()
 
         Form_main.IDTextBox.Text = Form_main.GetNewID() ' search for the highest value in datagridview in first column
 
@@ -354,6 +356,7 @@ Public Class DatenholenDialog
             End If
         End If
 
+        For Each b As Binding In Form_main.PrüfungBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Form_main.PrüfungBindingSource.EndEdit()
         loeschenBtn_Click(sender, e)
 

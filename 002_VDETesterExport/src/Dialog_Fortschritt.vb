@@ -105,6 +105,7 @@ Public Class Dialog_Fortschritt
             ' added to the table.
             While Not dscount = 0
                 row = table.NewRow()
+                fehler_anz = True
                 progress = progress + progressstep
                 ProgressBar.Value = Convert.ToInt32(progress)
                 dscount -= 1
@@ -120,8 +121,8 @@ Public Class Dialog_Fortschritt
                 row("Scannernummer") = _value
                 _value = ""
 
-                ' Any unrecognised code sets fehler_anz to False. It is never reset, so this
-                ' record and every later one is neither added nor deleted.
+                ' Any unrecognised code sets fehler_anz to False, so this record is neither added
+                ' nor deleted.
                 Select Case dataset(18)
                     Case Asc("0")
                         _value = "DIN VDE 0701-0702"

@@ -1,5 +1,5 @@
 ' Steht für den VDE-Tester (Gerät an der seriellen Schnittstelle): beantwortet dessen ASCII-Befehle auf einem pty.
-' Aufruf: VdeTesterStub DATENDATEI PTY. Datendatei: Zeile 1 Kommentar, 2-5 Typ, Seriennummer, Software,
+' Aufruf: VdeTesterStub DATENDATEI PTY (fehlt die Datei, antwortet er nicht). Datendatei: Zeile 1 Kommentar, 2-5 Typ, Seriennummer, Software,
 ' Kalibrierdatum, danach je Zeile ein gespeicherter Datensatz (die Antwort auf "N" ohne "N:").
 ' Befehl = ein Buchstabe + CR, Antwort = Buchstabe + ":" + Inhalt + CR.
 Imports System.IO
@@ -18,6 +18,7 @@ Module VdeTesterStub
                     If b <> 10 Then befehl &= ChrW(b)
                     Continue Do
                 End If
+                If Not File.Exists(args(0)) Then befehl = "" : Continue Do
                 Dim antwort As String = ""
                 Select Case befehl
                     Case "V" ' Version: Typ (5), Seriennummer (10), Software (8); neue Sitzung, Datei neu lesen
