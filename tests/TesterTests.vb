@@ -74,6 +74,8 @@ Public Class TesterTests
                                  f.ToolStripButton_menü_speichern.PerformClick()
                                  Assert.Empty(meldungen.Texte)
                              End Using
+                             f.DataGridView_prüfgerät.Refresh()
+                             Assert.Equal(f.PrüfgerätBindingSource.Count, f.DataGridView_prüfgerät.Rows.Count)
                              f.Close()
                          End Sub)
             Assert.Equal("unser Tester|TVSIM|V1.00.00|2026-03-15|1", db.Wert("SELECT Bezeichnung || '|' || Typ || '|' || [SW-Version] || '|' || substr(Kalibrierdatum, 1, 10) || '|' || (Bild IS NOT NULL) FROM Prüfgerät WHERE ID = 1"))

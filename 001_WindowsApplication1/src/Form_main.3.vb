@@ -208,6 +208,7 @@ Partial Public Class Form_main
             Me.FirmaTableAdapter.Update(Me.TvtdbDataSet.Firma)
             ToolStripProgressBar_save.PerformStep()
             Me.PrüfgerätBindingSource.EndEdit()
+            Me.PrüfgerätBindingSource.ResetBindings(False) ' Mono: sonst zeigt die Tabelle nach einem neuen Prüfgerät falsche Zeilen
             Me.PrüfgerätTableAdapter.Update(Me.TvtdbDataSet.Prüfgerät)
             ToolStripProgressBar_save.PerformStep()
             Me.PrüflingBindingSource.EndEdit()
