@@ -108,6 +108,8 @@ Public Class StammdatenTests
                                  Assert.Equal("bitte eingeben|Schulz", db.Wert("SELECT Kundennummer || '|' || Name FROM Kunde WHERE ID = 3"))
                                  f.ToolStripButton_kunden_filter.PerformClick()
                                  Assert.False(f.ToolStripButton_kunde_add.Enabled Or f.ToolStripButton_kunde_löschen.Enabled)
+                                 ' das Suchfeld ist wirklich zu sehen: Monos Fenster dazu ist gemappt (ein 0 breites bleibt es nicht)
+                                 Assert.True(CallByName(Type.GetType("System.Windows.Forms.Hwnd, System.Windows.Forms").GetMethod("ObjectFromHandle").Invoke(Nothing, {f.ToolStripTextBox_kunde_filter.Control.Handle}), "Mapped", CallType.Get))
                                  f.ToolStripComboBox_kunde_filter.SelectedItem = "Ort"
                                  f.ToolStripTextBox_kunde_filter.Text = "Be"
                                  Assert.Equal(1, Anzahl(f))
@@ -139,6 +141,12 @@ Public Class StammdatenTests
                                  f.ToolStripMenuItem_prüfling.PerformClick()
                                  f.Prüfling_add_btn.PerformClick()
                                  f.SKIIIToolStripMenuItem.PerformClick()
+                                 ' Rechtsklick in die Schutzklasse (Spalte 4) wie vom Benutzer: Maus runter, Klick, Maus hoch öffnen das Menü
+                                 Dim zelle As Rectangle = f.DataGridView_prüfling.GetCellDisplayRectangle(4, 0, True)
+                                 For Each schritt As String In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+                                     GetType(DataGridView).GetMethod(schritt, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView_prüfling, {New MouseEventArgs(MouseButtons.Right, 1, zelle.X + 5, zelle.Y + 5, 0)})
+                                 Next
+                                 Assert.True(f.SKMenuStrip.Visible)
                                  f.ToolStripMenuItem2.PerformClick()
                                  f.ToolStripButton_menü_speichern.PerformClick()
                                  Assert.Equal("bitte eingeben|SK II|K-2|2|3", db.Wert("SELECT Bezeichnung || '|' || Schutzklasse || '|' || Kunde || '|' || KundenID || '|' || ID FROM Prüfling"))

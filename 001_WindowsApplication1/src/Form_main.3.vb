@@ -557,6 +557,11 @@ Partial Public Class Form_main
         End If
     End Sub
 
+    Private Sub PrüflingDataGridView_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView_prüfling.CellMouseClick
+        ' Mono: die Tabelle zeigt das Kontextmenü einer Spalte nie; der Rechtsklick in die Schutzklasse (er macht die Zeile schon zur aktuellen) öffnet es hier
+        If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex = DataGridViewTextBoxColumn26.Index Then SKMenuStrip.Show(Cursor.Position)
+    End Sub
+
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim pos As Integer = Me.PrüflingBindingSource.Position
         ' Cell 4 holds the protection class of the appliance.

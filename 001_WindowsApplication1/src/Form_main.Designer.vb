@@ -1750,6 +1750,7 @@ Partial Class Form_main
         '
         Me.ToolStripTextBox_kunde_filter.Name = "ToolStripTextBox_kunde_filter"
         resources.ApplyResources(Me.ToolStripTextBox_kunde_filter, "ToolStripTextBox_kunde_filter")
+        Me.ToolStripTextBox_kunde_filter.Control.MinimumSize = Me.ToolStripTextBox_kunde_filter.Size ' Mono: die Leiste misst das Feld nach seinem Text; leer wäre es 0 breit und bliebe ungezeigt
         '
         'ToolStripButton_kunden_übernehmen
         '
