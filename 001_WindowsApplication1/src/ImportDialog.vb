@@ -104,6 +104,8 @@ Public Class ImportDialog
 
             Me.Close()
             MsgBox("Excel Import Ok. Daten müssen nun eingepflegt werden.", vbOKOnly)
+            Form_main.TabControl2.SelectedTab = Form_main.TabPage_prüfung
+            Form_main.TabControl3.SelectedTab = Form_main.TabPage_aktprüfung
             DatenholenDialog.ShowDialog()
 
         Catch ex As Exception
