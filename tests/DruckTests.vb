@@ -170,7 +170,10 @@ Public Class DruckTests
                              Dim f As Form_main = Hauptfenster()
                              Dim vorschau = Sub(d As Form)
                                                 Dim sd = TryCast(d, SeriendruckDialog)
-                                                If sd Is Nothing Then
+                                                If d.Text = "Print" Then
+                                                    ZweiExemplare(d)
+                                                    Return
+                                                ElseIf sd Is Nothing Then
                                                     d.AcceptButton.PerformClick()
                                                     Return
                                                 End If
@@ -203,7 +206,7 @@ Public Class DruckTests
                                  pdf1 = NeuesPdf(vorher)
                                  Assert.Equal("Seriendruck|", a.Texte.Last())
                              End Using
-                             ' aus der Vorschau drucken (über den Druckdialog)
+                             ' aus der Vorschau drucken (über den Druckdialog, zwei Exemplare)
                              Using a As New Antworten(DialogResult.OK, vorschau)
                                  Dim vorher = PdfDateien()
                                  f.SeriendruckVorschauButton.PerformClick()
@@ -211,6 +214,7 @@ Public Class DruckTests
                                  Assert.Equal({"Seriendruck|", "Print|"}, a.Texte)
                              End Using
                              f.Close()
+                             WindowsApplication1.My.MyProject.Forms.SeriendruckDialog = Nothing
                          End Sub)
             Assert.Equal({2D, 1D, 2D}, wahl)
             RandUndLogo(pdf1)
@@ -221,21 +225,35 @@ Public Class DruckTests
                 Assert.Contains(s, blätter(0))
             Next
             Assert.Contains("Prüfung NICHT bestanden", blätter(1))
-            Assert.Equal(blätter, Seiten(pdf2))
+            Assert.Equal(blätter.Concat(blätter), Seiten(pdf2))
         End Using
     End Sub
 
+    ''' <summary>Im Druckdialog (Monos "Print") zwei Exemplare einstellen und OK klicken.</summary>
+    Private Shared Sub ZweiExemplare(ByVal d As Form)
+        Dim alle As Func(Of Control, IEnumerable(Of Control)) = Nothing
+        alle = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(alle(k)))
+        alle(d).OfType(Of NumericUpDown)().First().Value = 2
+        d.AcceptButton.PerformClick()
+    End Sub
+
     <Fact>
-    Public Sub J12_Druckeinstellung_öffnet_den_Druckdialog()
+    Public Sub J12_Druckeinstellung_gilt_für_den_Direktdruck()
         Using db As New Datenbank()
+            Anlegen(db, 1)
+            Dim vorher = PdfDateien()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = Hauptfenster()
-                             Using a As New Antworten(DialogResult.Cancel)
+                             Using a As New Antworten(DialogResult.Cancel, AddressOf ZweiExemplare)
                                  f.ToolStripMenuItem_druckeinstellung.PerformClick()
                                  Assert.Equal({"Print|"}, a.Texte)
                              End Using
+                             f.ToolStripButton_druck.PerformClick()
                              f.Close()
+                             WindowsApplication1.My.MyProject.Forms.DruckDialog = Nothing
                          End Sub)
+            Dim pdf = NeuesPdf(vorher)
+            Assert.Equal(2, Seiten(pdf).Length)
         End Using
     End Sub
 End Class

@@ -28,10 +28,17 @@ Public Class ExcelTests
         Using db As New Datenbank()
             DatenbankTests.Beispieldaten(db)
             db.Wert("INSERT INTO Prüfling (Scannernummer, Bezeichnung, Schutzklasse, ID, KundenID) VALUES ('SCAN-7', 'Bohrmaschine', 'SK II', 7, 2)")
-            db.Wert("INSERT INTO Prüfung (ID, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK) VALUES (8, 3, 7, 4, 'DIN EN 62353 Typ B', 'SK II')")
+            db.Wert("INSERT INTO Prüfung (ID, Prüfdatum, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK) VALUES (8, '2026-12-02 00:00:00.000', 3, 7, 4, 'DIN EN 62353 Typ B', 'SK II')")
             Ui.Ausführen(Sub()
                              Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
                              f.Show()
+                             ' zweite Prüfung aktuell, beide in der Übersicht markiert
+                             f.TabControl2.SelectedTab = f.TabPage_prüfung
+                             f.TabControl3.SelectedTab = f.TabPage_übersicht
+                             f.PrüfungÜbersichtFilterBtn.PerformClick()
+                             f.ToolStripButton_allemarkieren.PerformClick()
+                             Assert.Equal("2", f.SeriendruckAnzahlLabel.Text)
+                             f.PrüfungBindingSource.Position = 1
                              f.ToolStripMenuItem_export.PerformClick()
                              Dim d As ExportDialog = WindowsApplication1.My.MyProject.Forms.ExportDialog
                              Using meldungen As New Antworten(, Datei(d.SaveFileDialog, xlsx))
@@ -44,6 +51,9 @@ Public Class ExcelTests
                                  Assert.Equal({"", "ASCII Export Ok."}, meldungen.Texte.Select(Function(t) t.Split("|"c)(1)))
                              End Using
                              d.Close()
+                             ' die Ausfuhr leert die Übersicht mit ihren Markierungen; Zähler und aktuelle Prüfung stimmen
+                             Assert.Equal({"0", "0"}, {f.Prüfung_ÜbersichtDataGridView.Rows.Count.ToString, f.SeriendruckAnzahlLabel.Text})
+                             Assert.Equal(1, f.PrüfungBindingSource.Position)
                              f.Close()
                          End Sub)
         End Using
@@ -57,7 +67,7 @@ Public Class ExcelTests
         Assert.Contains("#DIN VDE 0701-0702#", zeilen(1))
         Assert.StartsWith("7#SCAN-7#Bohrmaschine#", zeilen(2))
         Assert.Contains("#Muster GmbH#", zeilen(2))
-        Assert.Contains("#8##DIN EN 62353 Typ B#", zeilen(2))
+        Assert.Contains("#8#02.12.2026 00:00:00#DIN EN 62353 Typ B#", zeilen(2))
         ' Die Mappe hält dieselben Zeilen, die Kopfzeile fett.
         Using mappe As New XLWorkbook(xlsx)
             Dim blatt = mappe.Worksheet(1)
@@ -109,9 +119,14 @@ Public Class ExcelTests
                                  f.Show()
                                  f.ImportToolStripMenuItem_Import.PerformClick()
                                  Dim d As ImportDialog = WindowsApplication1.My.MyProject.Forms.ImportDialog
+                                 ' Daten holen öffnet sich, während das Hauptfenster noch auf einer anderen Seite steht: Datensatz 12 übernehmen
                                  Dim datenholen = Sub(dh As Form)
-                                                      gezeigt = CType(dh, DatenholenDialog).OpenDSDGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
-                                                      dh.Close()
+                                                      Dim g As DataGridView = CType(dh, DatenholenDialog).OpenDSDGV
+                                                      gezeigt = g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
+                                                      g.CurrentCell = g.Rows(1).Cells(0)
+                                                      Using New Antworten(, Sub(m As Form) If m IsNot dh Then m.DialogResult = DialogResult.Yes)
+                                                          CType(dh, DatenholenDialog).ToolStripButton_übernehmen.PerformClick()
+                                                      End Using
                                                   End Sub
                                  Using meldungen As New Antworten(, Datei(d.OpenFileDialog, falsch, datenholen))
                                      d.Button_Import.PerformClick()
@@ -123,9 +138,11 @@ Public Class ExcelTests
                                      Assert.Equal({"", "Excel Import Ok. Daten müssen nun eingepflegt werden.", ""}, meldungen.Texte.Select(Function(t) t.Split("|"c)(1)))
                                  End Using
                                  Assert.True(d.IsDisposed)
+                                 f.ToolStripButton_menü_speichern.PerformClick()
                                  f.Close()
                                  WindowsApplication1.My.MyProject.Forms.DatenholenDialog = Nothing
                              End Sub)
+                Assert.Equal("DIN VDE 0701-0702|SK I|0.123|0.3|50.0|1.0", db.Wert("SELECT Prüfnorm || '|' || SK || '|' || [R-PE] || '|' || [GW_R-PE] || '|' || [R-ISO] || '|' || [GW_R-ISO] FROM Prüfung"))
             End Using
         Finally
             File.Delete("openDS.tvt")

@@ -180,6 +180,8 @@ Public Class ExportDialog
 
             Dim currentIndex As Integer = Form_main.PrüfungBindingSource.Position
             Form_main.Prüfung_ÜbersichtDataGridView.Rows.Clear()
+            Form_main.SeriendruckAnzahl = 0
+            Form_main.SeriendruckAnzahlLabel.Text = Form_main.SeriendruckAnzahl.ToString
             Dim counter As Integer = 1
 
             ' Moves the current position of the binding source to the first test record before the
@@ -322,6 +324,7 @@ Public Class ExportDialog
                     table.Rows.Add(newRowAdded)
                 Next ' Alle Prüfaufträge
             End If
+            Form_main.PrüfungBindingSource.Position = currentIndex
         Catch ex As Exception
             ' Errors are only shown in a message box, so the caller still receives the partly
             ' filled DataSet and exports it.

@@ -238,6 +238,7 @@ Partial Public Class Form_main
 
 
     Private Sub PrintDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_druckeinstellung.Click
+        PrintDialog1.Document = DruckDialog.pd
         PrintDialog1.ShowDialog()
     End Sub
 

@@ -315,6 +315,7 @@ Public Class SeriendruckDialog
     End Sub
 
     Private Sub DruckenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DruckenButton.Click
+        Form_main.PrintDialog1.Document = pd
         If Form_main.PrintDialog1.ShowDialog() = DialogResult.OK Then
             ' Same reset as in the Load handler, so the printout starts at the first row and not
             ' where the preview ended.
@@ -326,7 +327,6 @@ Public Class SeriendruckDialog
                 pd.DefaultPageSettings.Margins = aMargins
                 ' Monos Vorschau lässt ihren PrintController am Dokument stehen.
                 pd.PrintController = New Printing.StandardPrintController
-                Form_main.PrintDialog1.Document = pd
                 ' Runs pd_PrintPage again for every page, starting at the reset row.
                 Form_main.PrintDialog1.Document.Print()
             Catch ex As Exception
