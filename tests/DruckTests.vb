@@ -244,7 +244,7 @@ Public Class DruckTests
             Dim vorher = PdfDateien()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = Hauptfenster()
-                             Using a As New Antworten(DialogResult.Cancel, AddressOf ZweiExemplare)
+                             Using a As New Antworten(, AddressOf ZweiExemplare)
                                  f.ToolStripMenuItem_druckeinstellung.PerformClick()
                                  Assert.Equal({"Print|"}, a.Texte)
                              End Using
