@@ -79,6 +79,44 @@ Public Class ExcelTests
         File.Delete(txt)
     End Sub
 
+    ''' <summary>
+    ''' Eine Prüfung, deren Prüfling fehlt, hat keinen Kunden (nicht den der Zeile davor); eine Prüfung ohne Prüfling
+    ''' bricht die Ausfuhr mit der Fehlermeldung ab, es wird nichts geschrieben und kein Erfolg gemeldet.
+    ''' </summary>
+    <Fact>
+    Public Sub J15_Export_ohne_Prüfling_ohne_fremden_Kunden_und_bei_Fehler_ohne_Datei()
+        Dim txt As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+        Dim ausfuhr = Function() As String()
+                          Dim texte As String() = Nothing
+                          Ui.Ausführen(Sub()
+                                           Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
+                                           f.Show()
+                                           f.ToolStripMenuItem_export.PerformClick()
+                                           Dim d As ExportDialog = WindowsApplication1.My.MyProject.Forms.ExportDialog
+                                           d.TextBox_seperator.Text = "#"
+                                           Using meldungen As New Antworten(, Datei(d.SaveFileDialog, txt))
+                                               d.Button_exp2ascii.PerformClick()
+                                               texte = meldungen.Texte.ToArray()
+                                           End Using
+                                           d.Close()
+                                           f.Close()
+                                       End Sub)
+                          Return texte
+                      End Function
+        Using db As New Datenbank()
+            DatenbankTests.Beispieldaten(db)
+            db.Wert("INSERT INTO Prüfung (ID, Prüfdatum, Prüfer_ID, Prüfling_ID, Prüfgerät_ID, Prüfnorm, SK) VALUES (8, '2026-12-02 00:00:00.000', 3, 99, 4, 'DIN VDE 0701-0702', 'SK I')")
+            Assert.EndsWith("|ASCII Export Ok.", ausfuhr()(1))
+            Assert.StartsWith("99##########0##########3#Prüfer Eins#", File.ReadAllLines(txt)(2))
+            File.Delete(txt)
+            db.Wert("UPDATE Prüfung SET Prüfling_ID = NULL WHERE ID = 6")
+            Dim texte As String() = ausfuhr()
+            Assert.Equal(2, texte.Length)
+            Assert.StartsWith("Fehler|", texte(1))
+            Assert.False(File.Exists(txt))
+        End Using
+    End Sub
+
     ''' <summary>Schreibt eine Mappe über den Excel-Stand-in, wie Dialog_Fortschritt.Export_2_Excel in Programm 2.</summary>
     Private Shared Sub Mappe(ByVal pfad As String, ByVal ParamArray zeilen As String()())
         Dim app As New Excel.Application With {.SheetsInNewWorkbook = 1}

@@ -94,6 +94,8 @@ Public Class PrüfungTests
                                           End Function
                              ' R-PE, I-ERS, I-ABL sind Obergrenzen, R-ISO eine Untergrenze; ein leeres Paar bleibt grau und zählt nicht
                              Assert.Equal("grau grau grau grau bestanden", prüfen({"0,3", "0,3", "2", "2", "3,5", "3,5", "", "3,5"}))
+                             ' eine angefangene Eingabe ist noch keine Zahl: das Paar bleibt grau
+                             Assert.Equal("grau grau grau grau bestanden", prüfen({"-", "0,3", "2", "2", "3,5", "3,5", "", "3,5"}))
                              Assert.Equal("rot grau grau grau nicht bestanden", prüfen({"0,31", "0,3", "2", "2", "3,5", "3,5", "0,1", ""}))
                              Assert.Equal("grau rot grau grau nicht bestanden", prüfen({"0,2", "0,3", "1,9", "2", "3,5", "3,5", "0,1", "3,5"}))
                              Assert.Equal("grau grau rot rot nicht bestanden", prüfen({"0,2", "0,3", "300", "2", "3,6", "3,5", "3,6", "3,5"}))

@@ -160,6 +160,15 @@ Public Class StammdatenTests
                                  Assert.Same(f.TabPage_prüflinge, f.TabControl2.SelectedTab)
                                  f.ToolStripMenuItem_speichern.PerformClick()
                                  Assert.Equal("K-1|1", db.Wert("SELECT Kunde || '|' || KundenID FROM Prüfling"))
+                                 ' mit Filter gilt die Zeile, die das Raster zeigt (die Kundenliste steht dabei auf K-1)
+                                 GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView_prüfling, {New DataGridViewCellEventArgs(12, 0)})
+                                 f.ToolStripButton_kunden_filter.PerformClick()
+                                 f.ToolStripComboBox_kunde_filter.SelectedItem = "Kundennummer"
+                                 f.ToolStripTextBox_kunde_filter.Text = "K-"
+                                 f.DataGridView_kunde.CurrentCell = f.DataGridView_kunde.Rows(1).Cells(1)
+                                 f.ToolStripButton_kunden_übernehmen.PerformClick()
+                                 f.ToolStripMenuItem_speichern.PerformClick()
+                                 Assert.Equal("K-2|2", db.Wert("SELECT Kunde || '|' || KundenID FROM Prüfling"))
                                  f.PrüflinglöschenBtn.PerformClick()
                                  f.ToolStripButton_menü_speichern.PerformClick()
                                  Assert.Equal({Rückfrage}, meldungen.Texte)

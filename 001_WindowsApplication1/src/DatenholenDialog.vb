@@ -229,11 +229,11 @@ Public Class DatenholenDialog
         ' read table from file
         If IO.File.Exists("openDS.tvt") = True Then
             Try
-                Dim bf As New BinaryFormatter()
-                Dim fs As New FileStream("openDS.tvt", FileMode.Open)
-                dt = bf.Deserialize(fs)
-                OpenDSDGV.DataSource = dt
-                fs.Close()
+                Dim bf As New BinaryFormatter() With {.Binder = New OpenDSBinder()}
+                Using fs As New FileStream("openDS.tvt", FileMode.Open)
+                    dt = bf.Deserialize(fs)
+                    OpenDSDGV.DataSource = dt
+                End Using
                 TextBox.AppendText(Label_keineeweiterends.Text + vbNewLine)
 
             Catch ex As Exception

@@ -380,6 +380,7 @@ Public Class DruckDialog
 
         ' The report always fits on one page, so no further pages are requested.
         ev.HasMorePages = False
+        font.Dispose() : font1.Dispose() : font2.Dispose() : myPen.Dispose()
 
     End Sub
 
@@ -402,7 +403,7 @@ Public Class DruckDialog
             PrintPreviewControl1.AutoZoom = True
             PrintPreviewControl1.InvalidatePreview()
         Catch ex As Exception
-            MessageBox.Show("An error occurred while printing", ex.ToString)
+            MessageBox.Show(ex.ToString, "An error occurred while printing")
         End Try
     End Sub
 

@@ -43,6 +43,7 @@ Partial Class ExportDialog
         Me.SaveFileDialog.DefaultExt = "xls"
         resources.ApplyResources(Me.SaveFileDialog, "SaveFileDialog")
         Me.SaveFileDialog.OverwritePrompt = False
+        Me.SaveFileDialog.RestoreDirectory = True
         '
         'Label1
         '

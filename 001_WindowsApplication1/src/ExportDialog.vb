@@ -51,6 +51,7 @@ Public Class ExportDialog
     'Export to Excel
     Private Sub Export_2_Excel(fullPath As String)
         Dim dSet = GetData()
+        If dSet Is Nothing Then Return
         Dim i, j As Integer
         Dim rowsTotal As Integer
         Dim colsTotal As Integer
@@ -59,6 +60,8 @@ Public Class ExportDialog
         colsTotal = dSet.Tables(0).Columns.Count
 
         ProgressBar_Export.Visible = True
+        Dim excelApp As Excel.Application = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
 
         Try
             Dim excelAppCreated = CreateObject("Excel.Application", "")
@@ -67,14 +70,13 @@ Public Class ExportDialog
                 Return
             End If
             'Ok, good to go...
-            Dim excelApp As Excel.Application = CType(excelAppCreated, Excel.Application)
+            excelApp = CType(excelAppCreated, Excel.Application)
 
             With excelApp
                 ' With only one sheet in the new workbook, Worksheets(1) below is the single sheet
                 ' that receives the data.
                 .SheetsInNewWorkbook = 1
             End With
-            Dim xlWorkBook As Excel.Workbook
             xlWorkBook = excelApp.Workbooks.Add(Type.Missing)
 
             Dim xlWorkSheet As Excel.Worksheet
@@ -119,6 +121,9 @@ Public Class ExportDialog
             ProgressBar_Export.Visible = False
             MsgBox("Excel Export Ok.")
         Catch ex As Exception
+            ' After an error too, for example a locked target file, the workbook is closed and Excel quits.
+            If xlWorkBook IsNot Nothing Then xlWorkBook.Saved = True : xlWorkBook.Close()
+            If excelApp IsNot Nothing Then excelApp.Quit()
             ProgressBar_Export.Visible = False
             MsgBox("Excel Export: " & ex.Message)
         End Try
@@ -127,6 +132,7 @@ Public Class ExportDialog
     'Export to ASCII
     Private Sub Export_2_ASCII(fullPath As String)
         Dim dSet = GetData()
+        If dSet Is Nothing Then Return
         Dim i, j As Integer
         Dim rowsTotal As Integer
         Dim colsTotal As Integer
@@ -162,6 +168,7 @@ Public Class ExportDialog
             ProgressBar_Export.Visible = False
             MsgBox("ASCII Export Ok.")
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             ProgressBar_Export.Visible = False
             MsgBox("ASCII Export: " + ex.Message)
         End Try
@@ -170,7 +177,7 @@ Public Class ExportDialog
     'Get Data
     Private Function GetData() As DataSet
         ' The returned DataSet holds one table, and both export methods read only Tables(0). If an
-        ' error occurs, the rows added up to that point are still returned.
+        ' error occurs, Nothing is returned and nothing is exported.
         Dim dataSet As New DataSet
         Try
             Dim table As DataTable = dataSet.Tables.Add
@@ -249,6 +256,7 @@ Public Class ExportDialog
                     norm = Form_main.PrüfungDataGridView.Rows(i).Cells(5).Value
 
                     'Prüfling hinzufügen
+                    kunden_id = 0
                     PAFound = Form_main.PrüflingBindingSource.Find("ID", pa_id)
                     ' Table with test.dgv
                     newRowAdded("Prüfling ID") = pa_id.ToString
@@ -326,9 +334,9 @@ Public Class ExportDialog
             End If
             Form_main.PrüfungBindingSource.Position = currentIndex
         Catch ex As Exception
-            ' Errors are only shown in a message box, so the caller still receives the partly
-            ' filled DataSet and exports it.
+            ' The error is shown in a message box, and no partly filled DataSet goes to the export.
             MessageBox.Show(ex.Message, "Fehler")
+            Return Nothing
         End Try
         Return dataSet
     End Function

@@ -329,8 +329,8 @@ Partial Public Class Form_main
         If (OpenFileDialog1.ShowDialog() <> DialogResult.OK) Then
             Exit Sub
         End If
-        If OpenFileDialog1.FileName.Length < 170 Then
-            PictureBox_firma_logo.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+        If FileLen(OpenFileDialog1.FileName) <= 200 * 1024 Then
+            PictureBox_firma_logo.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
             ' Mono: EndEdit übernimmt das Bild nicht (die PictureBox meldet keine Änderung)
             PictureBox_firma_logo.DataBindings("Image").WriteValue()
         Else
@@ -496,9 +496,9 @@ Partial Public Class Form_main
     End Sub
 
     Private Sub Übernehmen_KU_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunden_übernehmen.Click
-        ' The binding-source position is used as the grid row index, so the grid rows must be in
-        ' binding-source order.
-        Dim posDBK As Integer = KundeBindingSource.Position
+        ' The grid's current row is used, so the customer shown there is taken also while the
+        ' filter shows the sorted DataView.
+        Dim posDBK As Integer = DataGridView_kunde.CurrentCellAddress.Y
         If posDBK < 0 Then
             MsgBox(Label_kundeauswaehlen.Text)
             Exit Sub

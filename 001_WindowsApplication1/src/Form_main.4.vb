@@ -127,11 +127,10 @@ Partial Public Class Form_main
 
 
     Private Sub check_ergebnis() Handles R_PEGWTextBox.TextChanged, R_PETextBox.TextChanged, I_ABLGWTextBox.TextChanged, I_ABLTextBox.TextChanged, I_ERSGWTextBox.TextChanged, I_ERSTextBox.TextChanged, R_ISOGWTextBox.TextChanged, R_ISOTextBox.TextChanged, CheckBox_aktprüpfung_funktionsprüfungok.CheckedChanged, CheckBox_aktprüpfung_sichtprüfungok.CheckedChanged
-        ' A measurement counts only when both it and its GW hold text; an empty pair stays grey
-        ' and never fails the test. Non-empty text is converted to Decimal with the current
-        ' culture, so it must be a number in that format.
+        ' A measurement counts only when both it and its GW hold a number in the current culture;
+        ' an empty or unfinished pair (for example "-") stays grey and never fails the test.
         Dim OK As Boolean = True, Wert As Decimal, GW As Decimal
-        If (R_PEGWTextBox.Text <> "" And R_PETextBox.Text <> "") Then
+        If (IsNumeric(R_PEGWTextBox.Text) And IsNumeric(R_PETextBox.Text)) Then
             Wert = R_PETextBox.Text
             GW = R_PEGWTextBox.Text
             If Wert > GW Then
@@ -147,7 +146,7 @@ Partial Public Class Form_main
         ' The ISO value is a lower limit and fails when below GW; the other three are upper limits
         ' and fail when above. Example: ISO 1.5 against GW 2.0 turns red, while R_PE 0.2 against
         ' GW 0.3 stays grey.
-        If (R_ISOGWTextBox.Text <> "" And R_ISOTextBox.Text <> "") Then
+        If (IsNumeric(R_ISOGWTextBox.Text) And IsNumeric(R_ISOTextBox.Text)) Then
             Wert = R_ISOTextBox.Text
             GW = R_ISOGWTextBox.Text
             If Wert < GW Then
@@ -160,7 +159,7 @@ Partial Public Class Form_main
             R_ISOTextBox.BackColor = Color.LightGray
         End If
 
-        If (I_ERSGWTextBox.Text <> "" And I_ERSTextBox.Text <> "") Then
+        If (IsNumeric(I_ERSGWTextBox.Text) And IsNumeric(I_ERSTextBox.Text)) Then
             Wert = I_ERSTextBox.Text
             GW = I_ERSGWTextBox.Text
             If Wert > GW Then
@@ -173,7 +172,7 @@ Partial Public Class Form_main
             I_ERSTextBox.BackColor = Color.LightGray
         End If
 
-        If (I_ABLGWTextBox.Text <> "" And I_ABLTextBox.Text <> "") Then
+        If (IsNumeric(I_ABLGWTextBox.Text) And IsNumeric(I_ABLTextBox.Text)) Then
             Wert = I_ABLTextBox.Text
             GW = I_ABLGWTextBox.Text
             If Wert > GW Then

@@ -3102,6 +3102,7 @@ Partial Class Form_main
         '
         Me.OpenFileDialog1.DefaultExt = """bmp"""
         resources.ApplyResources(Me.OpenFileDialog1, "OpenFileDialog1")
+        Me.OpenFileDialog1.RestoreDirectory = True
         '
         'DataGridViewTextBoxColumn1
         '

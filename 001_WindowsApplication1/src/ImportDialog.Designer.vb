@@ -61,6 +61,10 @@ Partial Class ImportDialog
             " müssen im VDE-Tester Exportformat vorliegen und anschliessend im Daten-Holen Di" & _
             "alog eingepflegt werden."
         '
+        'OpenFileDialog
+        '
+        Me.OpenFileDialog.RestoreDirectory = True
+        '
         'Label_bittewarten
         '
         Me.Label_bittewarten.AutoSize = True

@@ -22,7 +22,7 @@ Public Class ImportDialog
 
 
     Private Sub Import(ByVal fullPath As String)
-        Dim objBinaryFormatter As New BinaryFormatter()
+        Dim objBinaryFormatter As New BinaryFormatter() With {.Binder = New OpenDSBinder()}
         Dim fileSteam As FileStream
         Label_bittewarten.Visible = True
         Dim table = New DataTable
@@ -109,6 +109,7 @@ Public Class ImportDialog
             DatenholenDialog.ShowDialog()
 
         Catch ex As Exception
+            If fileSteam IsNot Nothing Then fileSteam.Close()
             Label_bittewarten.Visible = False
             MsgBox("Excel Import Error : " & ex.Message, MsgBoxStyle.OkOnly)
         End Try

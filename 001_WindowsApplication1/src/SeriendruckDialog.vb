@@ -249,6 +249,7 @@ Public Class SeriendruckDialog
             End If
 
         End While
+        objFont.Dispose() : objFont2.Dispose() : objFont3.Dispose() : pen.Dispose()
 
     End Sub
 

@@ -258,6 +258,7 @@ Public Class Dialog_Fortschritt
             file.Close()
 
         Catch ex As Exception
+            If file IsNot Nothing Then file.Close()
             MsgBox("ASCII Export: " & ex.Message)
         End Try
     End Sub
@@ -268,12 +269,13 @@ Public Class Dialog_Fortschritt
         Dim rowsCount As Integer = ds.Tables(0).Rows.Count
         Dim colCount As Integer = ds.Tables(0).Columns.Count
 
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim oBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+
         ' Start Excel and get Application object
         Try
-            Dim oExcel As Microsoft.Office.Interop.Excel.Application
             Dim oObject As Object
             Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
-            Dim oBook As Microsoft.Office.Interop.Excel.Workbook
 
             'Start a new workbook in Excel.
             oObject = CreateObject("Excel.Application")
@@ -333,6 +335,9 @@ Public Class Dialog_Fortschritt
             End With
 
         Catch ex As Exception
+            ' After an error too, for example a locked target file, the workbook is closed and Excel quits.
+            If oBook IsNot Nothing Then oBook.Saved = True : oBook.Close()
+            If oExcel IsNot Nothing Then oExcel.Quit()
             MsgBox("Microsoft Excel ist nicht installiert!")
         End Try
 
