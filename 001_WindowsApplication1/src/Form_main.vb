@@ -1,5 +1,7 @@
 Imports WindowsApplication1.Module1
 Imports System.Threading
+Imports Microsoft.Office.Interop
+Imports System.Runtime.Serialization.Formatters.Binary
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form_main
@@ -18,6 +20,7 @@ Partial Public Class Form_main
     ''' </summary>
     Public Const Branding As String = "Pelsarix"
 
+    'Deklaration der globalen Variablen
     ''' <summary>
     ''' port is Nothing until set. It is Public, so any code holding the form can change it, and
     ''' nothing here checks the value.

@@ -1,4 +1,0 @@
-Partial Class Form_main
-    Inherits System.Windows.Forms.Form
-
-End Class
