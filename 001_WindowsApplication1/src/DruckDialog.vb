@@ -407,7 +407,7 @@ Public Class DruckDialog
         End Try
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomAllButton.Click
+    Private Sub ZoomAllButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomAllButton.Click
         PrintPreviewControl1.AutoZoom = True
 
     End Sub
@@ -417,7 +417,7 @@ Public Class DruckDialog
     ''' Zoom must stay above zero. Shrinking only while above 0.1, in 0.05 steps, keeps it above
     ''' 0.05. Zooming in has no upper limit.
     ''' </summary>
-    Private Sub PrintPreviewControl1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PrintPreviewControl1.MouseWheel
+    Private Sub PrintPreviewControl1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PrintPreviewControl1.MouseWheel
         If e.Delta > 0 Then
             PrintPreviewControl1.Zoom += 0.05
         End If
@@ -426,11 +426,11 @@ Public Class DruckDialog
         End If
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomInButton.Click
+    Private Sub ZoomInButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomInButton.Click
         PrintPreviewControl1.Zoom += 0.05
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomoutButton.Click
+    Private Sub ZoomoutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomoutButton.Click
         ' This uses the same floor as the mouse wheel, so the zoom never falls to 0.05 or below.
         If PrintPreviewControl1.Zoom > 0.1 Then
             PrintPreviewControl1.Zoom -= 0.05

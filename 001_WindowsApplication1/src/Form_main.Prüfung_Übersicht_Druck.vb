@@ -2,7 +2,7 @@ Partial Public Class Form_main
     Inherits Form
 
 
-    Private Sub Prüfl_IDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prüfling_IDTextBox.TextChanged
+    Private Sub Prüfling_IDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prüfling_IDTextBox.TextChanged
         PrüflingTextBox.Text = ""
         Dim I As Integer, ID As Integer
         Try

@@ -73,7 +73,7 @@ Partial Public Class Form_main
         DatenholenDialog.ToolStripSplitButton_Datenholen.Text = Label_holen.Text
         DatenholenDialog.ToolStripSplitButton_Datenholen.ToolTipText = Label_holen.Text
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Branding must be set before checkDB, because the error boxes and captions below use
         ' Branding_product.
         changeBranding("Pelsarix")
@@ -313,7 +313,7 @@ Partial Public Class Form_main
     End Sub
 
 
-    Private Sub DatenbankToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_optionen.Click
+    Private Sub ToolStripMenuItem_optionen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_optionen.Click
         OptionenDialog.ShowDialog()
 
     End Sub
@@ -325,7 +325,7 @@ Partial Public Class Form_main
         Speichern_Click(sender, e)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_firma_logoladen.Click
+    Private Sub Button_firma_logoladen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_firma_logoladen.Click
         If (OpenFileDialog1.ShowDialog() <> DialogResult.OK) Then
             Exit Sub
         End If
@@ -337,7 +337,7 @@ Partial Public Class Form_main
             MsgBox("max. " & "200kByte")
         End If
     End Sub
-    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_firma_add.Click
+    Private Sub ToolStripButton_firma_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_firma_add.Click
         Me.FirmaBindingSource.AddNew()
         Me.FirmaBindingSource.MoveLast() ' Mono: AddNew wechselt nicht auf die neue Zeile
         TextBox_firma_name.Text = Label_Firmennameeingeben.Text
@@ -346,7 +346,7 @@ Partial Public Class Form_main
         TextBox_firma_name.Focus()
     End Sub
 
-    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_firma_löschen.Click
+    Private Sub ToolStripButton_firma_löschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_firma_löschen.Click
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.FirmaBindingSource.Count > 0 Then
@@ -356,7 +356,7 @@ Partial Public Class Form_main
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfgerät_vdetestersuchen.Click
+    Private Sub ToolStripButton_prüfgerät_vdetestersuchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfgerät_vdetestersuchen.Click
         TabControl2.SelectedTab = TabPage_stammdaten
         TabControl1.SelectedTab = TabPage_prüfgerät
         ToolStripStatusLabel6.Text = Label_suche.Text
@@ -406,7 +406,7 @@ Partial Public Class Form_main
     End Sub
 
 
-    Private Sub ToolStripButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfgerät_löschen.Click
+    Private Sub ToolStripButton_prüfgerät_löschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfgerät_löschen.Click
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.PrüfgerätBindingSource.Count > 0 Then
@@ -415,7 +415,7 @@ Partial Public Class Form_main
         End If
     End Sub
 
-    Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfer_add.Click
+    Private Sub ToolStripButton_prüfer_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfer_add.Click
         Me.PrüferBindingSource.AddNew()
         Me.PrüferBindingSource.MoveLast() ' Mono: AddNew wechselt nicht auf die neue Zeile
         TextBox_prüfer_name.Text = Label_eingeben.Text
@@ -425,7 +425,7 @@ Partial Public Class Form_main
 
     End Sub
 
-    Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfer_löschen.Click
+    Private Sub ToolStripButton_prüfer_löschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfer_löschen.Click
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.PrüferBindingSource.Count > 0 Then
@@ -433,7 +433,7 @@ Partial Public Class Form_main
             End If
         End If
     End Sub
-    Private Sub ToolStripTextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox_kunde_filter.TextChanged, ToolStripComboBox_kunde_filter.SelectedIndexChanged
+    Private Sub ToolStripTextBox_kunde_filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox_kunde_filter.TextChanged, ToolStripComboBox_kunde_filter.SelectedIndexChanged
 
         ' Builds a new DataView each time. The grid shows this view only while the filter button
         ' is checked; otherwise it stays on KundeBindingSource.
@@ -447,7 +447,7 @@ Partial Public Class Form_main
         End If
     End Sub
 
-    Private Sub ToolStripButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunden_filter.Click
+    Private Sub ToolStripButton_kunden_filter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunden_filter.Click
         ' The filter toggles here. While it is active, adding and deleting are disabled, because
         ' the grid then shows the DataView and not KundeBindingSource, whose position those
         ' actions use.
@@ -468,12 +468,12 @@ Partial Public Class Form_main
             ToolStripButton_kunde_löschen.Enabled = False
             ToolStripButton_kunde_add.Enabled = False
 
-            ToolStripTextBox2_TextChanged(sender, e)
+            ToolStripTextBox_kunde_filter_TextChanged(sender, e)
         End If
 
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunde_add.Click
+    Private Sub ToolStripButton_kunde_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunde_add.Click
         Dim MyTable As DataTable
         Dim theRow As DataRow
         MyTable = Me.TvtdbDataSet.Tables("Kunde")
@@ -486,7 +486,7 @@ Partial Public Class Form_main
 
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunde_löschen.Click
+    Private Sub ToolStripButton_kunde_löschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_kunde_löschen.Click
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.KundeBindingSource.Count > 0 Then

@@ -293,7 +293,7 @@ Public Class SeriendruckDialog
     ''' <summary>
     ''' Bound to MouseWheel. A positive Delta zooms in and a negative one zooms out.
     ''' </summary>
-    Private Sub PrintPreviewControl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PrintPreviewControl1.MouseWheel
+    Private Sub PrintPreviewControl1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PrintPreviewControl1.MouseWheel
         If e.Delta > 0 Then
             PrintPreviewControl1.Zoom = PrintPreviewControl1.Zoom + 0.05
         End If

@@ -1,10 +1,10 @@
 Public Class VDETesterDialog
 
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_close.Click
+    Private Sub ToolStripButton_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_close.Click
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_suchen.Click
+    Private Sub ToolStripButton_suchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_suchen.Click
         Dim lcarrappendable As Boolean = False
         ToolStripButton_suchen.Enabled = False
         ' Stays hidden unless this search finds a device.
@@ -47,18 +47,18 @@ Public Class VDETesterDialog
         End Try
     End Sub
 
-    Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub VDETesterDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DSlöschenBtn.Visible = False
         TextBox1.Clear()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_alle.Click
+    Private Sub ToolStripMenuItem_alle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_alle.Click
         ' Records are deleted only after the user answers Yes.
         If MsgBox(Label_löschensicher.Text, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             GetSerialPort()
             delallDatensatz(Form_main.port)
             ' Runs the search again so the shown record count reflects the deletion.
-            Button1_Click(sender, e)
+            ToolStripButton_suchen_Click(sender, e)
             Try
                 SerialPort1.Close()
             Catch
@@ -66,12 +66,12 @@ Public Class VDETesterDialog
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_letzten.Click
+    Private Sub ToolStripMenuItem_letzten_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_letzten.Click
         If MsgBox(Label_letztenlöschen.Text, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             GetSerialPort()
             dellastDatensatz(Form_main.port)
             ' Same refresh after deleting the last record.
-            Button1_Click(sender, e)
+            ToolStripButton_suchen_Click(sender, e)
             Try
                 SerialPort1.Close()
             Catch
