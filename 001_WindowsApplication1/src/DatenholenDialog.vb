@@ -11,7 +11,7 @@ Public Class DatenholenDialog
 
     Private Sub Button_Datenholen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton_Datenholen.ButtonClick
         Dim ok As Boolean = True
-        Dim neuerport As String
+        Dim meldung As String
         Dim anz As Integer
         Dim i, k As Integer
 
@@ -19,20 +19,20 @@ Public Class DatenholenDialog
         GetSerialPort()
         Form_main.ToolStripStatusLabel4.Text = Form_main.port 'Anzeige des COM-Ports in der Statusleiste
         If Form_main.port <> Nothing Then
-            neuerport = getversion(Form_main.port)
-            If neuerport <> Nothing Then
-                Form_main.ToolStripStatusLabel6.Text = neuerport.Substring(2, 5) 'Anzeige der Firmware in der Statusleiste
-                neuerport = Form_main.Branding_product + " : " + neuerport.Substring(2, 5)
+            meldung = getversion(Form_main.port)
+            If meldung <> Nothing Then
+                Form_main.ToolStripStatusLabel6.Text = meldung.Substring(2, 5) 'Anzeige der Firmware in der Statusleiste
+                meldung = Form_main.Branding_product + " : " + meldung.Substring(2, 5)
 
             Else
                 Form_main.port = Nothing
-                neuerport = Form_main.Branding_product + Label_abgesteckt.Text
+                meldung = Form_main.Branding_product + Label_abgesteckt.Text
             End If
         Else
-            neuerport = Form_main.Branding_product + Label_nichtgefunden.Text
+            meldung = Form_main.Branding_product + Label_nichtgefunden.Text
         End If
 
-        TextBox.AppendText(neuerport + vbNewLine)
+        TextBox.AppendText(meldung + vbNewLine)
 
         If Form_main.port <> Nothing Then
 

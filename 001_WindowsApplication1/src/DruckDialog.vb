@@ -31,7 +31,7 @@ Public Class DruckDialog
         Dim myPen As Pen
 
         myPen = New Pen(Brushes.Black, 2)
-        Dim prf_id, kunde_id, firma_name, firma_strasse, firma_ort As String
+        Dim prf_intervall, kunde_id, firma_name, firma_strasse, firma_ort As String
         Dim prf_firma_ort As String
 
         Dim format As New Drawing.StringFormat()
@@ -241,13 +241,13 @@ Public Class DruckDialog
                 firma_strasse = Form_main.DataGridView_prüfling.Rows(ind).Cells(3).Value.ToString
                 kunde_id = Form_main.DataGridView_prüfling.Rows(ind).Cells(6).Value.ToString
                 firma_ort = Form_main.DataGridView_prüfling.Rows(ind).Cells(4).Value.ToString
-                prf_id = Form_main.DataGridView_prüfling.Rows(ind).Cells(7).Value.ToString
+                prf_intervall = Form_main.DataGridView_prüfling.Rows(ind).Cells(7).Value.ToString
 
                 g.DrawString(firma_name, font1, Brushes.Black, xWertTab + 5, y_prüfer_hoehe + text_default_oben)
                 g.DrawString(firma_strasse, font1, Brushes.Black, xWertTab + 5, y_prüfer_hoehe + text_default_1)
                 g.DrawString(kunde_id, font1, Brushes.Black, xWertTab + 5, y_prüfer_hoehe + text_default_2)
                 g.DrawString(firma_ort, font1, Brushes.Black, xWertTab + 5, y_prüfer_hoehe + text_default_3)
-                g.DrawString(prf_id & Label_Monate.Text, font1, Brushes.Black, xWertTab + 5, y_prüfer_hoehe + text_default_4)
+                g.DrawString(prf_intervall & Label_Monate.Text, font1, Brushes.Black, xWertTab + 5, y_prüfer_hoehe + text_default_4)
 
                 firma_name = Form_main.DataGridView_prüfling.Rows(ind).Cells(1).Value.ToString
                 firma_strasse = Form_main.DataGridView_prüfling.Rows(ind).Cells(9).Value.ToString
@@ -366,17 +366,17 @@ Public Class DruckDialog
         g.DrawString(Label_Unternehmer.Text, font1, Brushes.Black, xUnternehmerTab + 5, y_prüfungen_hoehe + text_default_oben)
         g.DrawString(Label_ort.Text, font1, Brushes.Black, xUnternehmerTab + 5, y_prüfungen_hoehe + text_default_5)
 
-        Dim firma_id, version, unternehmer, Branding_title As String
+        Dim db_version, version, unternehmer, Branding_title As String
         ' This takes row 0 of the firm grid, so that grid needs at least one row. With none, the
         ' Rows indexer throws.
-        firma_id = Form_main.DataGridView_firma_id.Rows(0).Cells(1).Value.ToString
+        db_version = Form_main.DataGridView_firma_id.Rows(0).Cells(1).Value.ToString
 
         version = (String.Format("Version {0}", My.Application.Info.Version.ToString))
         unternehmer = My.Application.Info.CompanyName
         Branding_title = Form_main.Branding_title
         ' The footer is 6 pt type, 10 below the feedback box. It joins the labels, branding title,
         ' assembly version, firm ID and company name.
-        g.DrawString(Label_prf1.Text & Branding_title & " - " & version & Label_prf2.Text & firma_id & Label_prf3.Text & unternehmer, font2, Brushes.Black, xTextTab + 5, y_feedback_hoehe + text_default_oben)
+        g.DrawString(Label_prf1.Text & Branding_title & " - " & version & Label_prf2.Text & db_version & Label_prf3.Text & unternehmer, font2, Brushes.Black, xTextTab + 5, y_feedback_hoehe + text_default_oben)
 
         ' The report always fits on one page, so no further pages are requested.
         ev.HasMorePages = False

@@ -182,7 +182,7 @@ Public Class ExportDialog
         Try
             Dim table As DataTable = dataSet.Tables.Add
             Dim tableColumn As DataColumnCollection = table.Columns
-            Dim sr_id, pa_id, kunden_id, pruefer_id, pruefgeraet_id As Integer
+            Dim pruefung_id, pruefling_id, kunden_id, pruefer_id, pruefgeraet_id As Integer
             Dim norm As String
 
             Dim currentIndex As Integer = Form_main.PrüfungBindingSource.Position
@@ -245,88 +245,88 @@ Public Class ExportDialog
             If Form_main.PrüfungBindingSource.Count > 0 Then
                 For i As Integer = 0 To Form_main.PrüfungBindingSource.Count - 1
                     Dim newRowAdded As DataRow = table.NewRow
-                    Dim PAFound As Int32
+                    Dim pos As Int32
                     ' Grid row i is read for the record at binding-source position i, so this
                     ' assumes the Prüfung grid lists the rows in the same order as
                     ' PrüfungBindingSource.
-                    sr_id = Form_main.PrüfungDataGridView.Rows(i).Cells(0).Value
-                    pa_id = Form_main.PrüfungDataGridView.Rows(i).Cells(1).Value
+                    pruefung_id = Form_main.PrüfungDataGridView.Rows(i).Cells(0).Value
+                    pruefling_id = Form_main.PrüfungDataGridView.Rows(i).Cells(1).Value
                     pruefer_id = Form_main.PrüfungDataGridView.Rows(i).Cells(2).Value
                     pruefgeraet_id = Form_main.PrüfungDataGridView.Rows(i).Cells(3).Value
                     norm = Form_main.PrüfungDataGridView.Rows(i).Cells(5).Value
 
                     'Prüfling hinzufügen
                     kunden_id = 0
-                    PAFound = Form_main.PrüflingBindingSource.Find("ID", pa_id)
+                    pos = Form_main.PrüflingBindingSource.Find("ID", pruefling_id)
                     ' Table with test.dgv
-                    newRowAdded("Prüfling ID") = pa_id.ToString
+                    newRowAdded("Prüfling ID") = pruefling_id.ToString
 
-                    If PAFound > -1 Then
-                        newRowAdded("Scannernummer") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(1).Value.ToString
-                        newRowAdded("Bezeichnung") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(2).Value.ToString
-                        newRowAdded("Hersteller") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(3).Value.ToString
-                        newRowAdded("Schutzklasse") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(4).Value.ToString
-                        newRowAdded("Leistung") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(5).Value.ToString
-                        newRowAdded("Seriennummer") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(6).Value.ToString
-                        newRowAdded("Prüfinterval") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(7).Value.ToString
-                        newRowAdded("Standort") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(9).Value.ToString
-                        newRowAdded("Bemerkung") = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(10).Value.ToString
-                        kunden_id = Form_main.DataGridView_prüfling.Rows(PAFound).Cells(11).Value
+                    If pos > -1 Then
+                        newRowAdded("Scannernummer") = Form_main.DataGridView_prüfling.Rows(pos).Cells(1).Value.ToString
+                        newRowAdded("Bezeichnung") = Form_main.DataGridView_prüfling.Rows(pos).Cells(2).Value.ToString
+                        newRowAdded("Hersteller") = Form_main.DataGridView_prüfling.Rows(pos).Cells(3).Value.ToString
+                        newRowAdded("Schutzklasse") = Form_main.DataGridView_prüfling.Rows(pos).Cells(4).Value.ToString
+                        newRowAdded("Leistung") = Form_main.DataGridView_prüfling.Rows(pos).Cells(5).Value.ToString
+                        newRowAdded("Seriennummer") = Form_main.DataGridView_prüfling.Rows(pos).Cells(6).Value.ToString
+                        newRowAdded("Prüfinterval") = Form_main.DataGridView_prüfling.Rows(pos).Cells(7).Value.ToString
+                        newRowAdded("Standort") = Form_main.DataGridView_prüfling.Rows(pos).Cells(9).Value.ToString
+                        newRowAdded("Bemerkung") = Form_main.DataGridView_prüfling.Rows(pos).Cells(10).Value.ToString
+                        kunden_id = Form_main.DataGridView_prüfling.Rows(pos).Cells(11).Value
                     End If
                     ' Table with tester_order.dgv
                     newRowAdded("Kunde ID") = kunden_id
                     'Kunde hinzufügen
-                    PAFound = Form_main.KundeBindingSource.Find("ID", kunden_id)
-                    If PAFound > -1 Then
-                        newRowAdded("Kundenummer") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(1).Value.ToString
-                        newRowAdded("Kundenname") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(2).Value.ToString
-                        newRowAdded("Strasse") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(3).Value.ToString
-                        newRowAdded("PLZ") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(4).Value.ToString
-                        newRowAdded("Ort") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(5).Value.ToString
-                        newRowAdded("Telefon") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(6).Value.ToString
-                        newRowAdded("Fax") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(7).Value.ToString
-                        newRowAdded("Kontaktperson") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(8).Value.ToString
-                        newRowAdded("Info") = Form_main.DataGridView_kunde.Rows(PAFound).Cells(9).Value.ToString
+                    pos = Form_main.KundeBindingSource.Find("ID", kunden_id)
+                    If pos > -1 Then
+                        newRowAdded("Kundenummer") = Form_main.DataGridView_kunde.Rows(pos).Cells(1).Value.ToString
+                        newRowAdded("Kundenname") = Form_main.DataGridView_kunde.Rows(pos).Cells(2).Value.ToString
+                        newRowAdded("Strasse") = Form_main.DataGridView_kunde.Rows(pos).Cells(3).Value.ToString
+                        newRowAdded("PLZ") = Form_main.DataGridView_kunde.Rows(pos).Cells(4).Value.ToString
+                        newRowAdded("Ort") = Form_main.DataGridView_kunde.Rows(pos).Cells(5).Value.ToString
+                        newRowAdded("Telefon") = Form_main.DataGridView_kunde.Rows(pos).Cells(6).Value.ToString
+                        newRowAdded("Fax") = Form_main.DataGridView_kunde.Rows(pos).Cells(7).Value.ToString
+                        newRowAdded("Kontaktperson") = Form_main.DataGridView_kunde.Rows(pos).Cells(8).Value.ToString
+                        newRowAdded("Info") = Form_main.DataGridView_kunde.Rows(pos).Cells(9).Value.ToString
                     End If
                     newRowAdded("Prüfer ID") = pruefer_id
                     'Prüfer hinzufügen
-                    PAFound = Form_main.PrüferBindingSource.Find("ID", pruefer_id)
-                    If PAFound > -1 Then
-                        newRowAdded("Prüfer Name") = Form_main.DataGridView_prüfer.Rows(PAFound).Cells(0).Value.ToString
-                        newRowAdded("Prüfer Bemerkung") = Form_main.DataGridView_prüfer.Rows(PAFound).Cells(1).Value.ToString
+                    pos = Form_main.PrüferBindingSource.Find("ID", pruefer_id)
+                    If pos > -1 Then
+                        newRowAdded("Prüfer Name") = Form_main.DataGridView_prüfer.Rows(pos).Cells(0).Value.ToString
+                        newRowAdded("Prüfer Bemerkung") = Form_main.DataGridView_prüfer.Rows(pos).Cells(1).Value.ToString
                     End If
                     newRowAdded("Prüfgerät ID") = pruefgeraet_id
                     'Prüfgerät hinzufügen
-                    PAFound = Form_main.PrüfgerätBindingSource.Find("ID", pruefgeraet_id)
-                    If PAFound > -1 Then
-                        newRowAdded("Prüfgerät Bezeichnung") = Form_main.DataGridView_prüfgerät.Rows(PAFound).Cells(1).Value.ToString
-                        newRowAdded("Typ") = Form_main.DataGridView_prüfgerät.Rows(PAFound).Cells(2).Value.ToString
-                        newRowAdded("SV-Version") = Form_main.DataGridView_prüfgerät.Rows(PAFound).Cells(3).Value.ToString
-                        newRowAdded("Kalibrierdatum") = Form_main.DataGridView_prüfgerät.Rows(PAFound).Cells(4).Value.ToString
-                        newRowAdded("Prüfgerät Seriennummer") = Form_main.DataGridView_prüfgerät.Rows(PAFound).Cells(5).Value.ToString
+                    pos = Form_main.PrüfgerätBindingSource.Find("ID", pruefgeraet_id)
+                    If pos > -1 Then
+                        newRowAdded("Prüfgerät Bezeichnung") = Form_main.DataGridView_prüfgerät.Rows(pos).Cells(1).Value.ToString
+                        newRowAdded("Typ") = Form_main.DataGridView_prüfgerät.Rows(pos).Cells(2).Value.ToString
+                        newRowAdded("SV-Version") = Form_main.DataGridView_prüfgerät.Rows(pos).Cells(3).Value.ToString
+                        newRowAdded("Kalibrierdatum") = Form_main.DataGridView_prüfgerät.Rows(pos).Cells(4).Value.ToString
+                        newRowAdded("Prüfgerät Seriennummer") = Form_main.DataGridView_prüfgerät.Rows(pos).Cells(5).Value.ToString
                     End If
-                    newRowAdded("Prüfung ID") = sr_id
+                    newRowAdded("Prüfung ID") = pruefung_id
                     'Prüfung hinzufügen
-                    PAFound = Form_main.PrüfungBindingSource.Find("ID", sr_id)
+                    pos = Form_main.PrüfungBindingSource.Find("ID", pruefung_id)
                     ' The test record is looked up again by its own ID, and cells 4 to 18 of its
                     ' grid row give the date, the standard, the measured values, the limits and
                     ' the result.
-                    If PAFound > -1 Then
-                        newRowAdded("Prüfdatum") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(4).Value.ToString
-                        newRowAdded("Prüfnorm") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(5).Value.ToString
-                        newRowAdded("MW I-ABL [mA]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(6).Value.ToString
-                        newRowAdded("MW R-PE [Ohm]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(7).Value.ToString
-                        newRowAdded("MW I-ERS [mA]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(8).Value.ToString
-                        newRowAdded("MW R-ISO [MOhm]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(9).Value.ToString
-                        newRowAdded("Sichtprüfung") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(10).Value.ToString
-                        newRowAdded("Funktionsprüfung") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(11).Value.ToString
-                        newRowAdded("Ergebnis") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(12).Value.ToString
-                        newRowAdded("GW I-ABL [mA]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(13).Value.ToString
-                        newRowAdded("GW R-ISO [MOhm]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(14).Value.ToString
-                        newRowAdded("GW R-PE [Ohm]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(15).Value.ToString
-                        newRowAdded("GW I-ERS [mA]") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(16).Value.ToString
-                        newRowAdded("Prüfnummer") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(17).Value.ToString
-                        newRowAdded("Prüfung Bemerkung") = Form_main.PrüfungDataGridView.Rows(PAFound).Cells(18).Value.ToString
+                    If pos > -1 Then
+                        newRowAdded("Prüfdatum") = Form_main.PrüfungDataGridView.Rows(pos).Cells(4).Value.ToString
+                        newRowAdded("Prüfnorm") = Form_main.PrüfungDataGridView.Rows(pos).Cells(5).Value.ToString
+                        newRowAdded("MW I-ABL [mA]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(6).Value.ToString
+                        newRowAdded("MW R-PE [Ohm]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(7).Value.ToString
+                        newRowAdded("MW I-ERS [mA]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(8).Value.ToString
+                        newRowAdded("MW R-ISO [MOhm]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(9).Value.ToString
+                        newRowAdded("Sichtprüfung") = Form_main.PrüfungDataGridView.Rows(pos).Cells(10).Value.ToString
+                        newRowAdded("Funktionsprüfung") = Form_main.PrüfungDataGridView.Rows(pos).Cells(11).Value.ToString
+                        newRowAdded("Ergebnis") = Form_main.PrüfungDataGridView.Rows(pos).Cells(12).Value.ToString
+                        newRowAdded("GW I-ABL [mA]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(13).Value.ToString
+                        newRowAdded("GW R-ISO [MOhm]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(14).Value.ToString
+                        newRowAdded("GW R-PE [Ohm]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(15).Value.ToString
+                        newRowAdded("GW I-ERS [mA]") = Form_main.PrüfungDataGridView.Rows(pos).Cells(16).Value.ToString
+                        newRowAdded("Prüfnummer") = Form_main.PrüfungDataGridView.Rows(pos).Cells(17).Value.ToString
+                        newRowAdded("Prüfung Bemerkung") = Form_main.PrüfungDataGridView.Rows(pos).Cells(18).Value.ToString
                     End If
                     ' Alles hinzufügen
                     table.Rows.Add(newRowAdded)

@@ -261,14 +261,14 @@ Partial Public Class Form_main
     Private Sub PrüfungÜbersichtKlartext(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Klartext für die Prüfung-Übersicht aufbereiten...
         Dim I As Integer, i_pos As Integer, i_row As Integer, i_pruefling_id As Integer, i_kunde_id As Integer
-        Dim s_pruefnorm As String, i_pruefung As Integer, i_pruefer_id As Integer, i_bemerkung As Integer
+        Dim s_pruefnorm As String, i_pruefung As Integer, i_pruefer_id As Integer, i_pruefgeraet_id As Integer
 
         Dim dt_prüfdatum As DateTime
         Dim i_pos_alt As Integer
         Dim b_pruefungsfilter As Boolean
 
         Dim filter_pruefer As Integer
-        Dim filter_intervall_monate As Integer
+        Dim filter_kunde As Integer
 
         ' MoveFirst changes the current test, so the old position is saved and restored after the
         ' rows are built.
@@ -298,7 +298,7 @@ Partial Public Class Form_main
                     End Try
 
                     i_pruefer_id = PrüfungDataGridView.Rows(I).Cells(2).Value
-                    i_bemerkung = PrüfungDataGridView.Rows(I).Cells(3).Value
+                    i_pruefgeraet_id = PrüfungDataGridView.Rows(I).Cells(3).Value
                     dt_prüfdatum = PrüfungDataGridView.Rows(I).Cells(4).Value
                     s_pruefnorm = (PrüfungDataGridView.Rows(I).Cells(5).Value)
 
@@ -307,7 +307,7 @@ Partial Public Class Form_main
                         ' If a label does not parse, the values from the previous pass stay,
                         ' starting at 0.
                         filter_pruefer = Convert.ToInt32(CDec(IDLabel8.Text))
-                        filter_intervall_monate = Convert.ToInt32(CDec(IDLabel9.Text))
+                        filter_kunde = Convert.ToInt32(CDec(IDLabel9.Text))
                     Catch
                         ' Convert Error, DBNull ?
                     End Try
@@ -326,7 +326,7 @@ Partial Public Class Form_main
 
                     If PrüfungÜbersichtFilterBtn.CheckState = CheckState.Checked Then
                         ' Prüfung-Übersicht mit Filter
-                        If (i_pruefer_id = filter_pruefer And s_pruefnorm.Contains(ComboBox3.Text) And filter_intervall_monate = i_kunde_id And dt_prüfdatum > DateTimePicker.Value) = True Then
+                        If (i_pruefer_id = filter_pruefer And s_pruefnorm.Contains(ComboBox3.Text) And filter_kunde = i_kunde_id And dt_prüfdatum > DateTimePicker.Value) = True Then
                             b_pruefungsfilter = True
                         End If
                     Else

@@ -23,7 +23,7 @@ Public Class ImportDialog
 
     Private Sub Import(ByVal fullPath As String)
         Dim objBinaryFormatter As New BinaryFormatter() With {.Binder = New OpenDSBinder()}
-        Dim fileSteam As FileStream
+        Dim fs As FileStream
         Label_bittewarten.Visible = True
         Dim table = New DataTable
         table.Clear()
@@ -39,20 +39,20 @@ Public Class ImportDialog
         table.Columns.Add(New DataColumn("RISO"))
         Try
 
-            Dim Geraetename As String
-            Dim SK As String
+            Dim Scanner As String
             Dim Norm As String
+            Dim SK As String
             Dim RPE As String
+            Dim RISO As String
             Dim IABL As String
             Dim IERS As String
-            Dim RISO As String
 
 
             'Exists TestDS?
             If System.IO.File.Exists("openDS.tvt") = True Then
-                fileSteam = New FileStream("openDS.tvt", FileMode.Open, FileAccess.Read)
-                table = objBinaryFormatter.Deserialize(fileSteam)
-                fileSteam.Close()
+                fs = New FileStream("openDS.tvt", FileMode.Open, FileAccess.Read)
+                table = objBinaryFormatter.Deserialize(fs)
+                fs.Close()
             End If
 
             Dim app As Microsoft.Office.Interop.Excel.Application
@@ -79,22 +79,22 @@ Public Class ImportDialog
                 newRow = table.NewRow()
 
                 Dim DSNr = CType(worksheet.Cells(row, 1).Value, String)
-                Geraetename = CType(worksheet.Cells(row, 2).Value, String)
-                SK = CType(worksheet.Cells(row, 3).Value, String)
-                Norm = CType(worksheet.Cells(row, 4).Value, String)
+                Scanner = CType(worksheet.Cells(row, 2).Value, String)
+                Norm = CType(worksheet.Cells(row, 3).Value, String)
+                SK = CType(worksheet.Cells(row, 4).Value, String)
                 RPE = CType(worksheet.Cells(row, 5).Value, String)
-                IABL = CType(worksheet.Cells(row, 6).Value, String)
-                IERS = CType(worksheet.Cells(row, 7).Value, String)
-                RISO = CType(worksheet.Cells(row, 8).Value, String)
+                RISO = CType(worksheet.Cells(row, 6).Value, String)
+                IABL = CType(worksheet.Cells(row, 7).Value, String)
+                IERS = CType(worksheet.Cells(row, 8).Value, String)
 
-                table.Rows.Add(DSNr, Geraetename, Norm, SK, RPE, IERS, RISO, IABL)
+                table.Rows.Add(DSNr, Scanner, SK, Norm, RPE, IABL, IERS, RISO)
 
             Next
 
 
-            fileSteam = New FileStream("openDS.tvt", FileMode.Create)
-            objBinaryFormatter.Serialize(fileSteam, table)
-            fileSteam.Close()
+            fs = New FileStream("openDS.tvt", FileMode.Create)
+            objBinaryFormatter.Serialize(fs, table)
+            fs.Close()
 
             workbook.Close()
             app.Quit()
@@ -109,7 +109,7 @@ Public Class ImportDialog
             DatenholenDialog.ShowDialog()
 
         Catch ex As Exception
-            If fileSteam IsNot Nothing Then fileSteam.Close()
+            If fs IsNot Nothing Then fs.Close()
             Label_bittewarten.Visible = False
             MsgBox("Excel Import Error : " & ex.Message, MsgBoxStyle.OkOnly)
         End Try

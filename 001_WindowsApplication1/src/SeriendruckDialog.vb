@@ -39,21 +39,21 @@ Public Class SeriendruckDialog
             graphic.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
         End If
 
-        Dim akt_kd_id As Integer
+        Dim akt_kd_pos As Integer
         Dim kundenname As String
         Dim kundenstrasse As String
+        Dim kundenplz As String
         Dim kundenort As String
-        Dim kundenland As String
 
-        Dim prüfgeräte_id As Integer
+        Dim prüfgeräte_pos As Integer
         Dim PrüfgeräteSeriennummer As String
         Dim PrüfgeräteDatum As String
         Dim Prüfgerätname As String
 
         Dim sammelprotofirma As String
-        Dim firmenname As String
-        Dim firmenware As String
-        Dim firmenname2 As String
+        Dim db_version As String
+        Dim version As String
+        Dim unternehmer As String
 
         ' Setup flexible printing area
         Dim printWidth As Single = 0
@@ -100,37 +100,37 @@ Public Class SeriendruckDialog
         Dim ysec31 As Single = 82
         Dim ysec4 As Single = 160
         ' Vertical start of the first box. Every later box is stacked below it.
-        Dim leftEdge As Single = topMargin
-        Dim ykasten2 As Single = leftEdge + ysec1
+        Dim ykasten1 As Single = topMargin
+        Dim ykasten2 As Single = ykasten1 + ysec1
         Dim ykasten3 As Single = ykasten2 + ysec2
         Dim ykasten4 As Single = ykasten3 + ysec3
         Dim ykasten5 As Single = 921
         Dim ykasten6 As Single = ykasten5 + ysec4
 
-        ev.Graphics.DrawRectangle(pen, xmarginleft, leftEdge, sw, ysec1)
+        ev.Graphics.DrawRectangle(pen, xmarginleft, ykasten1, sw, ysec1)
         ' The title is chosen by substring of the selected text. If neither check matches, the
         ' first box stays empty.
         If Form_main.ComboBox3.Text.Contains("70") Then
-            ev.Graphics.DrawString(Me.Label_sammelprot.Text, objFont, Brushes.Black, xmarginleft + 5, leftEdge + ysg)
-            ev.Graphics.DrawString(Me.Label_DIN701.Text, objFont, Brushes.Black, xmarginleft + 5, leftEdge + ysg1)
+            ev.Graphics.DrawString(Me.Label_sammelprot.Text, objFont, Brushes.Black, xmarginleft + 5, ykasten1 + ysg)
+            ev.Graphics.DrawString(Me.Label_DIN701.Text, objFont, Brushes.Black, xmarginleft + 5, ykasten1 + ysg1)
         End If
         If Form_main.ComboBox3.Text.Contains("751") Then
-            ev.Graphics.DrawString(Me.Label_Sammelmed.Text, objFont, Brushes.Black, xmarginleft + 5, leftEdge + ysg)
-            ev.Graphics.DrawString(Me.Label_DIN751.Text, objFont, Brushes.Black, xmarginleft + 5, leftEdge + ysg1)
+            ev.Graphics.DrawString(Me.Label_Sammelmed.Text, objFont, Brushes.Black, xmarginleft + 5, ykasten1 + ysg)
+            ev.Graphics.DrawString(Me.Label_DIN751.Text, objFont, Brushes.Black, xmarginleft + 5, ykasten1 + ysg1)
         End If
 
         ev.Graphics.DrawRectangle(pen, xmarginleft, ykasten2, sw, ysec2)
         ev.Graphics.DrawString(Me.Label_kunde.Text, objFont2, Brushes.Black, xmarginleft + 5, ykasten2 + ysg)
         ' The index from Find is used as a grid row index, so the grid rows must be in the same
         ' order as the binding source.
-        akt_kd_id = Form_main.KundeBindingSource.Find("ID", Form_main.IDLabel9.Text)
-        kundenname = Form_main.DataGridView_kunde.Rows(akt_kd_id).Cells(2).Value.ToString
-        kundenstrasse = Form_main.DataGridView_kunde.Rows(akt_kd_id).Cells(3).Value.ToString
-        kundenort = Form_main.DataGridView_kunde.Rows(akt_kd_id).Cells(4).Value.ToString
-        kundenland = Form_main.DataGridView_kunde.Rows(akt_kd_id).Cells(5).Value.ToString
+        akt_kd_pos = Form_main.KundeBindingSource.Find("ID", Form_main.IDLabel9.Text)
+        kundenname = Form_main.DataGridView_kunde.Rows(akt_kd_pos).Cells(2).Value.ToString
+        kundenstrasse = Form_main.DataGridView_kunde.Rows(akt_kd_pos).Cells(3).Value.ToString
+        kundenplz = Form_main.DataGridView_kunde.Rows(akt_kd_pos).Cells(4).Value.ToString
+        kundenort = Form_main.DataGridView_kunde.Rows(akt_kd_pos).Cells(5).Value.ToString
         ev.Graphics.DrawString(kundenname, objFont2, Brushes.Black, xmarginleft + 5, ykasten2 + ysg2)
         ev.Graphics.DrawString(kundenstrasse, objFont2, Brushes.Black, xmarginleft + 5, ykasten2 + ysg3)
-        ev.Graphics.DrawString(kundenort + " " + kundenland, objFont2, Brushes.Black, xmarginleft + 5, ykasten2 + ysg4)
+        ev.Graphics.DrawString(kundenplz + " " + kundenort, objFont2, Brushes.Black, xmarginleft + 5, ykasten2 + ysg4)
 
         ev.Graphics.DrawString(Me.Label_Auftragnehmer.Text & " (" & Me.Label_Prüfnummer.Text & Form_main.PrüfnummerTextBox.Text & ")", objFont2, Brushes.Black, xclm4 - 50, ykasten2 + ysg)
         ev.Graphics.DrawString(Form_main.TextBox_firma_name.Text, objFont2, Brushes.Black, xclm4 - 50, ykasten2 + ysg1)
@@ -145,13 +145,13 @@ Public Class SeriendruckDialog
         'ab hier fängt der 2. entry Kasten an
         'prüfgerätedaten anzeigen
         If Form_main.Prüfgerät_IDTextBox.Text <> "" Then
-            prüfgeräte_id = Form_main.PrüfgerätBindingSource.Find("ID", Form_main.Prüfgerät_IDTextBox.Text)
+            prüfgeräte_pos = Form_main.PrüfgerätBindingSource.Find("ID", Form_main.Prüfgerät_IDTextBox.Text)
             ' Find gives -1 when no tester has this ID, and the tester fields are then printed
             ' blank.
-            If prüfgeräte_id > -1 Then
-                PrüfgeräteSeriennummer = Form_main.DataGridView_prüfgerät.Rows(prüfgeräte_id).Cells(5).Value.ToString
-                PrüfgeräteDatum = Form_main.DataGridView_prüfgerät.Rows(prüfgeräte_id).Cells(4).Value.ToString
-                Prüfgerätname = Form_main.DataGridView_prüfgerät.Rows(prüfgeräte_id).Cells(2).Value.ToString
+            If prüfgeräte_pos > -1 Then
+                PrüfgeräteSeriennummer = Form_main.DataGridView_prüfgerät.Rows(prüfgeräte_pos).Cells(5).Value.ToString
+                PrüfgeräteDatum = Form_main.DataGridView_prüfgerät.Rows(prüfgeräte_pos).Cells(4).Value.ToString
+                Prüfgerätname = Form_main.DataGridView_prüfgerät.Rows(prüfgeräte_pos).Cells(2).Value.ToString
             Else
                 PrüfgeräteSeriennummer = ""
                 PrüfgeräteDatum = ""
@@ -178,14 +178,14 @@ Public Class SeriendruckDialog
         ev.Graphics.DrawString(Me.Label_Unternehmer.Text, objFont2, Brushes.Black, xclm2 + 5, ykasten5 + ysg)
         ev.Graphics.DrawString(Me.Label_ort.Text, objFont2, Brushes.Black, xclm2 + 5, ykasten5 + ysg5)
 
-        ' The contractor name is taken from the first row, so that grid must hold at least one
+        ' The database version is taken from the first row, so that grid must hold at least one
         ' row.
-        firmenname = Form_main.DataGridView_firma_id.Rows(0).Cells(1).Value.ToString
-        firmenware = "Version " & My.Application.Info.Version.ToString
-        firmenname2 = My.Application.Info.CompanyName
+        db_version = Form_main.DataGridView_firma_id.Rows(0).Cells(1).Value.ToString
+        version = "Version " & My.Application.Info.Version.ToString
+        unternehmer = My.Application.Info.CompanyName
         sammelprotofirma = Form_main.Branding_title
 
-        ev.Graphics.DrawString(Me.Label_prf1.Text & sammelprotofirma & " - " & firmenware & Me.Label_prf2.Text & firmenname & Me.Label_prf3.Text & firmenname2, objFont3, Brushes.Black, xmarginleft + 5, ykasten6 + ysg)
+        ev.Graphics.DrawString(Me.Label_prf1.Text & sammelprotofirma & " - " & version & Me.Label_prf2.Text & db_version & Me.Label_prf3.Text & unternehmer, objFont3, Brushes.Black, xmarginleft + 5, ykasten6 + ysg)
 
         pagecounter += 1
         pageready = False

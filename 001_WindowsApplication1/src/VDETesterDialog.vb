@@ -11,20 +11,20 @@ Public Class VDETesterDialog
         DSlöschenBtn.Visible = False
         TextBox1.Clear()
         TextBox1.AppendText(Label_suche.Text & Form_main.Branding_product & " ..." & vbNewLine)
-        Dim vesiontest As String
+        Dim version As String
         GetSerialPort()
         If Form_main.port <> Nothing Then
-            vesiontest = getversion(Form_main.port)
+            version = getversion(Form_main.port)
 
-            If vesiontest <> Nothing Then
+            If version <> Nothing Then
 
                 ' The version reply must hold at least 27 characters: type at offset 2 (5 chars),
                 ' serial number at 8 (10), software at 19 (8).
-                Form_main.ToolStripStatusLabel6.Text = vesiontest.Substring(2, 5)
+                Form_main.ToolStripStatusLabel6.Text = version.Substring(2, 5)
                 TextBox1.AppendText(Label_port.Text & Form_main.port & vbNewLine)
-                TextBox1.AppendText(Label_typ.Text & (vesiontest.Substring(2, 5)) & vbNewLine)
-                TextBox1.AppendText(Label_sw.Text & vesiontest.Substring(19, 8) & vbNewLine)
-                TextBox1.AppendText(Label_sn.Text & vesiontest.Substring(8, 10) & vbNewLine)
+                TextBox1.AppendText(Label_typ.Text & (version.Substring(2, 5)) & vbNewLine)
+                TextBox1.AppendText(Label_sw.Text & version.Substring(19, 8) & vbNewLine)
+                TextBox1.AppendText(Label_sn.Text & version.Substring(8, 10) & vbNewLine)
                 TextBox1.AppendText(Label_kaldat.Text & getCalDatum(Form_main.port) & vbNewLine)
                 TextBox1.AppendText(Label_gesp.Text & getAnzDatensatz(Form_main.port) & vbNewLine)
                 DSlöschenBtn.Visible = True
