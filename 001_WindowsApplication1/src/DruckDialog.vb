@@ -34,24 +34,6 @@ Public Class DruckDialog
         Dim prf_intervall, kunde_id, firma_name, firma_strasse, firma_ort As String
         Dim prf_firma_ort As String
 
-        Dim format As New Drawing.StringFormat()
-        format.Alignment = StringAlignment.Near
-        format.LineAlignment = Drawing.StringAlignment.Center
-
-        Dim hardMarginX, hardMarginY, printableWidth, printableHeight As Single
-
-        hardMarginX = ev.PageSettings.HardMarginX
-        hardMarginY = ev.PageSettings.HardMarginY
-
-
-        ' The user-printable area span from 
-        ' (PageSettings.HardMarginX, PageSettings.HardMarginX) to 
-        ' (PageSettings.PrintableArea.Width - PageSettings.HardMarginX, 
-        ' PageSettings.PrintableArea.Height - PageSettings.HardMarginY): 
-        printableWidth = ev.PageSettings.PrintableArea.Width
-        printableHeight = ev.PageSettings.PrintableArea.Height
-
-
         Dim X, Y, width As Single
 
         ' Our tabs and label locations.
@@ -366,17 +348,16 @@ Public Class DruckDialog
         g.DrawString(Label_Unternehmer.Text, font1, Brushes.Black, xUnternehmerTab + 5, y_prüfungen_hoehe + text_default_oben)
         g.DrawString(Label_ort.Text, font1, Brushes.Black, xUnternehmerTab + 5, y_prüfungen_hoehe + text_default_5)
 
-        Dim db_version, version, unternehmer, Branding_title As String
+        Dim db_version, version, unternehmer As String
         ' This takes row 0 of the firm grid, so that grid needs at least one row. With none, the
         ' Rows indexer throws.
         db_version = Form_main.DataGridView_firma_id.Rows(0).Cells(1).Value.ToString
 
         version = (String.Format("Version {0}", My.Application.Info.Version.ToString))
         unternehmer = My.Application.Info.CompanyName
-        Branding_title = Form_main.Branding_title
         ' The footer is 6 pt type, 10 below the feedback box. It joins the labels, branding title,
         ' assembly version, firm ID and company name.
-        g.DrawString(Label_prf1.Text & Branding_title & " - " & version & Label_prf2.Text & db_version & Label_prf3.Text & unternehmer, font2, Brushes.Black, xTextTab + 5, y_feedback_hoehe + text_default_oben)
+        g.DrawString(Label_prf1.Text & Form_main.Branding_title & " - " & version & Label_prf2.Text & db_version & Label_prf3.Text & unternehmer, font2, Brushes.Black, xTextTab + 5, y_feedback_hoehe + text_default_oben)
 
         ' The report always fits on one page, so no further pages are requested.
         ev.HasMorePages = False

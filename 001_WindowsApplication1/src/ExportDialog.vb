@@ -53,24 +53,18 @@ Public Class ExportDialog
         Dim dSet = GetData()
         If dSet Is Nothing Then Return
         Dim i, j As Integer
-        Dim rowsTotal As Integer
-        Dim colsTotal As Integer
-
-        rowsTotal = dSet.Tables(0).Rows.Count
-        colsTotal = dSet.Tables(0).Columns.Count
 
         ProgressBar_Export.Visible = True
         Dim excelApp As Excel.Application = Nothing
         Dim xlWorkBook As Excel.Workbook = Nothing
 
         Try
-            Dim excelAppCreated = CreateObject("Excel.Application", "")
-            If excelAppCreated Is Nothing Then
+            excelApp = CreateObject("Excel.Application", "")
+            If excelApp Is Nothing Then
                 MsgBox("Excel nicht installiert.", MsgBoxStyle.Critical)
                 Return
             End If
             'Ok, good to go...
-            excelApp = CType(excelAppCreated, Excel.Application)
 
             With excelApp
                 ' With only one sheet in the new workbook, Worksheets(1) below is the single sheet
@@ -80,13 +74,13 @@ Public Class ExportDialog
             xlWorkBook = excelApp.Workbooks.Add(Type.Missing)
 
             Dim xlWorkSheet As Excel.Worksheet
-            xlWorkSheet = CType(xlWorkBook.Worksheets(1), Excel.Worksheet)
+            xlWorkSheet = xlWorkBook.Worksheets(1)
 
             'Write first line
             With xlWorkSheet
                 Dim cell As Excel.Range
                 For j = 0 To dSet.Tables(0).Columns.Count - 1
-                    cell = CType(.Cells(1, j + 1), Excel.Range)
+                    cell = .Cells(1, j + 1)
                     cell.Value = dSet.Tables(0).Columns(j).ColumnName
                     ' This sets the whole first row to bold, so the header formatting does not
                     ' depend on how many columns there are.
@@ -95,7 +89,6 @@ Public Class ExportDialog
             End With
 
             'Write rest of lines
-            Dim rowIdx As Integer = 1
             With xlWorkSheet
                 Dim cell As Excel.Range
                 For j = 0 To dSet.Tables(0).Columns.Count - 1
@@ -103,7 +96,7 @@ Public Class ExportDialog
                         ' Excel cells are 1-based and row 1 holds the header, so data row i goes
                         ' to sheet row i + 2 and column j to sheet column j + 1. For example,
                         ' table row 0, column 0 goes to cell A2.
-                        cell = CType(.Cells(i + 2, j + 1), Excel.Range)
+                        cell = .Cells(i + 2, j + 1)
                         cell.Value = dSet.Tables(0).Rows(i).ItemArray(j)
                     Next
                 Next
@@ -134,12 +127,7 @@ Public Class ExportDialog
         Dim dSet = GetData()
         If dSet Is Nothing Then Return
         Dim i, j As Integer
-        Dim rowsTotal As Integer
-        Dim colsTotal As Integer
         Dim sw As StreamWriter = Nothing
-
-        rowsTotal = dSet.Tables(0).Rows.Count
-        colsTotal = dSet.Tables(0).Columns.Count
 
         ProgressBar_Export.Visible = True
 
@@ -189,7 +177,6 @@ Public Class ExportDialog
             Form_main.Prüfung_ÜbersichtDataGridView.Rows.Clear()
             Form_main.SeriendruckAnzahl = 0
             Form_main.SeriendruckAnzahlLabel.Text = Form_main.SeriendruckAnzahl.ToString
-            Dim counter As Integer = 1
 
             ' Moves the current position of the binding source to the first test record before the
             ' loop reads every record.

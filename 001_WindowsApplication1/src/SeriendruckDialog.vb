@@ -50,26 +50,13 @@ Public Class SeriendruckDialog
         Dim PrüfgeräteDatum As String
         Dim Prüfgerätname As String
 
-        Dim sammelprotofirma As String
         Dim db_version As String
         Dim version As String
         Dim unternehmer As String
 
         ' Setup flexible printing area
-        Dim printWidth As Single = 0
-        Dim printHeight As Single = 0
-        Dim hardMarginX As Single = 0
-        Dim hardMarginY As Single = 0
         Dim leftMargin As Single = 0
         Dim topMargin As Single = 0
-        Dim sf As New StringFormat
-        sf.Alignment = StringAlignment.Near
-        sf.LineAlignment = StringAlignment.Center
-
-        hardMarginX = ev.PageSettings.HardMarginX()
-        hardMarginY = ev.PageSettings.HardMarginY()
-        printWidth = ev.PageSettings.PrintableArea.Width
-        printHeight = ev.PageSettings.PrintableArea.Height
 
         leftMargin = ev.PageBounds.X + ev.MarginBounds.X
         topMargin = ev.PageBounds.Y + ev.MarginBounds.Y
@@ -183,9 +170,8 @@ Public Class SeriendruckDialog
         db_version = Form_main.DataGridView_firma_id.Rows(0).Cells(1).Value.ToString
         version = "Version " & My.Application.Info.Version.ToString
         unternehmer = My.Application.Info.CompanyName
-        sammelprotofirma = Form_main.Branding_title
 
-        ev.Graphics.DrawString(Me.Label_prf1.Text & sammelprotofirma & " - " & version & Me.Label_prf2.Text & db_version & Me.Label_prf3.Text & unternehmer, objFont3, Brushes.Black, xmarginleft + 5, ykasten6 + ysg)
+        ev.Graphics.DrawString(Me.Label_prf1.Text & Form_main.Branding_title & " - " & version & Me.Label_prf2.Text & db_version & Me.Label_prf3.Text & unternehmer, objFont3, Brushes.Black, xmarginleft + 5, ykasten6 + ysg)
 
         pagecounter += 1
         pageready = False

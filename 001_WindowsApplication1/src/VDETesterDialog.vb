@@ -5,7 +5,6 @@ Public Class VDETesterDialog
     End Sub
 
     Private Sub ToolStripButton_suchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_suchen.Click
-        Dim lcarrappendable As Boolean = False
         ToolStripButton_suchen.Enabled = False
         ' Stays hidden unless this search finds a device.
         DSlöschenBtn.Visible = False
