@@ -2,7 +2,7 @@ Public Class Dialog_Fortschritt
     Private dscount As Integer = 0
     Private comport As String = Nothing
 
-    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
+    Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -11,28 +11,28 @@ Public Class Dialog_Fortschritt
         ProgressBar.Value = 0
         Button_Exit.Visible = False
         RichTextBox.Clear()
-        RichTextBox.AppendText("Export Format: " & Form1.exporttyp & Chr(13) & Chr(10))
-        RichTextBox.AppendText("Datei: " & Form1.filename & Chr(13) & Chr(10))
+        RichTextBox.AppendText("Export Format: " & Form1.exporttyp & vbCrLf)
+        RichTextBox.AppendText("Datei: " & Form1.filename & vbCrLf)
         ProgressBar.Value = 5
         comport = GetSerialPort()
         ' Comparing a String to Nothing is also true for an empty string, so an empty port name
         ' counts as no tester.
         If comport = Nothing Then
-            RichTextBox.AppendText("Kein VDE-Tester gefunden!" & Chr(13) & Chr(10))
+            RichTextBox.AppendText("Kein VDE-Tester gefunden!" & vbCrLf)
             ProgressBar.Style = ProgressBarStyle.Continuous
             ProgressBar.Value = 100
             Button_Exit.Visible = True
         Else
-            RichTextBox.AppendText("VDE Tester gefunden an: " & comport & Chr(13) & Chr(10))
+            RichTextBox.AppendText("VDE Tester gefunden an: " & comport & vbCrLf)
             ProgressBar.Value = 10
             Dim version As String = getversion(comport)
             If Not version = Nothing Then
                 ' The type shown is characters 2 to 6 of the version reply, so the reply must be
                 ' at least 7 characters long.
-                RichTextBox.AppendText("Typ: " & version.Substring(2, 5) & Chr(13) & Chr(10))
+                RichTextBox.AppendText("Typ: " & version.Substring(2, 5) & vbCrLf)
             Else
                 version = Nothing
-                RichTextBox.AppendText("Kommunikationsfehler !" & Chr(13) & Chr(10))
+                RichTextBox.AppendText("Kommunikationsfehler !" & vbCrLf)
                 ProgressBar.Style = ProgressBarStyle.Continuous
                 ProgressBar.Value = 100
                 Button_Exit.Visible = True
@@ -43,16 +43,16 @@ Public Class Dialog_Fortschritt
             ProgressBar.Value = 15
             ' A count of zero ends here, so GetData is only reached with at least one record.
             dscount = getAnzDatensatz(comport)
-            RichTextBox.AppendText(dscount.ToString & " Datensätze gefunden." & Chr(13) & Chr(10))
+            RichTextBox.AppendText(dscount.ToString & " Datensätze gefunden." & vbCrLf)
             If dscount = 0 Then
-                RichTextBox.AppendText("- Ende -" & Chr(13) & Chr(10))
+                RichTextBox.AppendText("- Ende -" & vbCrLf)
                 ProgressBar.Style = ProgressBarStyle.Continuous
                 ProgressBar.Value = 100
                 Button_Exit.Visible = True
                 Return
             End If
             ProgressBar.Value = 20
-            RichTextBox.AppendText("Bitte warten während Daten aus dem Gerät gelesen werden ..." & Chr(13) & Chr(10))
+            RichTextBox.AppendText("Bitte warten während Daten aus dem Gerät gelesen werden ..." & vbCrLf)
 
             ' Any export type containing "Excel" goes to a workbook. Every other type goes to
             ' delimited text.
@@ -62,7 +62,7 @@ Public Class Dialog_Fortschritt
                 Export_2_ASCII(Form1.filename)
             End If
 
-            RichTextBox.AppendText("- Fertig - " & Chr(13) & Chr(10))
+            RichTextBox.AppendText("- Fertig - " & vbCrLf)
             ProgressBar.Value = 100
             Button_Exit.Visible = True
         End If
@@ -72,7 +72,7 @@ Public Class Dialog_Fortschritt
     Private Function GetData() As DataSet
         Dim ret As New DataSet
 
-        Dim fehler_anz As Boolean = True
+        Dim ok As Boolean = True
         Try
             ' Add a new table to the DataSet.
             Dim table As DataTable
@@ -97,7 +97,7 @@ Public Class Dialog_Fortschritt
             Dim progressstep As Decimal = (75 / dscount)
             Dim progress As Decimal = ProgressBar.Value
 
-            Dim value As Decimal
+            Dim teiler As Decimal
             Dim _value As String
 
             Dim row As DataRow
@@ -105,25 +105,25 @@ Public Class Dialog_Fortschritt
             ' added to the table.
             While Not dscount = 0
                 row = table.NewRow()
-                fehler_anz = True
+                ok = True
                 progress = progress + progressstep
                 ProgressBar.Value = Convert.ToInt32(progress)
                 dscount -= 1
-                Dim dataset As Byte() = getnextDatensatz(comport)
+                Dim buffer As Byte() = getnextDatensatz(comport)
                 ' ASCII Code in HEX übersetzen.
-                _value = Chr(dataset(41)) & Chr(dataset(42)) & Chr(dataset(43))
+                _value = Chr(buffer(41)) & Chr(buffer(42)) & Chr(buffer(43))
                 row("Datensatznummer") = Convert.ToInt32(_value, 16).ToString
                 _value = ""
                 ' Bytes 2 to 17 are kept as text, giving 16 characters.
                 For i As Integer = 2 To 17
-                    _value = _value & Chr(dataset(i))
+                    _value = _value & Chr(buffer(i))
                 Next
                 row("Scannernummer") = _value
                 _value = ""
 
-                ' Any unrecognised code sets fehler_anz to False, so this record is neither added
+                ' Any unrecognised code sets ok to False, so this record is neither added
                 ' nor deleted.
-                Select Case dataset(18)
+                Select Case buffer(18)
                     Case Asc("0")
                         _value = "DIN VDE 0701-0702"
                     Case Asc("1")
@@ -140,11 +140,11 @@ Public Class Dialog_Fortschritt
                         _value = "DIN EN 62353 Typ CF"
                     Case Else
                         _value = "DIN VDE unknown"
-                        fehler_anz = False
+                        ok = False
                 End Select
                 row("Pruefnorm") = _value
 
-                Select Case dataset(19)
+                Select Case buffer(19)
                     Case Asc("0")
                         _value = "SK I"
                     Case Asc("1")
@@ -153,68 +153,68 @@ Public Class Dialog_Fortschritt
                         _value = "SK III"
                     Case Else
                         _value = "SK unknown"
-                        fehler_anz = False
+                        ok = False
                 End Select
                 row("Schutzklasse") = _value
 
-                _value = Chr(dataset(21)) & Chr(dataset(22)) & Chr(dataset(23)) & Chr(dataset(24))
+                _value = Chr(buffer(21)) & Chr(buffer(22)) & Chr(buffer(23)) & Chr(buffer(24))
                 ' Four hex digits in thousandths. For example, "04D2" = 1234 gives 1.234 Ohm.
                 row("MW R-PE [Ohm]") = (Convert.ToInt32(_value, 16) / 1000).ToString
 
                 ' Range code for the insulation value. Unknown codes divide by 1 and also stop
                 ' storing and deleting.
-                Select Case dataset(25)
+                Select Case buffer(25)
                     Case Asc("6")
-                        value = 1000D
+                        teiler = 1000D
                     Case Asc("7")
-                        value = 100D
+                        teiler = 100D
                     Case Asc("8")
-                        value = 10D
+                        teiler = 10D
                     Case Else
-                        fehler_anz = False
-                        value = 1D
+                        ok = False
+                        teiler = 1D
                 End Select
 
-                _value = Chr(dataset(26)) & Chr(dataset(27)) & Chr(dataset(28)) & Chr(dataset(29))
+                _value = Chr(buffer(26)) & Chr(buffer(27)) & Chr(buffer(28)) & Chr(buffer(29))
                 ' For example, "1388" = 5000 with range "7" gives 50 MOhm.
-                row("MW R-ISO [MOhm]") = (Convert.ToInt32(_value, 16) / value).ToString
+                row("MW R-ISO [MOhm]") = (Convert.ToInt32(_value, 16) / teiler).ToString
 
-                Select Case dataset(35)
+                Select Case buffer(35)
                         ' x10^0
                     Case Asc("0")
-                        value = 1D
+                        teiler = 1D
                         ' x10^3
                     Case Asc("9")
-                        value = 1000D
+                        teiler = 1000D
                         ' x10^2
                     Case Asc("A")
-                        value = 100D
+                        teiler = 100D
                     Case Else
-                        fehler_anz = False
-                        value = 1D
+                        ok = False
+                        teiler = 1D
                 End Select
 
-                _value = Chr(dataset(36)) & Chr(dataset(37)) & Chr(dataset(38)) & Chr(dataset(39))
-                row("MW I-ABL [mA]") = (Convert.ToInt32(_value, 16) / value).ToString
+                _value = Chr(buffer(36)) & Chr(buffer(37)) & Chr(buffer(38)) & Chr(buffer(39))
+                row("MW I-ABL [mA]") = (Convert.ToInt32(_value, 16) / teiler).ToString
 
-                Select Case dataset(30)
-                    ' "B" leaves value as set by the I-ABL range, so that divisor is reused here.
+                Select Case buffer(30)
+                    ' "B" leaves teiler as set by the I-ABL range, so that divisor is reused here.
                     Case Asc("B")
                     Case Asc("9")
-                        value = 1000D
+                        teiler = 1000D
                     Case Asc("C")
-                        value = 100D
+                        teiler = 100D
                     Case Asc("0")
-                        value = 1D
+                        teiler = 1D
                     Case Else
-                        fehler_anz = False
-                        value = 1D
+                        ok = False
+                        teiler = 1D
                 End Select
 
-                _value = Chr(dataset(31)) & Chr(dataset(32)) & Chr(dataset(33)) & Chr(dataset(34))
-                row("MW I-ERS [mA]") = (Convert.ToInt32(_value, 16) / value).ToString
+                _value = Chr(buffer(31)) & Chr(buffer(32)) & Chr(buffer(33)) & Chr(buffer(34))
+                row("MW I-ERS [mA]") = (Convert.ToInt32(_value, 16) / teiler).ToString
 
-                If fehler_anz = True Then
+                If ok = True Then
                     table.Rows.Add(row)
                     ' The record is removed from the device as soon as it is in the table, before
                     ' any file is written.
@@ -231,8 +231,6 @@ Public Class Dialog_Fortschritt
     Private Sub Export_2_ASCII(ByVal fullPath As String)
         Dim ds As DataSet = GetData()
         Dim file As System.IO.StreamWriter = Nothing
-        Dim rowsCount As Integer = ds.Tables(0).Rows.Count
-        Dim colCount As Integer = ds.Tables(0).Columns.Count
 
         Try
             ' False overwrites an existing file instead of appending.
@@ -247,7 +245,6 @@ Public Class Dialog_Fortschritt
             file.WriteLine()
 
             ' Write row Data
-            Dim rowCount As Integer = 1
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 For j As Integer = 0 To ds.Tables(0).Columns.Count - 1
                     file.Write(ds.Tables(0).Rows(i).ItemArray(j) + Form1.TextBox_seperator.Text)
@@ -266,26 +263,22 @@ Public Class Dialog_Fortschritt
 
     Private Sub Export_2_Excel(ByVal fullPath As String)
         Dim ds As DataSet = GetData()
-        Dim rowsCount As Integer = ds.Tables(0).Rows.Count
-        Dim colCount As Integer = ds.Tables(0).Columns.Count
 
         Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
         Dim oBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
 
         ' Start Excel and get Application object
         Try
-            Dim oObject As Object
             Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
 
             'Start a new workbook in Excel.
-            oObject = CreateObject("Excel.Application")
+            oExcel = CreateObject("Excel.Application")
 
             'Check if Excel object was created
-            If oObject Is Nothing Then
+            If oExcel Is Nothing Then
                 MsgBox("Excel nicht installiert.", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            oExcel = CType(oObject, Microsoft.Office.Interop.Excel.Application)
 
             'Define range objects for later use
             Dim range1 As Microsoft.Office.Interop.Excel.Range
@@ -305,8 +298,6 @@ Public Class Dialog_Fortschritt
                     range1.Value = ds.Tables(0).Columns(i).ColumnName
                     range1.EntireRow.Font.Bold = True
                 Next
-
-                Dim rowCount As Integer = 1
 
                 For i As Integer = 0 To ds.Tables(0).Columns.Count - 1
                     For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
