@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Datenbank tvtdb über den SQL-Server-Stand-in: Start (J1), Speichern (J2) und die Fehlerwege von checkDB.</summary>
+''' <summary>Datenbank tvtdb über den SQL-Server-Stand-in: Start, Speichern und die Fehlerwege von checkDB.</summary>
 Public Class DatenbankTests
 
     ''' <summary>Je Tabelle eine Zeile: Firma, Kunde, Prüfer, Prüfgerät, Prüfling des Kunden und eine Prüfung.</summary>
@@ -15,7 +15,7 @@ Public Class DatenbankTests
     End Sub
 
     <Fact>
-    Public Sub J1_Start_füllt_alle_Tabellen()
+    Public Sub Start_füllt_alle_Tabellen()
         Using db As New Datenbank()
             Beispieldaten(db)
             Ui.Ausführen(Sub()
@@ -39,7 +39,7 @@ Public Class DatenbankTests
         End Using
     End Sub
     <Fact>
-    Public Sub J2_Speichern_über_Symbolleiste_Menü_und_Seitenwechsel()
+    Public Sub Speichern_über_Symbolleiste_Menü_und_Seitenwechsel()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
@@ -68,7 +68,7 @@ Public Class DatenbankTests
     <InlineData("kein Server", "(1).")>
     <InlineData("UPDATE ID SET Version = 0.7", "(Dezimaltrennzeichen")>
     <InlineData("DROP TABLE Kunde", "(3).")>
-    Public Sub J1_Datenbankfehler_melden_und_schließen(ByVal fehler As String, ByVal meldung As String)
+    Public Sub Datenbankfehler_melden_und_schließen(ByVal fehler As String, ByVal meldung As String)
         Using db As New Datenbank()
             If fehler = "kein Server" Then
                 WindowsApplication1.My.MySettings.Default.tvtdbConnectionString1 = "Data Source=127.0.0.1,1;Initial Catalog=tvtdb;User ID=tvt;Password=tvt;Connect Timeout=2"
@@ -86,7 +86,7 @@ Public Class DatenbankTests
         End Using
     End Sub
     <Fact>
-    Public Sub J2_Wert_im_aktiven_Feld_wird_mit_gespeichert()
+    Public Sub Wert_im_aktiven_Feld_wird_mit_gespeichert()
         Using db As New Datenbank()
             Beispieldaten(db)
             Ui.Ausführen(Sub()

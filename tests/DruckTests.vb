@@ -1,7 +1,7 @@
 Imports System.IO
 Imports WindowsApplication1
 
-''' <summary>Prüfprotokoll (J10), Seriendruck (J11) und Druckeinstellung (J12) über den PDF-Drucker (cups-pdf).</summary>
+''' <summary>Prüfprotokoll, Seriendruck und Druckeinstellung über den PDF-Drucker (cups-pdf).</summary>
 Public Class DruckTests
 
     ''' <summary>Firma mit rotem Logo, Kunde, Prüfer, Prüfgerät, ein Prüfling und anzahl Prüfungen (IDs ab 10, nur die erste bestanden).</summary>
@@ -81,7 +81,7 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub J10_Prüfprotokoll_Vorschau_Zoom_Drucken_und_Direktdruck()
+    Public Sub Prüfprotokoll_Vorschau_Zoom_Drucken_und_Direktdruck()
         Using db As New Datenbank()
             Anlegen(db, 1)
             Dim vorher = PdfDateien()
@@ -143,7 +143,7 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub J10_J11_Meldungen_ohne_Prüfung()
+    Public Sub Druck_und_Seriendruck_melden_ohne_Prüfung()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = Hauptfenster()
@@ -161,7 +161,7 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub J11_Seriendruck_Vorschau_sieben_je_Seite_Drucken()
+    Public Sub Seriendruck_Vorschau_sieben_je_Seite_Drucken()
         Using db As New Datenbank()
             Anlegen(db, 8)
             Dim wahl As New List(Of Decimal)
@@ -238,7 +238,7 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub J12_Druckeinstellung_gilt_für_den_Direktdruck()
+    Public Sub Druckeinstellung_gilt_für_den_Direktdruck()
         Using db As New Datenbank()
             Anlegen(db, 1)
             Dim vorher = PdfDateien()

@@ -4,7 +4,7 @@ Imports ClosedXML.Excel
 Imports WindowsApplication1
 Imports Excel = Microsoft.Office.Interop.Excel
 
-''' <summary>Export aller Prüfungen nach Excel und Text (J15), Import einer Excel-Datei von Programm 2 in die offenen Datensätze (J16).</summary>
+''' <summary>Export aller Prüfungen nach Excel und Text, Import einer Excel-Datei von Programm 2 in die offenen Datensätze.</summary>
 Public Class ExcelTests
 
     ''' <summary>Beantwortet den Dateidialog mit dem Pfad und OK, ein anderes Fenster mit sonst, Meldungen mit OK.</summary>
@@ -22,7 +22,7 @@ Public Class ExcelTests
     End Function
 
     <Fact>
-    Public Sub J15_Export_aller_Prüfungen_nach_Excel_und_Text()
+    Public Sub Export_aller_Prüfungen_nach_Excel_und_Text()
         Dim xlsx As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
         Dim txt As String = Path.ChangeExtension(xlsx, ".txt")
         Using db As New Datenbank()
@@ -84,7 +84,7 @@ Public Class ExcelTests
     ''' bricht die Ausfuhr mit der Fehlermeldung ab, es wird nichts geschrieben und kein Erfolg gemeldet.
     ''' </summary>
     <Fact>
-    Public Sub J15_Export_ohne_Prüfling_ohne_fremden_Kunden_und_bei_Fehler_ohne_Datei()
+    Public Sub Export_ohne_Prüfling_ohne_fremden_Kunden_und_bei_Fehler_ohne_Datei()
         Dim txt As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
         Dim ausfuhr = Function() As String()
                           Dim texte As String() = Nothing
@@ -133,7 +133,7 @@ Public Class ExcelTests
     End Sub
 
     <Fact>
-    Public Sub J16_Import_von_Programm_2_in_offene_Datensätze_und_falsches_Format()
+    Public Sub Import_von_Programm_2_in_offene_Datensätze_und_falsches_Format()
         Dim falsch As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
         Dim richtig As String = Path.ChangeExtension(falsch, ".2.xlsx")
         Mappe(falsch, {"Prüfling ID", "Scannernummer"}, {"5", "SCAN-5"})

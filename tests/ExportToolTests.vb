@@ -4,11 +4,11 @@ Imports System.Threading
 Imports ClosedXML.Excel
 Imports VDE_Tester_Export
 
-''' <summary>Programm 2, VDE Tester Export Tool (K1–K5).</summary>
+''' <summary>Programm 2, VDE Tester Export Tool.</summary>
 Public Class ExportToolTests
 
     <Fact>
-    Public Sub K1_Start_zeigt_Titel_mit_Version_und_Icon()
+    Public Sub Start_zeigt_Titel_mit_Version_und_Icon()
         Ui.Ausführen(Sub()
                          Dim f As Form1 = VDE_Tester_Export.My.MyProject.Forms.Form1
                          f.Show()
@@ -56,7 +56,7 @@ Public Class ExportToolTests
     End Function
 
     <Fact>
-    Public Sub K2_Excel_Export_schreibt_Datensätze_mit_fetter_Kopfzeile_und_löscht_sie_im_Tester()
+    Public Sub Excel_Export_schreibt_Datensätze_mit_fetter_Kopfzeile_und_löscht_sie_im_Tester()
         TesterTests.Tester("INV-00000000010100:007B7157C900FA900B4:001", "INV-00000000010211:0000805DC9002D9001E:002", "INV-00000000010330:005563039C000CA0015:003")
         Dim datei As String = NeueDatei(".xlsx")
         Try
@@ -88,7 +88,7 @@ Public Class ExportToolTests
     End Sub
 
     <Fact>
-    Public Sub K3_Text_Export_trennt_mit_dem_Trennzeichen_aus_dem_Textfeld()
+    Public Sub Text_Export_trennt_mit_dem_Trennzeichen_aus_dem_Textfeld()
         TesterTests.Tester("INV-00000000010100:007B7157C900FA900B4:001", "INV-00000000010211:0000805DC9002D9001E:002")
         Dim datei As String = NeueDatei(".txt")
         Try
@@ -112,7 +112,7 @@ Public Class ExportToolTests
     End Sub
 
     <Fact>
-    Public Sub K4_Meldungen_ohne_Tester_bei_Kommunikationsfehler_und_ohne_Datensätze()
+    Public Sub Meldungen_ohne_Tester_bei_Kommunikationsfehler_und_ohne_Datensätze()
         Dim datei As String = NeueDatei(".txt")
         Try
             Ui.Ausführen(Sub()

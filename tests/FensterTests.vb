@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Startbild, Über, Optionen und Sprache (J1, J17, J18, J19).</summary>
+''' <summary>Startbild, Über, Optionen und Sprache.</summary>
 Public Class FensterTests
 
     ''' <summary>Klickt im offenen Dialog nach der Vorbereitung den OK-Knopf.</summary>
@@ -12,7 +12,7 @@ Public Class FensterTests
     End Function
 
     <Fact>
-    Public Sub J19_Über_und_Startbild_zeigen_die_Marke()
+    Public Sub Über_und_Startbild_zeigen_die_Marke()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
@@ -34,7 +34,7 @@ Public Class FensterTests
     End Sub
 
     <Fact>
-    Public Sub J17_Optionen_speichern_die_Verbindung_für_den_nächsten_Start()
+    Public Sub Optionen_speichern_die_Verbindung_für_den_nächsten_Start()
         Using db1 As New Datenbank(), db2 As New Datenbank()
             db2.Wert("INSERT INTO Kunde (Kundennummer, ID) VALUES ('aus DB2', 1)")
             WindowsApplication1.My.MySettings.Default.tvtdbConnectionString1 = db1.Verbindung
@@ -56,7 +56,7 @@ Public Class FensterTests
     End Sub
 
     <Fact>
-    Public Sub J18_Sprache_Englisch_gilt_beim_nächsten_Start()
+    Public Sub Sprache_Englisch_gilt_beim_nächsten_Start()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
@@ -95,7 +95,7 @@ Public Class FensterTests
     End Function
 
     <Fact>
-    Public Sub G8_Jedes_Fenster_öffnet_mit_Texten_in_beiden_Sprachen()
+    Public Sub Jedes_Fenster_öffnet_mit_Texten_in_beiden_Sprachen()
         Ui.Ausführen(Sub()
                          Try
                              For Each sprache As String In {"de-DE", "en-GB"}

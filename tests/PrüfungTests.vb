@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Aktuelle Prüfung (J8) und Übersicht (J9) im Hauptfenster, mit der Grenzwertprüfung (check_ergebnis).</summary>
+''' <summary>Aktuelle Prüfung und Übersicht im Hauptfenster, mit der Grenzwertprüfung (check_ergebnis).</summary>
 Public Class PrüfungTests
 
     ''' <summary>Beispieldaten (Prüfung 6) mit Prüfdatum wie vom Programm geschrieben, dazu Prüfer 7, Prüfgerät 8,
@@ -34,7 +34,7 @@ Public Class PrüfungTests
     End Function
 
     <Fact>
-    Public Sub J8_Prüfer_Prüfgerät_Prüfling_wählen_Scannernummer_und_Prüfung_löschen()
+    Public Sub Prüfer_Prüfgerät_Prüfling_wählen_Scannernummer_und_Prüfung_löschen()
         Using db As New Datenbank()
             Anlegen(db)
             db.Wert("DELETE FROM Prüfung WHERE ID <> 6")
@@ -140,7 +140,7 @@ Public Class PrüfungTests
     End Sub
 
     <Fact>
-    Public Sub J9_Übersicht_listet_markiert_filtert_und_öffnet_Prüfung()
+    Public Sub Übersicht_listet_markiert_filtert_und_öffnet_Prüfung()
         Using db As New Datenbank()
             Anlegen(db)
             Ui.Ausführen(Sub()

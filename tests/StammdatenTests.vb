@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Stammdaten im Hauptfenster: Firma (J3), Prüfer (J4), Kunden (J6), Prüflinge (J7), Beenden (J20), gemeinsamer ID-Zähler und Kundenfilter.
+''' <summary>Stammdaten im Hauptfenster: Firma, Prüfer, Kunden, Prüflinge, Beenden, gemeinsamer ID-Zähler und Kundenfilter.
 ''' Meldungen werden beantwortet und geprüft (eine Fehlermeldung beim Speichern fällt so auf, statt die Oberfläche anzuhalten).</summary>
 Public Class StammdatenTests
     Private Const Rückfrage As String = "VDE-Tester|Soll der Datensatz wirklich gelöscht werden?"
@@ -18,7 +18,7 @@ Public Class StammdatenTests
     End Function
 
     <Fact>
-    Public Sub J3_Firma_anlegen_Logo_laden_löschen()
+    Public Sub Firma_anlegen_Logo_laden_löschen()
         Using db As New Datenbank()
             Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
             Using b As New Bitmap(4, 3)
@@ -65,7 +65,7 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
-    Public Sub J4_Prüfer_anlegen_ändern_löschen()
+    Public Sub Prüfer_anlegen_ändern_löschen()
         Using db As New Datenbank()
             db.Wert("INSERT INTO Prüfer (Name, ID) VALUES ('Alt', 3); UPDATE ID SET ID = 3")
             Ui.Ausführen(Sub()
@@ -76,7 +76,7 @@ Public Class StammdatenTests
                                  f.TextBox_prüfer_name.Text = "Neu"
                                  f.DataGridView_prüfer.CurrentCell = f.DataGridView_prüfer.Rows(0).Cells(0)
                                  f.TextBox_prüfer_bemerkung.Text = "Elektriker"
-                                 ' Verlassen des Reiters speichert (J2)
+                                 ' Verlassen des Reiters speichert
                                  f.TabControl1.SelectedTab = f.TabPage_firma
                                  Assert.Equal("Alt|Elektriker|3,Neu||4", db.Wert("SELECT group_concat(Name || '|' || ifnull(Bemerkung, '') || '|' || ID) FROM (SELECT * FROM Prüfer ORDER BY ID)"))
                                  Assert.Equal(4, CInt(db.Wert("SELECT ID FROM ID")))
@@ -92,7 +92,7 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
-    Public Sub J6_Kunden_anlegen_ändern_filtern_löschen()
+    Public Sub Kunden_anlegen_ändern_filtern_löschen()
         Using db As New Datenbank()
             db.Wert("INSERT INTO Kunde (Kundennummer, Name, Ort, ID) VALUES ('K-1', 'Muster', 'Bonn', 1), ('K-2', 'Meier', 'Berlin', 2); UPDATE ID SET ID = 2")
             Ui.Ausführen(Sub()
@@ -130,7 +130,7 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
-    Public Sub J7_Prüfling_anlegen_Schutzklasse_Kunde_übernehmen_löschen()
+    Public Sub Prüfling_anlegen_Schutzklasse_Kunde_übernehmen_löschen()
         Using db As New Datenbank()
             db.Wert("INSERT INTO Kunde (Kundennummer, Name, ID) VALUES ('K-1', 'Muster', 1), ('K-2', 'Meier', 2); UPDATE ID SET ID = 2")
             Ui.Ausführen(Sub()
@@ -180,7 +180,7 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
-    Public Sub J7_Prüfling_ohne_Kunden_meldet_und_legt_nichts_an()
+    Public Sub Prüfling_ohne_Kunden_meldet_und_legt_nichts_an()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = Hauptfenster()
@@ -195,7 +195,7 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
-    Public Sub J20_Beenden_über_Symbolleiste_und_Menü()
+    Public Sub Beenden_über_Symbolleiste_und_Menü()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = Hauptfenster()

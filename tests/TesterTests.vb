@@ -1,7 +1,7 @@
 Imports System.IO
 Imports WindowsApplication1
 
-''' <summary>Programm 1 am simulierten VDE-Tester: Prüfgerät suchen (J5), VDE-Tester-Dialog (J13), Daten holen (J14).</summary>
+''' <summary>Programm 1 am simulierten VDE-Tester: Prüfgerät suchen, VDE-Tester-Dialog, Daten holen.</summary>
 Public Class TesterTests
     Implements IDisposable
 
@@ -57,7 +57,7 @@ Public Class TesterTests
     End Sub
 
     <Fact>
-    Public Sub J5_Tester_suchen_legt_Prüfgerät_mit_Typ_Software_und_Kalibrierdatum_an()
+    Public Sub Tester_suchen_legt_Prüfgerät_mit_Typ_Software_und_Kalibrierdatum_an()
         Tester()
         Using db As New Datenbank()
             db.Wert("INSERT INTO Prüfgerät (ID, Bezeichnung, Typ) VALUES (8, 'altes Gerät', 'PGT2')")
@@ -84,7 +84,7 @@ Public Class TesterTests
     End Sub
 
     <Fact>
-    Public Sub J13_Dialog_zeigt_Tester_und_löscht_letzten_und_alle_Datensätze()
+    Public Sub Dialog_zeigt_Tester_und_löscht_letzten_und_alle_Datensätze()
         Tester("A", "B", "C")
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
@@ -117,7 +117,7 @@ Public Class TesterTests
     End Sub
 
     <Fact>
-    Public Sub J13_Suche_meldet_nicht_gefunden_und_abgesteckt()
+    Public Sub Suche_meldet_nicht_gefunden_und_abgesteckt()
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
                              Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
@@ -149,7 +149,7 @@ Public Class TesterTests
     End Function
 
     <Fact>
-    Public Sub J14_Daten_holen_behält_offene_Datensätze_bis_zum_Löschen()
+    Public Sub Daten_holen_behält_offene_Datensätze_bis_zum_Löschen()
         Tester("INV-00000000010100:007B7157C900FA900B4:001", "INV-00000000010211:0000805DC9002D9001E:002", "INV-00000000010330:005563039C000CA0015:003")
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
@@ -183,7 +183,7 @@ Public Class TesterTests
     End Sub
 
     <Fact>
-    Public Sub J14_Übernehmen_macht_Prüfung_mit_Grenzwerten_nach_Norm_und_SK()
+    Public Sub Übernehmen_macht_Prüfung_mit_Grenzwerten_nach_Norm_und_SK()
         ' Norm (0 = 0701-0702, 1 = 751 B, 3 = 751 BF, D = 751 CF) und SK (0-2) stehen an Stelle 17 und 18 des Datensatzes
         Dim fälle = {"00", "11", "30", "D2", "02"}
         Tester(fälle.Select(Function(c, i) "SC-000000000000" & i & c & ":007B7157C900FA900B4:00" & i).ToArray())
@@ -232,7 +232,7 @@ Public Class TesterTests
     End Function
 
     <Fact>
-    Public Sub J14_Daten_holen_dekodiert_Normen_SK_und_Bereiche_und_lässt_Unbekanntes_im_Tester()
+    Public Sub Daten_holen_dekodiert_Normen_SK_und_Bereiche_und_lässt_Unbekanntes_im_Tester()
         Tester(Codes)
         Using db As New Datenbank()
             Ui.Ausführen(Sub()
