@@ -71,7 +71,7 @@ Public Class DruckDialog
         'variabeln der hoehe für die aufteilung in oberen und unteren teil
 
         'oberer teil
-        Dim prüfungsart_hoehe, rechnungsbetreff_hoehe, prüfer_hoehe, gerät_hoehe, auftragnehmer_hoehe, auftraggeber_hoehe, prüfungen_hoehe As Single
+        Dim prüfungsart_hoehe, rechnungsbetreff_hoehe, prüfer_hoehe, gerät_hoehe, messung_hoehe, bemerkung_hoehe, prüfungen_hoehe As Single
 
         ' Each box must be taller than the deepest text row placed in it. The 210 box holds rows
         ' down to 185, and the 160 feedback box holds rows down to 135.
@@ -79,8 +79,8 @@ Public Class DruckDialog
         rechnungsbetreff_hoehe = 135
         prüfer_hoehe = 110
         gerät_hoehe = 135
-        auftragnehmer_hoehe = 210
-        auftraggeber_hoehe = 110
+        messung_hoehe = 210
+        bemerkung_hoehe = 110
         prüfungen_hoehe = 60
 
         'unterer teil
@@ -89,7 +89,7 @@ Public Class DruckDialog
         feedback_hoehe = 160
 
         'oberer teil: erste linie
-        Dim y_start, y_prüfungsart_hoehe, y_rechnungsbetreff_hoehe, y_prüfer_hoehe, y_gerät_hoehe, y_auftragnehmer_hoehe, y_auftraggeber_hoehe, y_prüfungen_hoehe As Single
+        Dim y_start, y_prüfungsart_hoehe, y_rechnungsbetreff_hoehe, y_prüfer_hoehe, y_gerät_hoehe, y_messung_hoehe, y_bemerkung_hoehe, y_prüfungen_hoehe As Single
         y_start = Y
 
         ' Each box starts where the one above ends. Starting at Y = 60, the boxes end at 130, 265,
@@ -99,9 +99,9 @@ Public Class DruckDialog
         y_rechnungsbetreff_hoehe = y_prüfungsart_hoehe + rechnungsbetreff_hoehe
         y_prüfer_hoehe = y_rechnungsbetreff_hoehe + prüfer_hoehe
         y_gerät_hoehe = y_prüfer_hoehe + gerät_hoehe
-        y_auftragnehmer_hoehe = y_gerät_hoehe + auftragnehmer_hoehe
-        y_auftraggeber_hoehe = y_auftragnehmer_hoehe + auftraggeber_hoehe
-        y_prüfungen_hoehe = y_auftraggeber_hoehe + prüfungen_hoehe
+        y_messung_hoehe = y_gerät_hoehe + messung_hoehe
+        y_bemerkung_hoehe = y_messung_hoehe + bemerkung_hoehe
+        y_prüfungen_hoehe = y_bemerkung_hoehe + prüfungen_hoehe
 
         'unterer teil
         Dim y_feedback_hoehe As Single
@@ -200,7 +200,7 @@ Public Class DruckDialog
             End If
         End If
 
-        'oberer teil: neue zeile: "Messgerät"
+        'oberer teil: neue zeile: "Gerät"
         g.DrawRectangle(myPen, xTextTab, y_prüfer_hoehe, width, gerät_hoehe)
 
         g.DrawString(Label_Gerät.Text, font1, Brushes.Black, xTextTab + 5, y_prüfer_hoehe + text_default_oben)
@@ -243,8 +243,8 @@ Public Class DruckDialog
         End If
 
 
-        'oberer teil: neue zeile: "Auftragnehmer"
-        g.DrawRectangle(myPen, xTextTab, y_gerät_hoehe, width, auftragnehmer_hoehe)
+        'oberer teil: neue zeile: "Messung"
+        g.DrawRectangle(myPen, xTextTab, y_gerät_hoehe, width, messung_hoehe)
 
         g.DrawString(Label_Sichtprüfung.Text, font1, Brushes.Black, xTextTab + 5, y_gerät_hoehe + text_default_oben)
         ' An unchecked box prints Nichtbestanden. There is no third state for an untested check.
@@ -328,17 +328,17 @@ Public Class DruckDialog
             g.DrawString(Label_OK.Text, font1, Brushes.Black, xErgebnisTab + 5, y_gerät_hoehe + text_default_7)
         End If
 
-        'oberer teil: neue zeile: "Auftraggeber"
-        g.DrawRectangle(myPen, xTextTab, y_auftragnehmer_hoehe, width, auftraggeber_hoehe)
+        'oberer teil: neue zeile: "Bemerkung"
+        g.DrawRectangle(myPen, xTextTab, y_messung_hoehe, width, bemerkung_hoehe)
 
-        g.DrawString(Label_Bemerkung.Text, font1, Brushes.Black, xTextTab + 5, y_auftragnehmer_hoehe + text_default_oben)
-        g.DrawString(Form_main.TextBox_aktprüpfung_bemerkung.Text, font1, Brushes.Black, xTextTab + 5, y_auftragnehmer_hoehe + text_default_1)
+        g.DrawString(Label_Bemerkung.Text, font1, Brushes.Black, xTextTab + 5, y_messung_hoehe + text_default_oben)
+        g.DrawString(Form_main.TextBox_aktprüpfung_bemerkung.Text, font1, Brushes.Black, xTextTab + 5, y_messung_hoehe + text_default_1)
 
         'oberer teil: neue zeile: "Prüfungen durchgeführt"
-        g.DrawRectangle(myPen, xTextTab, y_auftraggeber_hoehe, width, prüfungen_hoehe)
+        g.DrawRectangle(myPen, xTextTab, y_bemerkung_hoehe, width, prüfungen_hoehe)
 
-        g.DrawString(Label_Ergebnis.Text, font1, Brushes.Black, xTextTab + 5, y_auftraggeber_hoehe + text_default_oben)
-        g.DrawString(Form_main.Label_aktprüpfung_ergebnis1.Text, font1, Brushes.Black, xWertTab + 5, y_auftraggeber_hoehe + text_default_oben)
+        g.DrawString(Label_Ergebnis.Text, font1, Brushes.Black, xTextTab + 5, y_bemerkung_hoehe + text_default_oben)
+        g.DrawString(Form_main.Label_aktprüpfung_ergebnis1.Text, font1, Brushes.Black, xWertTab + 5, y_bemerkung_hoehe + text_default_oben)
 
         'unterer Teil: Erste Zeile: "Feedback"
 
