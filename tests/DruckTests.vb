@@ -65,7 +65,7 @@ Public Class DruckTests
     End Sub
 
     ''' <summary>Form_main wie beim Start, auf dem Reiter Prüfung (dort liegen die Druckknöpfe).</summary>
-    Private Shared Function Hauptfenster() As Form_main
+    Friend Shared Function Hauptfenster() As Form_main
         Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
         f.Show()
         f.TabControl2.SelectedTab = f.TabPage_prüfung

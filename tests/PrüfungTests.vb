@@ -82,9 +82,7 @@ Public Class PrüfungTests
         Using db As New Datenbank()
             DatenbankTests.Beispieldaten(db)
             Ui.Ausführen(Sub()
-                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
-                             f.Show()
-                             f.TabControl2.SelectedTab = f.TabPage_prüfung
+                             Dim f As Form_main = DruckTests.Hauptfenster()
                              Dim paare = {f.R_PETextBox, f.R_PEGWTextBox, f.R_ISOTextBox, f.R_ISOGWTextBox, f.I_ERSTextBox, f.I_ERSGWTextBox, f.I_ABLTextBox, f.I_ABLGWTextBox}
                              Dim prüfen = Function(werte As String()) As String
                                               For i As Integer = 0 To 7
@@ -121,9 +119,7 @@ Public Class PrüfungTests
         Using db As New Datenbank()
             DatenbankTests.Beispieldaten(db)
             Ui.Ausführen(Sub()
-                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
-                             f.Show()
-                             f.TabControl2.SelectedTab = f.TabPage_prüfung
+                             Dim f As Form_main = DruckTests.Hauptfenster()
                              Dim sichtbar = Function() {f.RISO_200_TextBox.Visible, f.Label_aktprüpfung_patientenableitstrom.Visible, f.Label_aktprüpfung_geraeteableitstrom.Visible}
                              Assert.Equal({False, False, False}, sichtbar())
                              f.R_ISOTextBox.Text = "200,1"
@@ -185,9 +181,7 @@ Public Class PrüfungTests
         Using db As New Datenbank()
             DatenbankTests.Beispieldaten(db)
             Ui.Ausführen(Sub()
-                             Dim f As Form_main = WindowsApplication1.My.MyProject.Forms.Form_main
-                             f.Show()
-                             f.TabControl2.SelectedTab = f.TabPage_prüfung
+                             Dim f As Form_main = DruckTests.Hauptfenster()
                              f.TabControl3.SelectedTab = f.TabPage_übersicht
                              f.PrüfungÜbersichtFilterBtn.PerformClick()
                              Assert.Equal({"Wasserkocher"}, Spalte(f, "Prüfling"))
