@@ -80,6 +80,7 @@ Public Class StammdatenTests
                                  f.TabControl1.SelectedTab = f.TabPage_firma
                                  Assert.Equal("Alt|Elektriker|3,Neu||4", db.Wert("SELECT group_concat(Name || '|' || ifnull(Bemerkung, '') || '|' || ID) FROM (SELECT * FROM Prüfer ORDER BY ID)"))
                                  Assert.Equal(4, CInt(db.Wert("SELECT ID FROM ID")))
+                                 Assert.Equal(2, f.DataGridView_prüfer.Rows.Count)
                                  f.TabControl1.SelectedTab = f.TabPage_prüfer
                                  f.ToolStripButton_prüfer_löschen.PerformClick()
                                  f.ToolStripButton_menü_speichern.PerformClick()
@@ -126,6 +127,36 @@ Public Class StammdatenTests
                          End Sub)
             Assert.Equal("K-2|Meier|2,bitte eingeben|Schulz|3", db.Wert("SELECT group_concat(Kundennummer || '|' || Name || '|' || ID) FROM (SELECT * FROM Kunde ORDER BY ID)"))
             Assert.Equal(3, CInt(db.Wert("SELECT ID FROM ID")))
+        End Using
+    End Sub
+
+    ''' <summary>Die neue letzte Zeile wird gelöscht, während ihre Zelle bearbeitet wird; danach filtert der Filter die übrigen Kunden.</summary>
+    <Fact>
+    Public Sub Kunde_in_Bearbeitung_als_letzte_Zeile_löschen_dann_filtern()
+        Using db As New Datenbank()
+            db.Wert("INSERT INTO Kunde (Kundennummer, Name, ID) VALUES ('K-1', 'Muster', 1), ('K-2', 'Meier', 2); UPDATE ID SET ID = 2")
+            Ui.Ausführen(Sub()
+                             Dim f As Form_main = Hauptfenster()
+                             Using meldungen As New Antworten(DialogResult.Yes)
+                                 f.ToolStripMenuItem_kunden.PerformClick()
+                                 f.ToolStripButton_kunde_add.PerformClick()
+                                 f.DataGridView_kunde.CurrentCell = f.DataGridView_kunde.Rows(2).Cells(2)
+                                 f.DataGridView_kunde.BeginEdit(True)
+                                 f.DataGridView_kunde.EditingControl.Text = "Testkunde"
+                                 f.ToolStripButton_menü_speichern.PerformClick()
+                                 ' Klick in die Zelle der neuen Zeile beginnt die Bearbeitung, dann Löschen
+                                 f.DataGridView_kunde.BeginEdit(True)
+                                 f.ToolStripButton_kunde_löschen.PerformClick()
+                                 f.ToolStripButton_kunden_filter.PerformClick()
+                                 f.ToolStripTextBox_kunde_filter.Text = "Me"
+                                 Assert.Equal(1, Anzahl(f))
+                                 f.ToolStripButton_kunden_filter.PerformClick()
+                                 f.ToolStripButton_menü_speichern.PerformClick()
+                                 Assert.Equal({Rückfrage}, meldungen.Texte)
+                             End Using
+                             f.Close()
+                         End Sub)
+            Assert.Equal("1,2", db.Wert("SELECT group_concat(ID) FROM (SELECT ID FROM Kunde ORDER BY ID)"))
         End Using
     End Sub
 
@@ -176,6 +207,32 @@ Public Class StammdatenTests
                              f.Close()
                          End Sub)
             Assert.Equal(0L, CLng(db.Wert("SELECT COUNT(*) FROM Prüfling")))
+        End Using
+    End Sub
+
+    ''' <summary>Die letzte Zeile wird in Bearbeitung gelöscht, ohne Meldung; ein danach neuer und gewählter Prüfling wird gelöscht, nicht der vorige.</summary>
+    <Fact>
+    Public Sub Prüfling_in_Bearbeitung_als_letzte_Zeile_löschen_dann_neu_und_löschen()
+        Using db As New Datenbank()
+            db.Wert("INSERT INTO Kunde (Kundennummer, ID) VALUES ('K-1', 1); INSERT INTO Prüfling (Bezeichnung, KundenID, Kunde, ID) VALUES ('Bohrer', 1, 'K-1', 9), ('Toaster', 1, 'K-1', 29); UPDATE ID SET ID = 31")
+            Ui.Ausführen(Sub()
+                             Dim f As Form_main = Hauptfenster()
+                             Using meldungen As New Antworten(DialogResult.Yes)
+                                 f.ToolStripMenuItem_prüfling.PerformClick()
+                                 f.Prüfling_add_btn.PerformClick()
+                                 f.DataGridView_prüfling.CurrentCell = f.DataGridView_prüfling.Rows(2).Cells(2)
+                                 f.ToolStripButton_menü_speichern.PerformClick()
+                                 f.DataGridView_prüfling.BeginEdit(True)
+                                 f.PrüflinglöschenBtn.PerformClick()
+                                 f.Prüfling_add_btn.PerformClick()
+                                 f.DataGridView_prüfling.CurrentCell = f.DataGridView_prüfling.Rows(2).Cells(0)
+                                 f.PrüflinglöschenBtn.PerformClick()
+                                 f.ToolStripButton_menü_speichern.PerformClick()
+                                 Assert.Equal({Rückfrage, Rückfrage}, meldungen.Texte)
+                             End Using
+                             f.Close()
+                         End Sub)
+            Assert.Equal("9,29", db.Wert("SELECT group_concat(ID) FROM (SELECT ID FROM Prüfling ORDER BY ID)"))
         End Using
     End Sub
 

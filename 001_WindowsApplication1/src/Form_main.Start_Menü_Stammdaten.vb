@@ -219,6 +219,7 @@ Partial Public Class Form_main
             Me.KundeTableAdapter.Update(Me.TvtdbDataSet.Kunde)
             ToolStripProgressBar_save.PerformStep()
             Me.PrüferBindingSource.EndEdit()
+            Me.PrüferBindingSource.ResetBindings(False) ' Mono: sonst zeigt die Tabelle einen neuen Prüfer nach dem Speichern zweimal
             Me.PrüferTableAdapter.Update(Me.TvtdbDataSet.Prüfer)
             ToolStripProgressBar_save.PerformStep()
 
@@ -410,6 +411,7 @@ Partial Public Class Form_main
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.PrüfgerätBindingSource.Count > 0 Then
+                Me.DataGridView_prüfgerät.CancelEdit() ' Mono: sonst bliebe die Tabelle mit der offenen Bearbeitung auf der gelöschten Zeile stehen
                 Me.PrüfgerätBindingSource.RemoveCurrent()
             End If
         End If
@@ -429,6 +431,7 @@ Partial Public Class Form_main
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.PrüferBindingSource.Count > 0 Then
+                Me.DataGridView_prüfer.CancelEdit() ' Mono: sonst bliebe die Tabelle mit der offenen Bearbeitung auf der gelöschten Zeile stehen
                 Me.PrüferBindingSource.RemoveCurrent()
             End If
         End If
@@ -490,6 +493,7 @@ Partial Public Class Form_main
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.KundeBindingSource.Count > 0 Then
+                Me.DataGridView_kunde.CancelEdit() ' Mono: sonst bliebe die Tabelle mit der offenen Bearbeitung auf der gelöschten Zeile stehen
                 Me.KundeBindingSource.RemoveCurrent()
             End If
         End If
@@ -538,6 +542,7 @@ Partial Public Class Form_main
         Dim frage As DialogResult = MessageBox.Show(Label_löschensicher.Text, Branding_product, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If frage = DialogResult.Yes Then
             If Me.PrüflingBindingSource.Count > 0 Then
+                Me.DataGridView_prüfling.CancelEdit() ' Mono: sonst bliebe die Tabelle mit der offenen Bearbeitung auf der gelöschten Zeile stehen
                 Me.PrüflingBindingSource.RemoveCurrent()
             End If
         End If
