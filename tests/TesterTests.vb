@@ -70,6 +70,8 @@ Public Class TesterTests
                              Assert.True(CType(f.PrüfgerätBindingSource.Current, DataRowView).IsNew)
                              Assert.Equal({"TVSIM", "V1.00.00", "15.03.2026"}, {f.TypTextBox.Text, f.SW_VersionTextBox.Text, f.KalibrierdatumTextBox.Text})
                              Assert.NotNull(f.PictureBox_prüfgerät.Image)
+                             ' ein zweites Gerät: AddNew übernimmt dabei das erste
+                             f.ToolStripButton_prüfgerät_vdetestersuchen.PerformClick()
                              Using meldungen As New Antworten()
                                  f.ToolStripButton_menü_speichern.PerformClick()
                                  Assert.Empty(meldungen.Texte)

@@ -390,6 +390,7 @@ Partial Public Class Form_main
         ' above.
         If port <> Nothing Then
             PrüfgerätBindingSource.AddNew()
+            PrüfgerätBindingSource.ResetBindings(False) ' Mono: AddNew übernimmt ein vorher neues Prüfgerät, und die Tabelle zeigte es dann zweimal
             ' Mono: AddNew wechselt nicht auf die neue Zeile, und EndEdit übernimmt die Werte der Felder nicht (WriteValue unten)
             PrüfgerätBindingSource.MoveLast()
             IDLabel4.Text = GetNewID().ToString
