@@ -86,6 +86,10 @@ Public Class StammdatenTests
                                  f.ToolStripButton_menü_speichern.PerformClick()
                                  Assert.Equal({Rückfrage}, meldungen.Texte)
                              End Using
+                             ' zweimal Neu: der erste neue Prüfer steht danach nur einmal in der Tabelle
+                             f.ToolStripButton_prüfer_add.PerformClick()
+                             f.ToolStripButton_prüfer_add.PerformClick()
+                             Assert.Equal(f.PrüferBindingSource.Count, f.DataGridView_prüfer.Rows.Count)
                              f.Close()
                          End Sub)
             Assert.Equal("Neu", db.Wert("SELECT group_concat(Name) FROM Prüfer"))

@@ -420,6 +420,7 @@ Partial Public Class Form_main
 
     Private Sub ToolStripButton_prüfer_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_prüfer_add.Click
         Me.PrüferBindingSource.AddNew()
+        Me.PrüferBindingSource.ResetBindings(False) ' Mono: AddNew übernimmt einen vorher neuen Prüfer, und die Tabelle zeigte ihn dann zweimal
         Me.PrüferBindingSource.MoveLast() ' Mono: AddNew wechselt nicht auf die neue Zeile
         TextBox_prüfer_name.Text = Label_eingeben.Text
         Label_prüfer_id1.Text = GetNewID.ToString
